@@ -111,4 +111,26 @@ Public Class StartTests
             Assert.Equal("Lakhs", XBRL.TPXBRL.strCompanyLevelsOfRounding)
         End Using
     End Sub
+
+    ' Save with the grids' current cells on their empty new rows (where Tab after a row's last cell
+    ' or a click leaves them) saves the typed directors and manager once each: the blank new rows,
+    ' all DBNull once their edit is ended, are skipped.
+    <Fact>
+    Public Sub SaveWithTheCurrentCellOnTheGridsNewRowSavesTheTypedRowsOnce()
+        Using frmIndex As New XBRL.frmCompanyIndex
+            frmIndex.ClearCompany()
+            frmIndex.txtCompanyName.Text = "New Row Traders Limited"
+            CType(frmIndex.dgvDirectors.DataSource, DataTable).Rows.Add("01234567", "Ravi", Nothing, "Kumar")
+            CType(frmIndex.dgvDirectors.DataSource, DataTable).Rows.Add("07654321", "Sita", Nothing, "Rao")
+            CType(frmIndex.dgvManagers.DataSource, DataTable).Rows.Add("Anil", Nothing, "Mehta")
+            For Each dgvGrid As DataGridView In New DataGridView() {frmIndex.dgvDirectors, frmIndex.dgvManagers}
+                dgvGrid.CurrentCell = dgvGrid.Rows(dgvGrid.NewRowIndex).Cells(0)
+            Next
+            frmIndex.SaveCompany()
+        End Using
+        Dim strCompanyID As String = New SqlCommand("Select CompanyID From CompanyInfo Where CompanyName = 'New Row Traders Limited'", XBRL.TPXBRL.cnTpXBRL).ExecuteScalar() & ""
+        Assert.Equal(2, CInt(New SqlCommand("Select Count(*) From [Director Details] Where CompanyID = " & strCompanyID, XBRL.TPXBRL.cnTpXBRL).ExecuteScalar()))
+        Assert.Equal("Anil Mehta", New SqlCommand("Select FirstName + ' ' + LastName From [Signatory Manager] Where CompanyID = " & strCompanyID, XBRL.TPXBRL.cnTpXBRL).ExecuteScalar())
+        Assert.Equal(1, CInt(New SqlCommand("Select Count(*) From [Signatory Manager] Where CompanyID = " & strCompanyID, XBRL.TPXBRL.cnTpXBRL).ExecuteScalar()))
+    End Sub
 End Class

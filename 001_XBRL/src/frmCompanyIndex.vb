@@ -309,7 +309,7 @@ L1:
 
         ExecuteCompanySql("Delete From [Signatory Manager] Where CompanyID = @CompanyID And FY = @FY")
         For Each drManager As DataRow In dtManagers.Rows
-            If drManager.RowState <> DataRowState.Deleted AndAlso (drManager.Item("FirstName") & drManager.Item("LastName")) <> "" Then
+            If drManager.RowState <> DataRowState.Deleted AndAlso (drManager.Item("FirstName") & drManager.Item("LastName") & "") <> "" Then
                 ExecuteCompanySql("Insert Into [Signatory Manager] (CompanyID, FY, FirstName, MiddleName, LastName, PAN, DateOfSigning) Values (@CompanyID, @FY, @FirstName, @MiddleName, @LastName, @PAN, @DateOfSigning)", _
                     "@FirstName", drManager.Item("FirstName"), "@MiddleName", drManager.Item("MiddleName"), "@LastName", drManager.Item("LastName"), _
                     "@PAN", drManager.Item("PAN"), "@DateOfSigning", drManager.Item("DateOfSigning"))
