@@ -227,6 +227,56 @@ Public Class TPXBRLTests
         XBRL.TPXBRL.ValidationRow = 0
     End Sub
 
+    ''' <summary>Runs one of frm's own event handlers as a click on sender does.</summary>
+    Private Sub Press(ByVal frm As Form, ByVal strHandler As String, ByVal sender As Object)
+        frm.GetType.GetMethod(strHandler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, New Object() {sender, EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub ShareholdingValidationChecksOnlyTheRowsTheUserFilled()
+        XBRL.TPXBRL.LoadMandatoryElement()
+        Dim frm As New XBRL.frmShareCapital
+        Press(frm, "frmShareCapital_Load", frm)
+        ' Row 1 is complete, row 2 lacks its shareholder's name; rows 3 to 10 hold only their
+        ' members in the hidden column.
+        For intRow As Integer = 0 To 1
+            frm.sprShareHolding_Sheet1.Cells(intRow, 1).Text = "EquityShares1Member"
+            frm.sprShareHolding_Sheet1.Cells(intRow, 2).Text = "Equity"
+            frm.sprShareHolding_Sheet1.Cells(intRow, 4).Text = "India"
+            frm.sprShareHolding_Sheet1.Cells(intRow, 6).Text = "500000"
+            frm.sprShareHolding_Sheet1.Cells(intRow, 7).Text = "25"
+        Next
+        frm.sprShareHolding_Sheet1.Cells(0, 3).Text = "Rao Holdings Pvt Ltd"
+
+        Press(frm, "btnValidateDataClasses_Click", frm.btnValidateDataShareHolding)
+        Dim grid As SheetView = XBRL.My.MyProject.Forms.frmValidation.sprvalidation_Sheet1
+        Assert.Equal(1, XBRL.TPXBRL.ValidationRow)
+        Assert.Equal(XBRL.TPXBRL.GetLabel("NameOfShareholder"), grid.Cells(0, 0).Text)
+        Assert.Equal("1", grid.Cells(0, 4).Text)
+        XBRL.My.MyProject.Forms.frmValidation.Close()
+        frm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub DirectorsReportTextBlockIsReadFromItsBox()
+        XBRL.TPXBRL.LoadMandatoryElement()
+        Dim frm As New XBRL.FrmDisclosuresDirectorsReport
+        Press(frm, "FrmDisclosuresDirectorsReport_Load", frm)
+        ' The text block (hidden row 0) is typed in the box above the grid: listed only when empty.
+        For Each strText As String In {"The directors present their report.", ""}
+            frm.rtxtDisclosure.Text = strText
+            Press(frm, "btnValidateData_Click", frm.btnValidateData)
+            Dim grid As SheetView = XBRL.My.MyProject.Forms.frmValidation.sprvalidation_Sheet1
+            Dim blnListed As Boolean = False
+            For intRow As Integer = 0 To XBRL.TPXBRL.ValidationRow - 1
+                If grid.Cells(intRow, 4).Text = "0" Then blnListed = True
+            Next
+            Assert.Equal(strText = "", blnListed)
+            XBRL.My.MyProject.Forms.frmValidation.Close()
+        Next
+        frm.Dispose()
+    End Sub
+
     <Fact>
     Public Sub RuleAndReferenceOfACellAreThoseOfItsTaxonomyElement()
         Execute("Delete From [BusinessRules] Where ElementName = 'ReservesAndSurplus'")

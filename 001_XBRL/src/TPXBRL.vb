@@ -645,7 +645,8 @@ L1:
     End Function
 
     ''' <summary>
-    ''' Checks a vertical schedule: every mandatory element row needs its current-year value.
+    ''' Checks a vertical schedule: every mandatory element row needs its current-year value (a
+    ''' hidden row's value is its form's rtxtDisclosure box, shown in the row's place).
     ''' </summary>
     Public Sub ValidateSheet(ByRef Spread As FarPoint.Win.Spread.SheetView)
         On Error GoTo L1
@@ -653,7 +654,7 @@ L1:
         ActiveSheet = Spread
         For intRow As Integer = 0 To Spread.RowCount - 1
             strElement = TagText(Spread.Cells(intRow, 0).Tag)
-            If IsMandatory(strElement, False) AndAlso Spread.ColumnCount > 1 AndAlso Trim(GetCellValue(Spread, intRow, 1)) = "" Then
+            If IsMandatory(strElement, False) AndAlso Spread.ColumnCount > 1 AndAlso Trim(If(Spread.Rows.Get(intRow).Visible, GetCellValue(Spread, intRow, 1), HiddenRowText(Spread, intRow))) = "" Then
                 AddValidationRow(GetLabel(strElement), "It is Mandatory", strFY, intRow, 1)
             End If
         Next
@@ -664,12 +665,26 @@ L1:
         Resume L0
     End Sub
 
+    ''' <summary>
+    ''' The text of the rtxtDisclosure box of the form whose grid shows Spread; the cell's value
+    ''' when that form has no such box.
+    ''' </summary>
+    Private Function HiddenRowText(ByRef Spread As FarPoint.Win.Spread.SheetView, ByVal intRow As Integer) As String
+        For Each frm As Form In frmMainForm.MdiChildren
+            For Each ctl As Control In frm.Controls
+                If TypeOf ctl Is FarPoint.Win.Spread.FpSpread AndAlso CType(ctl, FarPoint.Win.Spread.FpSpread).ActiveSheet Is Spread AndAlso frm.Controls.Find("rtxtDisclosure", True).Length > 0 Then Return frm.Controls.Find("rtxtDisclosure", True)(0).Text
+            Next
+        Next
+        Return GetCellValue(Spread, intRow, 1)
+    End Function
+
     Public Sub ValidatePLSheet(ByRef Spread As FarPoint.Win.Spread.SheetView)
         ValidateSheet(Spread)
     End Sub
 
     ''' <summary>
-    ''' Checks a detail table. A list grid (column Tags): every filled row needs a value in each
+    ''' Checks a detail table. A list grid (column Tags): every row filled by the user (hidden
+    ''' columns, such as the member names filled beforehand, do not count) needs a value in each
     ''' mandatory column. A sheet whose rows are elements and columns records: every mandatory row
     ''' needs a value in each filled column (column 1 when none is filled). FY goes in the year
     ''' column of the findings.
@@ -705,7 +720,7 @@ L1:
             For intRow = 0 To Spread.RowCount - 1
                 blnData = False
                 For intCol = 0 To Spread.ColumnCount - 1
-                    If ColumnField(Spread, intCol) <> "" AndAlso Not HasFormula(Spread, intRow, intCol) AndAlso Trim(GetCellValue(Spread, intRow, intCol)) <> "" Then blnData = True
+                    If ColumnField(Spread, intCol) <> "" AndAlso Spread.Columns.Get(intCol).Visible AndAlso Not HasFormula(Spread, intRow, intCol) AndAlso Trim(GetCellValue(Spread, intRow, intCol)) <> "" Then blnData = True
                 Next
                 If blnData = False Then Continue For
                 For intCol = 0 To Spread.ColumnCount - 1
