@@ -139,4 +139,17 @@ Public Class ExistingFormsTests
         Assert.Equal("MT", frmAgain.sprProductOrActivityGroup_Sheet1.Cells(3, 1).Text)
         frmAgain.Close()
     End Sub
+
+    <Fact>
+    Public Sub AuditorsReportTextBlockTypedInTheBoxSavedAndShownAgain()
+        Dim frmAuditors As XBRL.FrmDisclosuresAuditorsReport = Opened(New XBRL.FrmDisclosuresAuditorsReport)
+        frmAuditors.rtxtDisclosure.Text = "Emphasis of matter on going concern"
+        Assert.Equal(1, Answering(AddressOf frmAuditors.btnSave.PerformClick))
+        Assert.True(XBRL.TPXBRL.blnSaved)
+        Answering(AddressOf frmAuditors.Close, DialogResult.No)
+
+        Dim frmAgain As XBRL.FrmDisclosuresAuditorsReport = Opened(New XBRL.FrmDisclosuresAuditorsReport)
+        Assert.Equal("Emphasis of matter on going concern", frmAgain.rtxtDisclosure.Text.Trim)
+        Answering(AddressOf frmAgain.Close, DialogResult.No)
+    End Sub
 End Class

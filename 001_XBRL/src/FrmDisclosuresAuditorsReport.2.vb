@@ -247,4 +247,9 @@ Private Sub sprDisclosure_CellDoubleClick(ByVal sender As Object, ByVal e As Far
         My.Forms.frmDisclosure.rtxtDisclosure.Rtf = rtxtDisclosure.Rtf
     End Sub
 
+    Private Sub rtxtDisclosure_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtxtDisclosure.TextChanged
+        ' Only typing (the box has the focus) is a change; the load and Delete fill it unfocused.
+        If rtxtDisclosure.Focused Then blnDataChange = True
+    End Sub
+
 End Class

@@ -92,6 +92,8 @@ Partial Public Class FrmDisclosuresAuditorsReport
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo err_Renamed
+        ' Row 0 is hidden; its text block is typed in rtxtDisclosure and saved as its RTF.
+        sprDisclosure_Sheet1.Cells(0, 1).Value = rtxtDisclosure.Rtf
         TPXBRL.SaveVerticleSpreadDetails(sprDisclosure_Sheet1, "[DisclosuresAuditorsReport]")
         ' The flag is cleared whether or not blnSaved is True, so a failed save will not prompt
         ' again on close.
@@ -109,7 +111,7 @@ err_Renamed:
 #End Region
 
     Private Sub FrmDisclosuresAuditorsReport_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' blnDataChange is set by btnRefresh and cleared by btnSave.
+        ' blnDataChange is set by btnRefresh and by typing in rtxtDisclosure, and cleared by btnSave.
         If blnDataChange = True Then
             If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", vbQuestion + vbYesNo) = vbYes Then
                 btnSave_Click(sender, e)
@@ -212,6 +214,7 @@ err_Renamed:
         TPXBRL.LoadVerticleSpreadDetails(sprDisclosure_Sheet1, "[DisclosuresAuditorsReport]")
         ' lblFillFrom is shown only when the data came from a saved record.
         If TPXBRL.blnLoadFromSave = True Then
+            rtxtDisclosure.Rtf = sprDisclosure_Sheet1.Cells(0, 1).Value
             lblFillFrom.Visible = True
         Else
             lblFillFrom.Visible = False
@@ -348,6 +351,7 @@ err_Renamed:
             SQLCmd = Nothing
 
             sprDisclosure_Sheet1.ClearRange(0, 1, sprDisclosure_Sheet1.NonEmptyRowCount, sprDisclosure_Sheet1.ColumnCount - 1, True)
+            rtxtDisclosure.Clear()
             ClearSpread(SprDetailsAuditor_Sheet1, 0)
             ClearSpread(sprAuditorOpinion_Sheet1, 0)
             MsgBox("Data Deleted Successfully", MsgBoxStyle.Information)
