@@ -128,9 +128,9 @@ Public Class StartTests
             Next
             frmIndex.SaveCompany()
         End Using
-        Dim strCompanyID As String = New SqlCommand("Select CompanyID From CompanyInfo Where CompanyName = 'New Row Traders Limited'", XBRL.TPXBRL.cnTpXBRL).ExecuteScalar() & ""
-        Assert.Equal(2, CInt(New SqlCommand("Select Count(*) From [Director Details] Where CompanyID = " & strCompanyID, XBRL.TPXBRL.cnTpXBRL).ExecuteScalar()))
-        Assert.Equal("Anil Mehta", New SqlCommand("Select FirstName + ' ' + LastName From [Signatory Manager] Where CompanyID = " & strCompanyID, XBRL.TPXBRL.cnTpXBRL).ExecuteScalar())
-        Assert.Equal(1, CInt(New SqlCommand("Select Count(*) From [Signatory Manager] Where CompanyID = " & strCompanyID, XBRL.TPXBRL.cnTpXBRL).ExecuteScalar()))
+        Const strCompany As String = " Where CompanyID = (Select CompanyID From CompanyInfo Where CompanyName = 'New Row Traders Limited')"
+        Assert.Equal(2, CInt(New SqlCommand("Select Count(*) From [Director Details]" & strCompany, XBRL.TPXBRL.cnTpXBRL).ExecuteScalar()))
+        Assert.Equal("Anil Mehta", New SqlCommand("Select FirstName + ' ' + LastName From [Signatory Manager]" & strCompany, XBRL.TPXBRL.cnTpXBRL).ExecuteScalar())
+        Assert.Equal(1, CInt(New SqlCommand("Select Count(*) From [Signatory Manager]" & strCompany, XBRL.TPXBRL.cnTpXBRL).ExecuteScalar()))
     End Sub
 End Class
