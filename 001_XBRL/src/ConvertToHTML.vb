@@ -29,6 +29,8 @@ L1:
 
       Dim oRTFtoHTML As New RTFtoHTML
 
+      Dim sTempFile As String = Application.StartupPath & "\Temp\TPDisclosureTemp" & lnDisclosure.ToString & ".htm"
+
       oRTFtoHTML.rtf = sRTF
       IO.File.WriteAllText(Application.StartupPath & "\Temp\TPDisclosureTemp" & lnDisclosure.ToString & ".htm", oRTFtoHTML.html)
 
@@ -49,6 +51,7 @@ L1:
 L0:
 			oWebBrowser.Stop()
       oWebBrowser.Dispose()
+      DeleteTempFile(sTempFile)
       Exit Function
 
 L1:
@@ -58,5 +61,12 @@ L1:
 			Resume L0
 
 	End Function
+
+	Private Sub DeleteTempFile(ByVal sPath As String)
+		Try
+			IO.File.Delete(sPath)
+		Catch
+		End Try
+	End Sub
 
 End Module
