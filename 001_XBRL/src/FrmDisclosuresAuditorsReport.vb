@@ -39,11 +39,10 @@ Partial Public Class FrmDisclosuresAuditorsReport
             Case 8
                 sender1 = SprDetailsAuditor
                 Select Case e.Column
-                    ' DiscloserFY is set before the visibility check, so it changes even when the
-                    ' panel is already open and nothing reloads. The panel save buttons use
-                    ' whichever year was clicked last.
-                    Case 1 : DiscloserFY = TPXBRL.strFY
-                    Case 2 : DiscloserFY = TPXBRL.strPreviousYear
+                    ' DiscloserFY changes only while the panel is closed, so an open panel keeps
+                    ' the year it was loaded for. The panel save buttons use that year.
+                    Case 1 : If PanelAuditor.Visible = False Then DiscloserFY = TPXBRL.strFY
+                    Case 2 : If PanelAuditor.Visible = False Then DiscloserFY = TPXBRL.strPreviousYear
                 End Select
 
                 If PanelAuditor.Visible = False Then
@@ -61,8 +60,8 @@ Partial Public Class FrmDisclosuresAuditorsReport
             Case 5
                 sender1 = sprAuditorOpinion
                 Select Case e.Column
-                    Case 1 : DiscloserFY = TPXBRL.strFY
-                    Case 2 : DiscloserFY = TPXBRL.strPreviousYear
+                    Case 1 : If PanelAuditorOpinion.Visible = False Then DiscloserFY = TPXBRL.strFY
+                    Case 2 : If PanelAuditorOpinion.Visible = False Then DiscloserFY = TPXBRL.strPreviousYear
                 End Select
 
                 If PanelAuditorOpinion.Visible = False Then
@@ -95,10 +94,9 @@ Partial Public Class FrmDisclosuresAuditorsReport
         ' Row 0 is hidden; its text block is typed in rtxtDisclosure and saved as its RTF.
         sprDisclosure_Sheet1.Cells(0, 1).Value = rtxtDisclosure.Rtf
         TPXBRL.SaveVerticleSpreadDetails(sprDisclosure_Sheet1, "[DisclosuresAuditorsReport]")
-        ' The flag is cleared whether or not blnSaved is True, so a failed save will not prompt
-        ' again on close.
-        blnDataChange = False
+        ' The flag is cleared only when blnSaved is True, so a failed save still prompts on close.
         If TPXBRL.blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data Not Saved")
@@ -112,9 +110,14 @@ err_Renamed:
 
     Private Sub FrmDisclosuresAuditorsReport_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' blnDataChange is set by btnRefresh and by typing in rtxtDisclosure, and cleared by btnSave.
-        If blnDataChange = True Then
+        If blnDataChange = True AndAlso btnSave.Enabled = True Then
             If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", vbQuestion + vbYesNo) = vbYes Then
                 btnSave_Click(sender, e)
+                ' A failed save keeps the flag set and the form open.
+                If blnDataChange = True Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
             End If
         End If
         ' Releases the open-form marker so the form can be edited from another workstation.
@@ -210,7 +213,7 @@ err_Renamed:
     Private Sub LoadDisclosuresAuditorsReport()
         On Error GoTo err_Renamed
         ' Clearing starts at column 1 so the label column built in Load survives a reload.
-        sprDisclosure_Sheet1.ClearRange(0, 1, sprDisclosure_Sheet1.NonEmptyRowCount - 1, sprDisclosure_Sheet1.ColumnCount - 1, True)
+        sprDisclosure_Sheet1.ClearRange(0, 1, sprDisclosure_Sheet1.NonEmptyRowCount, sprDisclosure_Sheet1.ColumnCount - 1, True)
         TPXBRL.LoadVerticleSpreadDetails(sprDisclosure_Sheet1, "[DisclosuresAuditorsReport]")
         ' lblFillFrom is shown only when the data came from a saved record.
         If TPXBRL.blnLoadFromSave = True Then
@@ -284,8 +287,9 @@ err_Renamed:
         grpFootNote.Visible = True
         grpFootNote.BringToFront()
         lblElementName.Text = sprDisclosure_Sheet1.Cells(sprDisclosure_Sheet1.ActiveRowIndex, 0).Tag.trim
-        ' The FY label is updated only for column 1. For other columns it keeps its previous text.
+        ' The FY label shows the current FY for column 1 and the previous year for column 2.
         If sprDisclosure_Sheet1.ActiveColumnIndex = 1 Then lblFootNoteFY.Text = TPXBRL.strFY
+        If sprDisclosure_Sheet1.ActiveColumnIndex = 2 Then lblFootNoteFY.Text = TPXBRL.strPreviousYear
 
         txtFootNote.Text = sprDisclosure_Sheet1.Cells(sprDisclosure_Sheet1.ActiveRowIndex, sprDisclosure_Sheet1.ActiveColumnIndex).Note
     End Sub
