@@ -67,6 +67,7 @@ Partial Public Class FrmDisclosuresDirectorsReport
         Dim dsDisclosuredirectorreport As New DataSet
         Dim dtDisclosuredirectorreport As New DataTable
         Dim introw As Integer
+        Dim sqlTran As SqlTransaction = Nothing
 
         ' A closed or broken shared connection is replaced with a new one opened from the
         ' registered connection string.
@@ -74,6 +75,7 @@ Partial Public Class FrmDisclosuresDirectorsReport
             cnTpXBRL = New SqlConnection(strRegConnectionString)
             cnTpXBRL.Open()
         End If
+        sqlTran = cnTpXBRL.BeginTransaction()
 
         ' Saving replaces every row for this company, FY and report type. This delete has to run
         ' before the select below, or the new rows would sit beside the old ones.
@@ -81,6 +83,7 @@ Partial Public Class FrmDisclosuresDirectorsReport
             " Where CompanyID =" & intCompanyID.ToString & _
             " And FY =@FY And ReportType = " & intNatureOfReport.ToString
         Dim sqlcom As New SqlClient.SqlCommand(StrSql, cnTpXBRL)
+        sqlcom.Transaction = sqlTran
         ' A Nothing strFY is sent as an empty string, both here and in the select.
         sqlcom.Parameters.AddWithValue("@FY", If(strFY, ""))
         sqlcom.ExecuteNonQuery()
@@ -93,6 +96,7 @@ Partial Public Class FrmDisclosuresDirectorsReport
             " And FY =@FY And ReportType = " & intNatureOfReport.ToString
         sqlAdp = New SqlDataAdapter(StrSql, cnTpXBRL)
         sqlAdp.SelectCommand.Parameters.AddWithValue("@FY", If(strFY, ""))
+        sqlAdp.SelectCommand.Transaction = sqlTran
         sqlAdp.Fill(dsDisclosuredirectorreport, "DisclosuresDirectorReport")
         dtDisclosuredirectorreport = dsDisclosuredirectorreport.Tables("DisclosuresDirectorReport")
 
@@ -125,7 +129,10 @@ Partial Public Class FrmDisclosuresDirectorsReport
 
         Dim sqlcb As New SqlCommandBuilder
         sqlcb = New SqlCommandBuilder(sqlAdp)
+        sqlAdp.InsertCommand = sqlcb.GetInsertCommand()
+        sqlAdp.InsertCommand.Transaction = sqlTran
         sqlAdp.Update(dtDisclosuredirectorreport)
+        sqlTran.Commit()
         ' Any error jumps to err_Renamed before this line, so the unsaved-changes flag stays set
         ' and no success message is shown.
         blnDataChange = False
@@ -133,18 +140,32 @@ Partial Public Class FrmDisclosuresDirectorsReport
 exit_Renamed:
         Exit Sub
 err_Renamed:
-        ' Errors are only logged. The caller gets no sign that the save failed.
+        ' LogError logs the error and shows it to the user. The delete is rolled back and the
+        ' unsaved-changes flag stays set.
         LogError(Err.Description, "SaveVerticlesprDisclosure_Sheet1Details")
+        RollbackSave(sqlTran)
         Resume exit_Renamed
 
     End Sub
 
+    Private Sub RollbackSave(ByVal sqlTran As SqlTransaction)
+        If sqlTran Is Nothing Then Exit Sub
+        Try
+            sqlTran.Rollback()
+        Catch
+        End Try
+    End Sub
+
     Private Sub FrmDisclosuresDirectorsReport_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If blnDataChange Then
-            ' Answering Yes saves through the button handler. The close is never cancelled, even
-            ' if the save fails.
+        If blnDataChange AndAlso btnSave.Enabled Then
+            ' Answering Yes saves through the button handler. The close is cancelled if the
+            ' save fails.
             If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 btnSave_Click(sender, e)
+                If blnDataChange Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
             End If
         End If
         deleteFormStatus(Me.Name)
