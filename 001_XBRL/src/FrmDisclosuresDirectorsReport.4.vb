@@ -93,9 +93,9 @@ Line1:
         ValidateBSDetailTable(SprDirecorReport_Sheet1, DiscloserFY)
 
         For intRow = 0 To SprDirecorReport_Sheet1.NonEmptyRowCount - 1
-            ' Both dates must be present before CDate runs. CDate raises an exception on text that
-            ' is not a date, and this handler has no error trap.
-            If SprDirecorReport_Sheet1.Cells(intRow, 5).Text <> "" And sprDisclosure_Sheet1.Cells(30, 1).Text <> "" Then
+            ' Both dates must be present and readable as dates before CDate runs, because CDate
+            ' raises an exception on text that is not a date, and this handler has no error trap.
+            If SprDirecorReport_Sheet1.Cells(intRow, 5).Text <> "" And sprDisclosure_Sheet1.Cells(30, 1).Text <> "" AndAlso IsDate(SprDirecorReport_Sheet1.Cells(intRow, 5).Text) AndAlso IsDate(sprDisclosure_Sheet1.Cells(30, 1).Text) Then
                 ' Flags only a signing date earlier than the meeting date in row 30, column 1 of
                 ' the disclosure sheet. Equal dates pass.
                 If CDate(SprDirecorReport_Sheet1.Cells(intRow, 5).Text) < CDate(sprDisclosure_Sheet1.Cells(30, 1).Text) Then
