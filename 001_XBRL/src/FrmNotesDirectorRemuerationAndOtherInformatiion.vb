@@ -24,14 +24,15 @@ Public Class FrmNotesDirectorRemuerationAndOtherInformatiion
   End Sub
 
   Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-    ' Any error is logged and the method exits without a message. blnDataChange then keeps its
-    ' earlier value.
+    ' Any error is logged and shown to the user by LogError, the transaction is rolled back and the
+    ' method exits. blnDataChange then keeps its earlier value.
     On Error GoTo L1
 
     Dim dsDataSet As New DataSet
     Dim dtData As New DataTable
     Dim dtDataRow As DataRow
     Dim dsAdapter As SqlDataAdapter
+    Dim sqlTrans As SqlTransaction = Nothing
 
     ' Only Closed or Broken states cause a reconnect. Any other state uses the existing
     ' connection.
@@ -48,12 +49,14 @@ Public Class FrmNotesDirectorRemuerationAndOtherInformatiion
     ' FY is sent as an empty string so the parameter always has a value.
     StrSql = "Delete From [NotesDirectorsRemunerationAndOtherInformation] Where CompanyID =" & intCompanyID.ToString & " And FY = @FY And ReportType = " & intNatureOfReport.ToString
 
-    sqlcmd = New SqlCommand(StrSql, cnTpXBRL)
+    sqlTrans = cnTpXBRL.BeginTransaction()
+    sqlcmd = New SqlCommand(StrSql, cnTpXBRL, sqlTrans)
     sqlcmd.Parameters.AddWithValue("@FY", If(strFY, ""))
     sqlcmd.ExecuteNonQuery()
     sqlcmd = Nothing
     StrSql = "Select * From [NotesDirectorsRemunerationAndOtherInformation] Where CompanyID =" & intCompanyID.ToString & " And FY = @FY And ReportType = " & intNatureOfReport.ToString
     dsAdapter = New SqlDataAdapter(StrSql, cnTpXBRL)
+    dsAdapter.SelectCommand.Transaction = sqlTrans
     dsAdapter.SelectCommand.Parameters.AddWithValue("@FY", If(strFY, ""))
     dsAdapter.Fill(dsDataSet, "NotesDirectorsRemunerationAndOtherInformation")
     dtData = dsDataSet.Tables("NotesDirectorsRemunerationAndOtherInformation")
@@ -71,13 +74,17 @@ Public Class FrmNotesDirectorRemuerationAndOtherInformatiion
     ' Binding the builder to the adapter is what supplies the INSERT command that Update needs.
     ' The builder derives it from the select above.
     sqlCmdBuilder = New SqlCommandBuilder(dsAdapter)
+    dsAdapter.InsertCommand = sqlCmdBuilder.GetInsertCommand()
+    dsAdapter.InsertCommand.Transaction = sqlTrans
     dsAdapter.Update(dtData)
-    blnDataChange = False
+    sqlTrans.Commit()
+    sqlTrans = Nothing
 
     SaveHoriZontalSpreadDetailsWithHeader(Me.SprDetailsOfDirector_Sheet1, strFY, "[NotesDirectorsRemunerationAndOtherInformation-DetailsOfDirector]", -1)
 
-    ' This method never assigns blnSaved, so the message reflects whatever last set it.
+    ' SaveHoriZontalSpreadDetailsWithHeader sets blnSaved; the change flag is cleared only when it saved.
     If blnSaved Then
+      blnDataChange = False
       MsgBox("Saved Successfully")
     Else
       MsgBox("Data Not Saved")
@@ -85,6 +92,7 @@ Public Class FrmNotesDirectorRemuerationAndOtherInformatiion
 L0:   Exit Sub
 L1:
     Call LogError(Err.Description, "FrmNotesDirectorRemuerationAndOtherInformatiion_btnSave_Click")
+    If sqlTrans IsNot Nothing AndAlso sqlTrans.Connection IsNot Nothing Then sqlTrans.Rollback()
     Resume L0
   End Sub
 
@@ -120,11 +128,15 @@ L1:
   End Sub
 
   Private Sub FrmNotesDirectorRemuerationAndOtherInformatiion_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-    If blnDataChange Then
-      ' The save runs with the closing event's arguments. Declining it, or a failed save, does not
-      ' cancel the close.
+    If blnDataChange And btnSave.Enabled Then
+      ' The save runs with the closing event's arguments. Declining it does not cancel the close,
+      ' but a failed save does.
       If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
         Call btnSave_Click(sender, e)
+        If blnDataChange Then
+          e.Cancel = True
+          Exit Sub
+        End If
       End If
     End If
     ' The open-form record is removed on every close, whether or not the save was taken.
