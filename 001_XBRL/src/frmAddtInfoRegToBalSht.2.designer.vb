@@ -331,7 +331,7 @@ Private Sub InitializeComponentPart2()
         NumberCellType69.MaximumValue = 999999999999.99R
         Me.sprAdditionalInfoRelBaSheet1_Sheet1.Cells.Get(63, 1).CellType = NumberCellType69
         Me.sprAdditionalInfoRelBaSheet1_Sheet1.Cells.Get(63, 1).Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.sprAdditionalInfoRelBaSheet1_Sheet1.Cells.Get(63, 1).Formula = "R[4]C[1]"
+        Me.sprAdditionalInfoRelBaSheet1_Sheet1.Cells.Get(63, 1).Formula = "R[5]C[1]"
         Me.sprAdditionalInfoRelBaSheet1_Sheet1.Cells.Get(63, 1).Locked = True
         Me.sprAdditionalInfoRelBaSheet1_Sheet1.Cells.Get(63, 1).TabStop = False
         Me.sprAdditionalInfoRelBaSheet1_Sheet1.Cells.Get(63, 1).Value = 0
