@@ -452,13 +452,13 @@ Partial Class frmAddtInfoRegToBalSht
         Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 3).RowSpan = 2
         Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 3).Value = "Amount of interest paid under MSMED Act 2006 *"
         Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 4).RowSpan = 2
-        Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 4).Value = "Amount of interest paid under MSMED Act 2006 *"
+        Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 4).Value = "Amount of payments made to supplier beyond due date during year *"
         Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 5).RowSpan = 2
-        Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 5).Value = "Amount of payments made to supplier beyond due date during year *"
+        Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 5).Value = "Amount of interest due and payable for period *"
         Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 6).RowSpan = 2
-        Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 6).Value = "Amount of interest due and payable for period *"
+        Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 6).Value = "Amount of interest accrued and remaining unpaid at end of accounting year *"
         Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 7).RowSpan = 2
-        Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 7).Value = "Amount of interest accrued and remaining unpaid at end of accounting year *"
+        Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 7).Value = "Amount of further interest due and payable even in succeeding year *"
         Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 8).RowSpan = 2
         Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 8).Value = "Maximum amount outstanding for period from micro small medium enterprises *"
         Me.sprMSMED_Sheet1.ColumnHeader.Cells.Get(0, 9).RowSpan = 2
