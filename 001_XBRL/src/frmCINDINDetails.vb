@@ -28,8 +28,8 @@ Public Class frmCINDINDetails
             Dim objStreamWriter As StreamWriter
             Dim str As String = Nothing
             Dim objXmlDocument As XmlDocument
-            Dim objHttpResponse As System.Net.HttpWebResponse
-            Dim objStreamReader As StreamReader
+            Dim objHttpResponse As System.Net.HttpWebResponse = Nothing
+            Dim objStreamReader As StreamReader = Nothing
             Dim i As Integer
             Try
                 str = Nothing
@@ -73,25 +73,13 @@ Public Class frmCINDINDetails
                 ' GetResponse is called.
                 objStreamWriter.Close()
                 objHttpResponse = objHttprequest.GetResponse()
-                objStreamReader = New StreamReader(objHttpResponse.GetResponseStream(), System.Text.Encoding.Default)
+                objStreamReader = New StreamReader(objHttpResponse.GetResponseStream(), System.Text.Encoding.UTF8)
                 str = objStreamReader.ReadToEnd()
                 objXmlDocument.LoadXml(str)
+                ' Clearing drops old values for elements the new response omits.
+                ClearDetails()
                 Select Case DetailsTab.SelectedTab.Text
                     Case "Company Details"
-                        ' Fields are cleared only after the response has loaded as XML, so a
-                        ' failed request leaves the previous values on screen. Clearing also drops
-                        ' old values for elements the new response omits.
-                        txtAuthorisedCapital.Text = ""
-                        txtCIN.Text = ""
-                        txtCompanyAddress.Text = ""
-                        txtCompanyName.Text = ""
-                        txtDIN.Text = ""
-                        txtDOC.Text = ""
-                        txtGov.Text = ""
-                        txtMail.Text = ""
-                        txtPublic.Text = ""
-                        txtState.Text = ""
-                        txtSubCategory.Text = ""
                         ' This walks the response by position: the envelope's second child, then
                         ' its first child twice, whose children are the data fields. A change in
                         ' element order shifts this path.
@@ -129,11 +117,6 @@ Public Class frmCINDINDetails
                             End Select
                         Next
                     Case "Director Details"
-                        txtDirectorAddress.Text = ""
-                        txtDirectorDOA.Text = ""
-                        txtDirectorDOB.Text = ""
-                        txtDirectorFatherName.Text = ""
-                        txtDirectorName.Text = ""
                         For i = 0 To objXmlDocument.DocumentElement.ChildNodes(1).ChildNodes(0).ChildNodes(0).ChildNodes.Count - 1
                             StrValue = objXmlDocument.DocumentElement.ChildNodes(1).ChildNodes(0).ChildNodes(0).ChildNodes.Item(i).InnerText
                             StrName = objXmlDocument.DocumentElement.ChildNodes(1).ChildNodes(0).ChildNodes(0).ChildNodes.Item(i).LocalName
@@ -160,10 +143,40 @@ Public Class frmCINDINDetails
                 objStreamReader.Close()
                 objHttpResponse.Close()
             Catch ex As Exception
+                ' No stale or partly filled values stay beside the number just asked for.
+                ClearDetails()
+                MsgBox(ex.Message)
                 Exit Sub
+            Finally
+                If objStreamReader IsNot Nothing Then objStreamReader.Close()
+                If objHttpResponse IsNot Nothing Then objHttpResponse.Close()
             End Try
         Finally
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Empties the fields the service fills on the selected tab; the CIN or DIN typed stays.
+    ''' </summary>
+    Private Sub ClearDetails()
+        Select Case DetailsTab.SelectedTab.Text
+            Case "Company Details"
+                txtAuthorisedCapital.Text = ""
+                txtCompanyAddress.Text = ""
+                txtCompanyName.Text = ""
+                txtDOC.Text = ""
+                txtGov.Text = ""
+                txtMail.Text = ""
+                txtPublic.Text = ""
+                txtState.Text = ""
+                txtSubCategory.Text = ""
+            Case "Director Details"
+                txtDirectorAddress.Text = ""
+                txtDirectorDOA.Text = ""
+                txtDirectorDOB.Text = ""
+                txtDirectorFatherName.Text = ""
+                txtDirectorName.Text = ""
+        End Select
     End Sub
 
     ''' <summary>
