@@ -9,8 +9,8 @@ Partial Class frmCashFlowStatementIndirectMethod
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo L1
         TPXBRL.SaveVerticleSpreadDetails(sprCashFlow_Sheet1, "CashFlowIndirectMethod")
-        blnDataChange = False
         If TPXBRL.blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")
@@ -34,7 +34,7 @@ L1:     LogError(Err.Description, "frmCashFlowStatementIndirectMethod _ LoadCash
     End Sub
 
     Private Sub frmCashFlowStatementIndirectMethod_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        If blnDataChange = True Then
+        If blnDataChange = True And btnSave.Enabled Then
             If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 btnSave_Click(sender, e)
             End If
@@ -142,7 +142,7 @@ L1:
         ' Row -1 means no data row was entered, so there is no Tag to read.
         If e.Row = -1 Then Exit Sub
         Dim strElement As String = ""
-        strElement = sprCashFlow_Sheet1.Cells(e.Row, 0).Tag.Trim
+        strElement = Trim(CStr(sprCashFlow_Sheet1.Cells(e.Row, 0).Tag))
         If strElement <> "" Then
             txtRule.Text = TPXBRL.LoadRule(strElement, False)
             txtDefination.Text = TPXBRL.LoadLabelDefination(strElement, False)
@@ -227,7 +227,10 @@ L1:
         ' Delete or Escape clears the active cell only when it is selected and unlocked, so locked
         ' cells keep their contents.
         If e.KeyCode = Keys.Delete Or e.KeyCode = Keys.Escape Then
-            If sprCashFlow_Sheet1.IsSelected(intRow, intColumn) And Not sprCashFlow_Sheet1.Cells(intRow, intColumn).Locked Then sprCashFlow_Sheet1.Cells(intRow, intColumn).ResetText()
+            If sprCashFlow_Sheet1.IsSelected(intRow, intColumn) And Not sprCashFlow_Sheet1.Cells(intRow, intColumn).Locked Then
+                sprCashFlow_Sheet1.Cells(intRow, intColumn).ResetText()
+                blnDataChange = True
+            End If
         End If
     End Sub
 
