@@ -2,7 +2,7 @@ Public Class frmCostAbridgeCostDetaildOfMeterialConsumed
 
     Dim DiscloserFY As String
     ''' <summary>
-    ''' This flag is set by grid edits and combo selection, cleared after a save attempt, and
+    ''' This flag is set by grid edits and combo selection, cleared after a successful save, and
     ''' checked on closing.
     ''' </summary>
     Dim blnDataChange As Boolean
@@ -24,13 +24,14 @@ Public Class frmCostAbridgeCostDetaildOfMeterialConsumed
                 cnTpXBRL.Open()
             End If
 
-            ' Removes every saved row for this company, strFY and report type, not just the
-            ' visible rows.
-            StrSql = "Delete From [Cost - AbridgedCostStatementDetailsOfMaterialConsumed] Where CompanyID = @CompanyID And FY = @FY And ReportType = @ReportType"
+            ' Removes every saved row for this company, strFY, report type and the year shown in
+            ' cboFY (the YearDetail the grid was loaded and saved under), not just the visible rows.
+            StrSql = "Delete From [Cost - AbridgedCostStatementDetailsOfMaterialConsumed] Where CompanyID = @CompanyID And FY = @FY And ReportType = @ReportType And YearDetail = @YearDetail"
             csmd = New SqlClient.SqlCommand(StrSql, cnTpXBRL)
             csmd.Parameters.AddWithValue("@CompanyID", intCompanyID)
             csmd.Parameters.AddWithValue("@FY", strFY)
             csmd.Parameters.AddWithValue("@ReportType", intNatureOfReport)
+            csmd.Parameters.AddWithValue("@YearDetail", cboFY.Text)
             csmd.ExecuteNonQuery()
             csmd = Nothing
             ' Passing True clears values but keeps the cell types and colours. The row count is
@@ -53,8 +54,8 @@ L1:
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo L1
         SaveHoriZontalSpreadDetailsWithHeader(sprAbridgedCost_Sheet1, cboFY.Text, "[Cost - AbridgedCostStatementDetailsOfMaterialConsumed]", 2)
-        blnDataChange = False
         If blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully", MsgBoxStyle.OkOnly)
         Else
             MsgBox("Data not Saved", MsgBoxStyle.OkOnly)
