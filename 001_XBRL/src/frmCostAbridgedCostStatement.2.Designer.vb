@@ -224,7 +224,7 @@ Partial Class frmCostAbridgedCostStatement
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(10, 2).CellType = frmCostAbridgedCostStatementOtherQuantitativeAdjustmentsPreviousCurrentYears_ContextX
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(10, 2).Locked = False
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(10, 2).Tag = "OtherQuantitativeAdjustments"
-        frmCostAbridgedCostStatementOtherQuantitativeAdjustmentsPreviousCurrentYears_ContextY.DecimalPlaces = 8
+        frmCostAbridgedCostStatementOtherQuantitativeAdjustmentsPreviousCurrentYears_ContextY.DecimalPlaces = 3
         frmCostAbridgedCostStatementOtherQuantitativeAdjustmentsPreviousCurrentYears_ContextY.MaximumValue = 9999999999999.99R
         frmCostAbridgedCostStatementOtherQuantitativeAdjustmentsPreviousCurrentYears_ContextY.MinimumValue = -9999999999999.99R
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(10, 3).CellType = frmCostAbridgedCostStatementOtherQuantitativeAdjustmentsPreviousCurrentYears_ContextY
