@@ -515,7 +515,8 @@ Partial Class frmCostAbridgedCostStatement
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 1).CellType = CellType70
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 1).Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 1).Formula = "R[-1]C-R[-2]C"
-        Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 1).Locked = False
+        Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 1).Locked = True
+        Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 1).TabStop = False
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 1).Tag = "PerUnitMarginAsPerCostAccountsOfProductOrActivityGroup"
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 1).Value = 0
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 2).BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(225, Byte), Integer), CType(CType(255, Byte), Integer))
@@ -525,7 +526,8 @@ Partial Class frmCostAbridgedCostStatement
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 2).CellType = CellType71
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 2).Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 2).Formula = "R[-1]C-R[-2]C"
-        Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 2).Locked = False
+        Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 2).Locked = True
+        Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 2).TabStop = False
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 2).Tag = "PerUnitMarginAsPerCostAccountsOfProductOrActivityGroup"
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 2).Value = 0
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 3).BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(225, Byte), Integer), CType(CType(255, Byte), Integer))
@@ -535,7 +537,8 @@ Partial Class frmCostAbridgedCostStatement
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 3).CellType = CellType72
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 3).Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 3).Formula = "R[-1]C-R[-2]C"
-        Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 3).Locked = False
+        Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 3).Locked = True
+        Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 3).TabStop = False
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 3).Tag = "PerUnitMarginAsPerCostAccountsOfProductOrActivityGroup"
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(74, 3).Value = 0
         Me.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells.Get(75, 0).BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
