@@ -5,9 +5,9 @@ Public Class frmCostAbridgedCostStatementDetailsOfIndustrySpecificOperatingExpen
         On Error GoTo L1
         ''Save Spread Data
         SaveHoriZontalSpreadDetailsWithHeader(sprAbridgedCost_Sheet1, cboFY.Text, "[Cost - AbridgedCostStatementDetailsOfIndustrySpecificOperatingExpensesDetails]", 2)
-        blnDataChange = False
         ' blnSaved is read as the result of the save call above.
         If blnSaved Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")
@@ -30,11 +30,12 @@ L1:
                 cnTpXBRL.Open()
             End If
             'Database Code
-            StrSql = "Delete From [Cost - AbridgedCostStatementDetailsOfIndustrySpecificOperatingExpensesDetails] Where CompanyID = @CompanyID And FY = @FY And ReportType = @ReportType"
+            StrSql = "Delete From [Cost - AbridgedCostStatementDetailsOfIndustrySpecificOperatingExpensesDetails] Where CompanyID = @CompanyID And FY = @FY And ReportType = @ReportType And YearDetail = @YearDetail"
             Dim cmdCostAbridgedCostStatementDetailsOfIndustrySpecificOperatingExpenses As SqlCommand = New SqlCommand(StrSql, cnTpXBRL)
             cmdCostAbridgedCostStatementDetailsOfIndustrySpecificOperatingExpenses.Parameters.AddWithValue("@CompanyID", intCompanyID)
             cmdCostAbridgedCostStatementDetailsOfIndustrySpecificOperatingExpenses.Parameters.AddWithValue("@FY", strFY)
             cmdCostAbridgedCostStatementDetailsOfIndustrySpecificOperatingExpenses.Parameters.AddWithValue("@ReportType", intNatureOfReport)
+            cmdCostAbridgedCostStatementDetailsOfIndustrySpecificOperatingExpenses.Parameters.AddWithValue("@YearDetail", cboFY.Text)
             cmdCostAbridgedCostStatementDetailsOfIndustrySpecificOperatingExpenses.ExecuteNonQuery()
             cmdCostAbridgedCostStatementDetailsOfIndustrySpecificOperatingExpenses = Nothing
             sprAbridgedCost_Sheet1.ClearRange(0, 0, sprAbridgedCost_Sheet1.RowCount, sprAbridgedCost_Sheet1.ColumnCount, True)
