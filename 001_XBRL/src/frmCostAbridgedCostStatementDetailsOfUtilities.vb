@@ -10,11 +10,11 @@ Public Class frmCostAbridgedCostStatementDetailsOfUtilities
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo Err
 
-        ' blnDataChange is cleared whether or not the save went through, so closing afterwards
-        ' does not ask again. The message depends on blnSaved as it stands after this call.
+        ' blnDataChange is cleared only when the save went through, so closing after a failed save
+        ' asks again. The message depends on blnSaved as it stands after this call.
         SaveHoriZontalSpreadDetailsWithHeader(sprAbridgedCost_Sheet1, cboFY.Text, "[Cost - AbridgedCostStatementDetailsOfUtilities]", 2)
-        blnDataChange = False
         If blnSaved Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")
@@ -38,17 +38,20 @@ Err:
                 cnTpXBRL = New SqlConnection(strRegConnectionString)
                 cnTpXBRL.Open()
             End If
-            ' This removes every saved row for the company, year and report type, not only the
-            ' rows on screen. Only FY goes in as a parameter; the other two are integers turned
-            ' into text.
+            ' This removes every saved row for the company, year, report type and the year shown in
+            ' cboFY (the YearDetail the grid was loaded and saved under), not only the rows on
+            ' screen. Only the years go in as parameters; the other two are integers turned into
+            ' text.
             StrSql = "Delete From [Cost - AbridgedCostStatementDetailsOfUtilities] " & _
                      "Where CompanyID =" & intCompanyID.ToString & _
                      " And FY = @FY" & _
-                     " And ReportType = " & intNatureOfReport.ToString
+                     " And ReportType = " & intNatureOfReport.ToString & _
+                     " And YearDetail = @YearDetail"
             Dim cmdDelete As SqlCommand = New SqlCommand(StrSql, cnTpXBRL)
             ' A Nothing value would leave @FY with no value supplied, so an empty string is sent
             ' instead.
             cmdDelete.Parameters.AddWithValue("@FY", If(strFY, ""))
+            cmdDelete.Parameters.AddWithValue("@YearDetail", If(cboFY.Text, ""))
             cmdDelete.ExecuteNonQuery()
             cmdDelete = Nothing
             ' With the last argument True only data is cleared, so cell types and colors stay.
