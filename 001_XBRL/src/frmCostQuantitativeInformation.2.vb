@@ -35,19 +35,20 @@ Partial Public Class frmCostQuantitativeInformation
         On Error GoTo ErrHandler
         XBRLCostAudit.SaveVerticleSpreadSubTableDetail(sprProductOrActivityGroup_Sheet1, TPXBRL.strFY, cboFY.Text, "Cost - QuantitativeInformationofProductOrActivityGroupDetails", 1)
 
-        ' The change flag is cleared whatever TPXBRL.blnSaved reports, so closing the form
+        ' The change flag is cleared only when TPXBRL.blnSaved reports success, so closing the form
         ' afterwards will not prompt to save again.
-        blnDataChange = False
         If TPXBRL.blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")
         End If
 Proc:
         Exit Sub
-' Errors are logged without a message box. Resume Proc then leaves the procedure.
+' Errors are logged and shown in a message box. Resume Proc then leaves the procedure.
 ErrHandler:
         Errors.LogError(Err.Description, "frmCostQuantitativeInformation_ btnSave_Click")
+        MsgBox("Data not Saved: " & Err.Description)
         Resume Proc
     End Sub
 
@@ -61,12 +62,14 @@ ErrHandler:
                 TPXBRL.cnTpXBRL.Open()
             End If
             Dim cmd As System.Data.SqlClient.SqlCommand
-            ' This removes every saved row for the company, financial year and report type, not
-            ' only the rows shown in the grid. The year is passed as a parameter, and a null year
-            ' is sent as an empty string.
-            TPXBRL.StrSql = "Delete From [Cost - QuantitativeInformationofProductOrActivityGroupDetails] Where CompanyID =" & TPXBRL.intCompanyID.ToString & " And FY = @FY And ReportType = " & TPXBRL.intNatureOfReport.ToString
+            ' This removes every saved row for the company, financial year, report type and the
+            ' year shown in cboFY (the YearDetail the grid was loaded and saved under), not only the
+            ' rows shown in the grid. The years are passed as parameters, and a null year is sent
+            ' as an empty string.
+            TPXBRL.StrSql = "Delete From [Cost - QuantitativeInformationofProductOrActivityGroupDetails] Where CompanyID =" & TPXBRL.intCompanyID.ToString & " And FY = @FY And ReportType = " & TPXBRL.intNatureOfReport.ToString & " And YearDetail = @YearDetail"
             cmd = New SqlCommand(TPXBRL.StrSql, TPXBRL.cnTpXBRL)
             cmd.Parameters.AddWithValue("@FY", If(TPXBRL.strFY, ""))
+            cmd.Parameters.AddWithValue("@YearDetail", If(cboFY.Text, ""))
             cmd.ExecuteNonQuery()
             cmd = Nothing
             ' The grid is cleared only after the delete succeeds. If ExecuteNonQuery throws,
@@ -86,9 +89,12 @@ ErrHandler:
     Private Sub frmCostQuantitativeInformation_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If blnDataChange = True Then
             If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                ' A failed save here does not cancel the close. Errors are only logged by
-                ' btnSave_Click.
+                ' A failed save here cancels the close, so the edits are kept.
                 btnSave_Click(sender, e)
+                If blnDataChange = True Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
             End If
         End If
         TPXBRL.deleteFormStatus(Me.Name)
