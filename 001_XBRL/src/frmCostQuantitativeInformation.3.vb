@@ -117,6 +117,7 @@ Partial Public Class frmCostQuantitativeInformation
         ' Blank and "0.000" cells both count as missing. With 4 non-empty rows and column 1 wholly
         ' blank, intCheck reaches 4, the loop stops and the message shows.
         For j = 1 To sprProductOrActivityGroup_Sheet1.NonEmptyColumnCount - 1
+            intCheck = 0
             For k = 0 To sprProductOrActivityGroup_Sheet1.NonEmptyRowCount - 1
                 If sprProductOrActivityGroup_Sheet1.Cells(k, j).Text = "" Or sprProductOrActivityGroup_Sheet1.Cells(k, j).Text = "0.000" Then
                     intCheck = intCheck + 1
@@ -153,6 +154,8 @@ Partial Public Class frmCostQuantitativeInformation
             frmValidation.sprvalidation_Sheet1.Cells(ValidationRow, 1).Text = "This Table is mandatory in case Yes is selected in 'WhetherProductOrActivityGroupCoveredUnderCostAudit' in any member in '[100320] Product or activity group'."
             frmValidation.sprvalidation_Sheet1.Rows.Get(ValidationRow).Height = frmValidation.sprvalidation_Sheet1.Rows.Get(ValidationRow).GetPreferredHeight
             ValidationRow = ValidationRow + 1
+            frmValidation.Show()
+            frmValidation.BringToFront()
         Else
             frmValidation.sprvalidation_Sheet1.Columns.Get(2).Visible = True
             frmValidation.sprvalidation_Sheet1.Columns.Get(1).Width = frmValidation.sprvalidation_Sheet1.Columns.Get(1).Width - frmValidation.sprvalidation_Sheet1.Columns.Get(2).Width
