@@ -18,18 +18,19 @@ Public Class frmCostRelatedPartyTransactions
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo L1
         SaveHoriZontalSpreadDetailsWithHeader(sprRelatedPartyDetails_Sheet1, strFY, "[Cost - RelatedPartyTransactions]", -1)
-        ' The flag is cleared whatever blnSaved reports, so closing after this will not ask again.
-        blnDataChange = False
+        ' The flag is cleared only when blnSaved reports success, so closing after a failed save asks again.
         If blnSaved Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")
         End If
 L0:
         Exit Sub
-' Errors are logged only; the user sees no message and the handler exits through L0.
+' Errors are logged and reported to the user, then the handler exits through L0.
 L1:
         LogError(Err.Description, "frmRelatedPartyTransactions_btnSave_Click")
+        MsgBox("Data not Saved")
         Resume L0
     End Sub
 
