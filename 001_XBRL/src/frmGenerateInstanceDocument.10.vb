@@ -9,10 +9,10 @@ Partial Public Class frmGenerateInstanceDocument
     ''' applicable notes and company details to the chosen file.
     ''' </summary>
     Private Sub btnGeneratePLAccount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGeneratePLAccount.Click
-        ' With this in effect a statement that raises an error is skipped and the next one runs. A
-        ' failed query, delete or write therefore does not stop the method, and later steps carry
-        ' on from whatever state the failed step left.
-        On Error Resume Next
+        ' With this in effect a statement that raises an error sends control to the handler at the
+        ' end. A failed query, delete or write therefore stops the method, the file is closed, the
+        ' error is logged and no success message is shown.
+        On Error GoTo ErrHandler
         Dim i As Long
         ' Removes the current-year, previous-year and temp HTML files for each disclosure index
         ' from 1 to lnDisclosure. When lnDisclosure is 0 or below, nothing is deleted.
@@ -379,11 +379,11 @@ Partial Public Class frmGenerateInstanceDocument
                 'Details Of Secondary Reportable Segment
                 WriteScheduleDetailsWithOneAxisAndMembers("Notes - Segments - DetailsOfSecondaryReportableSegmentsFY12", _
                                "EnterprisesSecondaryReportableSegmentsAxis", XWriter, lngCnt, strDecimalValue, _
-                                "DisclosureOfPrimaryReportableSegmentsTable", strFY, 0, "NatureOfSecondaryReportableSegment", False)
+                                "DisclosureOfSecondaryReportableSegmentsTable", strFY, 0, "NatureOfSecondaryReportableSegment", False)
                 If chkFirstYearOfFiling.Checked = False Then
                     WriteScheduleDetailsWithOneAxisAndMembers("Notes - Segments - DetailsOfSecondaryReportableSegmentsFY12", _
                               "EnterprisesSecondaryReportableSegmentsAxis", XWriter, lngCnt, strDecimalValue, _
-                               "DisclosureOfPrimaryReportableSegmentsTable", strPreviousYear, 0, "NatureOfSecondaryReportableSegment", False)
+                               "DisclosureOfSecondaryReportableSegmentsTable", strPreviousYear, 0, "NatureOfSecondaryReportableSegment", False)
                 End If
 
                 'Details Of Revenue From Customers Based on Customers Location
@@ -778,7 +778,7 @@ Partial Public Class frmGenerateInstanceDocument
                 WriteTaxonomyElement(XWriter, lngCnt, strDecimalValue, "TotalNumberOfProductOrServiceCategory", IIf(IsDBNull(ReadComp("TotalNumberOfProduct")) = True, "", ReadComp("TotalNumberOfProduct")), "", "")
             End If
             If IIf(IsDBNull(ReadComp("DescriptionOfPrincipleProduct")) = True, "", ReadComp("DescriptionOfPrincipleProduct")) <> "" Then
-                WriteTaxonomyElement(XWriter, lngCnt, strDecimalValue, "DescriptionOfPrincipalProductOrServicesCategory", IIf(IsDBNull(ReadComp("DescriptionOfPrincipalProductOrServicesCategory")) = True, "", ReadComp("DescriptionOfPrincipalProductOrServicesCategory")), "", "")
+                WriteTaxonomyElement(XWriter, lngCnt, strDecimalValue, "DescriptionOfPrincipalProductOrServicesCategory", IIf(IsDBNull(ReadComp("DescriptionOfPrincipleProduct")) = True, "", ReadComp("DescriptionOfPrincipleProduct")), "", "")
             End If
         End If
         ReadComp.Close()
@@ -799,6 +799,8 @@ Partial Public Class frmGenerateInstanceDocument
         lblStatus.Text = "File Writing Completed"
         MsgBox("XBRL Instance Document for Profit and Loss Created Successfully", MsgBoxStyle.Information)
         Exit Sub
+ErrHandler:
+        If XWriter IsNot Nothing Then XWriter.Close()
         Errors.LogError(Err.Description, "btnGeneratePLAccount_Click")
         Resume L1
 L1:
