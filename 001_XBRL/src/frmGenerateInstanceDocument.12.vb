@@ -27,6 +27,7 @@ Partial Public Class frmGenerateInstanceDocument
         Dim Da2 As SqlClient.SqlDataAdapter
         Dim DR As DataRow
         Dim StartElemnt As Boolean
+        Dim objWB As System.Windows.Forms.WebBrowser = Nothing
         ' The shared connection is reopened only when it is closed or broken. An open connection
         ' is reused as it is.
         If cnTpXBRL.State = ConnectionState.Closed Or cnTpXBRL.State = ConnectionState.Broken Then
@@ -103,7 +104,7 @@ Partial Public Class frmGenerateInstanceDocument
                 ' A class column is written only when its TypeOfShare cell has a value. Other
                 ' classes produce no facts at all.
                 If RdoTable.Select("ElementName='TypeOfShare *'").Length > 0 Then
-                    If RdoTable.Select("ElementName='TypeOfShare *'")(0).Item(strColumnName) <> "" Then
+                    If IIf(IsDBNull(RdoTable.Select("ElementName='TypeOfShare *'")(0).Item(strColumnName)), "", RdoTable.Select("ElementName='TypeOfShare *'")(0).Item(strColumnName)) <> "" Then
                         For l = 0 To RdoTable.Rows.Count - 1
                             boolWrite = False
                             strHeaderName = ""
@@ -152,15 +153,14 @@ Partial Public Class frmGenerateInstanceDocument
                                 If boolWrite = False Then
                                     ' A value-based write needs a non-empty cell. Mandatory
                                     ' elements were already set to be written above.
-                                    If IIf(IsDBNull(RdoTable.Rows(l).Item(strColumnName)), 0, RdoTable.Rows(l).Item(strColumnName)) <> "" Then    'Value Exists for the Head so Write Element
+                                    If IIf(IsDBNull(RdoTable.Rows(l).Item(strColumnName)), "", RdoTable.Rows(l).Item(strColumnName)) <> "" Then    'Value Exists for the Head so Write Element
                                         Select Case dtTaxonomy.Select("ElementName='" & strHeaderName & "'")(0).Item("DataType")
                                             ' For these types a value of zero is treated as not
                                             ' reported. Val reads only a leading number, so
                                             ' "12abc" gives 12 and "abc" gives 0. Types not listed
-                                            ' here, xbrli:pureItemType among them, count as
-                                            ' non-numeric and are written whenever the cell is not
-                                            ' empty.
-                                            Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "pure"
+                                            ' here count as non-numeric and are written whenever
+                                            ' the cell is not empty.
+                                            Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "xbrli:pureItemType"
                                                 If Val(IIf(IsDBNull(RdoTable.Rows(l).Item(strColumnName)), 0, RdoTable.Rows(l).Item(strColumnName))) <> 0 Then     'If value is nonzero then write
                                                     boolWrite = True
                                                 End If
@@ -293,7 +293,7 @@ Partial Public Class frmGenerateInstanceDocument
                                     ' single-year check decided.
                                     Case "AmountOfPrivatePlacementIssueDuringPeriod", "NumberOfSharesIssuedInPrivatePlacement" 'Number Of Shares Issued In private placement is directly related to private placement issue
                                         If RdoTable.Select("ElementName='NumberOfSharesIssuedInPrivatePlacement'").Length > 0 Then
-                                            If Val(IIf(IsDBNull(RdoTable.Select("ElementName='AmountOfPrivatePlacementIssueDuringPeriod'")(0).Item(strColumnName)), 0, RdoTable.Select("ElementName='AmountOfPrivatePlacementIssueDuringPeriod'")(0).Item(strColumnName))) > 0 Then
+                                            If Val(IIf(IsDBNull(RdoTable.Select("ElementName='NumberOfSharesIssuedInPrivatePlacement'")(0).Item(strColumnName)), 0, RdoTable.Select("ElementName='NumberOfSharesIssuedInPrivatePlacement'")(0).Item(strColumnName))) > 0 Then
                                                 boolWrite = True
                                             Else
                                                 boolWrite = False
@@ -534,7 +534,6 @@ Partial Public Class frmGenerateInstanceDocument
                                                 End Select
                                                 textWriter.WriteString(strOption)
                                             Case "nonnum:textBlockItemType"
-                                                Dim objWB As New System.Windows.Forms.WebBrowser
                                                 ' A value starting with "{\" is loaded as RTF,
                                                 ' anything else as plain text. Either way it goes
                                                 ' through rDisclosure, so both are converted the
@@ -555,6 +554,7 @@ Partial Public Class frmGenerateInstanceDocument
                                                     ' and the handler ends this table.
                                                     If ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim = "" Then
                                                         Dim objRTFHTML As New RTFtoHTML
+                                                        objWB = New System.Windows.Forms.WebBrowser
                                                         objRTFHTML.rtf = rDisclosure.Rtf
                                                         IO.File.WriteAllText(Application.StartupPath & "\Temp\TPDisclosureCY" & lnDisclosure.ToString & ".htm", objRTFHTML.html)
                                                         objWB.Visible = False
@@ -610,6 +610,7 @@ ErrLabel:
         If StartElemnt = True Then
             textWriter.WriteEndElement()
         End If
+        If objWB IsNot Nothing Then objWB.Dispose()
         MsgBox("There is some problem in writing the " & strTableName & vbCrLf & "Error : " & Err.Description, MsgBoxStyle.Information)
         Resume Err_Handler
     End Sub
