@@ -149,7 +149,7 @@ Partial Public Class frmGenerateInstanceDocument
                         Select Case dtTaxonomy.Select("ElementName='" & strText & "'")(0).Item("DataType")
                             ' Only these data types are totalled for the decision. For any other
                             ' type the flag keeps the value set above.
-                            Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "pure"
+                            Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "xbrli:pureItemType"
                                 Select Case strSummationMember
                                     Case "EquitySharesMember"
                                         ' Each kind has exactly ten class columns,
@@ -232,7 +232,7 @@ Partial Public Class frmGenerateInstanceDocument
                         ' total or a positive FY total is enough to write it.
                         dblValue = 0
                         Select Case dtTaxonomy.Select("ElementName='" & strText & "'")(0).Item("DataType")
-                            Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "pure"
+                            Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "xbrli:pureItemType"
                                 Select Case strSummationMember
                                     Case "EquitySharesMember"
                                         For EquityCnt = 1 To 10
@@ -612,17 +612,17 @@ Partial Public Class frmGenerateInstanceDocument
                 End If
             End If
         Next
-        ' blnstarted is True for the whole loop, so any error raised inside it is handled with the
-        ' writer treated as open.
+        ' blnstarted is True for the whole loop. An error raised inside it closes only a fact
+        ' element this routine has opened.
         blnstarted = False
 LineExitFunction:
         Exit Sub
 
 ErrHandler:
-        ' On error, one WriteEndElement closes the innermost open element before the message is
-        ' shown. The routine then resumes at the exit label, so the remaining rows are not
-        ' written.
-        If blnstarted Then textWriter.WriteEndElement()
+        ' On error, one WriteEndElement closes a fact element this routine left open before the
+        ' message is shown. The routine then resumes at the exit label, so the remaining rows are
+        ' not written.
+        If blnElementStarted Then textWriter.WriteEndElement()
         MsgBox("There is some problem in writing the " & strTableName & vbCrLf & "Error : " & Err.Description, MsgBoxStyle.Information)
         Resume LineExitFunction
     End Sub
