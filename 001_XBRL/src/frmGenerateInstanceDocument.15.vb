@@ -247,6 +247,7 @@ Partial Public Class frmGenerateInstanceDocument
                                                 textWriter.WriteString(CleanHtml(ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim))
                                             End If
                                         End If
+                                        rtfRichEdit.Dispose()
                                     Case Else
                                         ' Other types are written as trimmed text passed through
                                         ' ReplaceSpecialCharacter, and null becomes empty.
@@ -267,9 +268,9 @@ Partial Public Class frmGenerateInstanceDocument
                             End If
                         End If
                     Next
+                    textWriter.WriteEndElement()
                     blnStartElement = False
                 End If
-                textWriter.WriteEndElement()
 
             End If
 
@@ -278,12 +279,13 @@ Partial Public Class frmGenerateInstanceDocument
 Exit_Handler:
         Exit Sub
 
-' On any error, the innermost open element is closed, a message names the table, and the remaining
+' On any error, the fact and member elements opened here are closed, a message names the table, and the remaining
 ' rows are skipped.
 Err_Handler:
         'Write End elements 
 
-        textWriter.WriteEndElement()
+        If blnFound Then textWriter.WriteEndElement()
+        If blnStartElement Then textWriter.WriteEndElement()
 
         MsgBox("There is some problem in writing the " & strTableName & vbCrLf & "Error : " & Err.Description, MsgBoxStyle.Information)
         Resume Exit_Handler
