@@ -58,10 +58,11 @@ Partial Public Class frmGenerateInstanceDocument
                 strMemberName = dt.Rows(lnRowCount).Item("MemberName")
                 ' Asterisks are stripped before the member name is used in lookups and contexts.
                 strMemberName = strMemberName.Replace("*", "").Trim
-                ' For the previous year, a member is skipped when a Reserves fact has already been
-                ' recorded in dtElementTaging under the context "I2013-" plus the raw MemberName.
-                ' The raw name still carries any asterisks.
-                If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='Reserves' And ContextRefence = 'I2013-" & dt.Rows(lnRowCount).Item("MemberName").ToString & "'").Length > 0 Then
+                ' For the previous year, a member whose Reserves fact has already been recorded in
+                ' dtElementTaging under the context "I" plus the previous year plus "-" and the member
+                ' name with asterisks stripped (its current-year opening) skips the zero checks below
+                ' and is written.
+                If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='Reserves' And ContextRefence = 'I" & Microsoft.VisualBasic.Right(strYearDetail, 4) & "-" & strMemberName & "'").Length > 0 Then
                 Else
                     Dim dblSum As Double = 0.0
                     Dim intI As Integer
@@ -158,7 +159,7 @@ StartProcess:
                                 ' non-blank.
                                 If IIf(IsDBNull(dt.Rows(lnRowCount).Item(strColumnName)), "", dt.Rows(lnRowCount).Item(strColumnName)) <> "" Then
                                     Select Case dtTaxonomy.Select("ElementName='" & strElementWithoutPrecidingTag & "'")(0).Item("DataType")
-                                        Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "pure"
+                                        Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "xbrli:pureItemType"
                                             If Val(IIf(IsDBNull(dt.Rows(lnRowCount).Item(strColumnName)), "", dt.Rows(lnRowCount).Item(strColumnName))) <> 0 Then
                                                 blnWriteElement = True
                                             Else
@@ -181,7 +182,7 @@ StartProcess:
                                     ' when the same column is non-zero somewhere in dtPY for this
                                     ' member. Blank non-numeric cells are dropped.
                                     Select Case dtTaxonomy.Select("ElementName='" & strElementWithoutPrecidingTag & "'")(0).Item("DataType")
-                                        Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "pure"
+                                        Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "xbrli:pureItemType"
                                             Dim dblSum As Double = 0.0
                                             Dim intI As Integer
                                             If dtPY.Select("MemberName='" & strMemberName & "'").Length > 0 Then
@@ -346,6 +347,7 @@ StartProcess:
                                                 End If
                                             End If
                                         End If
+                                        wbRTFHTML.Dispose()
                                     Case Else
                                         textWriter.WriteString(ReplaceSpecialCharacter(CStr(IIf(IsDBNull(dt.Rows(lnRowCount).Item(strColumnName)), "", dt.Rows(lnRowCount).Item(strColumnName))).Trim))
                                 End Select
