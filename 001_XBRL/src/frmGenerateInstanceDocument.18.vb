@@ -222,7 +222,7 @@ Partial Public Class frmGenerateInstanceDocument
                         If blnMandatory = False Then
                             If IIf(IsDBNull(dtTempTable.Rows(intRow)(strElementName)) = True, "", dtTempTable.Rows(intRow)(strElementName)).ToString <> "" Then
                                 Select Case dtTaxonomy.Select("ElementName='" & strElementInstanceName & "'")(0).Item("DataType")
-                                    Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "pure"
+                                    Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "xbrli:pureItemType"
                                         If Val(IIf(IsDBNull(dtTempTable.Rows(intRow)(strElementName)) = True, 0, dtTempTable.Rows(intRow)(strElementName))) <> Nothing Then
                                             'If mandatory column value <> nothing then proceed
                                             blnMandatory = True
@@ -364,7 +364,6 @@ Partial Public Class frmGenerateInstanceDocument
                                     End Select
                                     textWriter.WriteString(strValueToWrite)
                                 Case "nonnum:textBlockItemType"
-                                    wb = New System.Windows.Forms.WebBrowser
                                     ' Text starting with "{\" is loaded as RTF, and anything else
                                     ' as plain text.
                                     If IIf(IsDBNull(dtTempTable.Rows(intRow)(strElementName)) = True, "", dtTempTable.Rows(intRow)(strElementName)).ToString.StartsWith("{\") Then
@@ -381,6 +380,7 @@ Partial Public Class frmGenerateInstanceDocument
                                         ' text is read once loading completes. The Temp folder
                                         ' must exist, or the write fails into Err_Part.
                                         If ConvertToHTMLFile(rDisclosure.Rtf).Trim = "" Then
+                                            wb = New System.Windows.Forms.WebBrowser
                                             objRTFtoHTML = New RTFtoHTML
                                             objRTFtoHTML.rtf = rDisclosure.Rtf
                                             IO.File.WriteAllText(Application.StartupPath & "\Temp\TPDisclosureCY" & lnDisclosure.ToString & ".htm", objRTFtoHTML.html)
