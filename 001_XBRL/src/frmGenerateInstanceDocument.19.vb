@@ -270,9 +270,15 @@ Partial Public Class frmGenerateInstanceDocument
                                                 ' the column whose name has "Gross" replaced by
                                                 ' "Depletion", with nulls read as 0. For example,
                                                 ' gross 500 and depletion 120 give 380, before
-                                                ' conversion to the actual amount.
+                                                ' conversion to the actual amount. The depletion
+                                                ' charge column has no gross side, so a charge of
+                                                ' 30 gives 0 - 30 = -30.
                                                 strTempText = Val(IIf(IsDBNull(dt1.Rows(i)(strColumnName)), 0, dt1.Rows(i)(strColumnName)))
-                                                strText = Val(IIf(IsDBNull(dt1.Rows(i)(strColumnName.Replace("Gross", "Depletion"))), 0, dt1.Rows(i)(strColumnName.Replace("Gross", "Depletion"))))
+                                                strText = IIf(strColumnName.StartsWith("Gross"), Val(IIf(IsDBNull(dt1.Rows(i)(strColumnName.Replace("Gross", "Depletion"))), 0, dt1.Rows(i)(strColumnName.Replace("Gross", "Depletion")))), 0)
+                                                If strColumnName.StartsWith("Depletion") Then
+                                                    strText = strTempText
+                                                    strTempText = 0
+                                                End If
                                                 ' Only monetary values go through the company's
                                                 ' rounding level. Decimal, per-share, percent, pure
                                                 ' and shares values are written as read.
@@ -381,6 +387,7 @@ Partial Public Class frmGenerateInstanceDocument
                                                 textWriter.WriteString(CleanHtml(ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim))
                                             End If
                                         End If
+                                        wbDisclosure.Dispose()
                                     Case Else
                                         ' Other types are written as trimmed text after special
                                         ' characters are replaced. A null value gives an empty
@@ -411,6 +418,7 @@ Err_Exit:
 ' Two messages are shown: the raw error, then the table name with the error. Resume Err_Exit
 ' clears the error and leaves the method.
 Err_Write:
+        If wbDisclosure IsNot Nothing Then wbDisclosure.Dispose()
         MsgBox(Err.Description)
         If flagOpenStartElement = True Then
             textWriter.WriteEndElement()
