@@ -141,10 +141,11 @@ Partial Public Class frmGenerateInstanceDocument
                 If Not blnAllMember Then ''for all members group which are not all member
                     ' In the previous-year pass the row is written regardless of its own amounts
                     ' when the current-year pass already logged a TangibleAssets fact under the
-                    ' literal id built here. That id is "I2013-Tangible-" followed by the member
-                    ' name, the subclass and "-GrossCarryingAmountMember". It only matches if the
-                    ' id built in the other pass has exactly this form.
-                    If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='TangibleAssets' And ContextRefence = '" & "I2013" & "-Tangible-" & dtTable.Rows(intRow)("MemberName").ToString & "-" & dtTable.Rows(intRow)("SubClassesOfTangibleAssetsAxis") & "-GrossCarryingAmountMember" & "'").Length > 0 Then
+                    ' id built here: "I" and the last four characters of strYearDetail (the
+                    ' previous year's end, which is also the current year's opening), then
+                    ' "-Tangible-", the member name, the subclass and "-GrossCarryingAmountMember".
+                    ' It only matches if the id built in the other pass has exactly this form.
+                    If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='TangibleAssets' And ContextRefence = '" & "I" & Strings.Right(strYearDetail, 4) & "-Tangible-" & dtTable.Rows(intRow)("MemberName").ToString & "-" & dtTable.Rows(intRow)("SubClassesOfTangibleAssetsAxis") & "-GrossCarryingAmountMember" & "'").Length > 0 Then
                         GoTo WriteRow
                     End If
                     ' In detail mode the row is matched to its year-independent total by class,
@@ -163,8 +164,9 @@ Partial Public Class frmGenerateInstanceDocument
                     End If
                 ElseIf blnAllMember Then
                     ' The previous-year AllMember row is written whenever any TangibleAssets fact
-                    ' with the literal context id "I2013" has been logged.
-                    If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='TangibleAssets' And ContextRefence = '" & "I2013" & "'").Length > 0 Then
+                    ' with the context id "I" plus the last four characters of strYearDetail, the
+                    ' previous year's end, has been logged.
+                    If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='TangibleAssets' And ContextRefence = '" & "I" & Strings.Right(strYearDetail, 4) & "'").Length > 0 Then
                         GoTo WriteRow
                     End If
 
@@ -317,7 +319,7 @@ WriteRow:
                             ' Numeric facts are written only when their value rounds to non-zero.
                             ' The forcing rules after this block can still turn them on.
                             Select Case dtTaxonomy.Select("ElementName='" & strFetchField & "'")(0)("DataType")
-                                Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "pure"
+                                Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "xbrli:pureItemType"
                                     'if total data is zero  then row should be ignored
                                     Select Case strMemberDetails
                                         Case "CarryingAmountMember"
@@ -799,6 +801,7 @@ WriteRow:
                                                     textWriter.WriteString(CleanHtml(ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim))
                                                 End If
                                             End If
+                                            objSheet.Dispose()
                                         Case Else 'For all other data type write the values present to the file
 
                                             ' Other types are written as trimmed text after
@@ -831,7 +834,7 @@ PROC_ERR:
         ' Errors are shown to the user and the sub returns normally. The caller goes on writing
         ' the rest of the document, with whatever this pass wrote already in the writer.
         MsgBox(Err.Description)
-        If blnWrittenContext Then
+        If blnWrittenStartElement Then
             textWriter.WriteEndElement()
         End If
         MsgBox("There is some problem in writing the " & strTableName & vbCrLf & "Error : " & Err.Description, MsgBoxStyle.Information)
