@@ -248,19 +248,19 @@ Partial Public Class frmGenerateInstanceDocument
                         ' IntangibleAssets fact goes straight to tagging. Its comparative figures
                         ' are then written even when they are all zero. The context id is matched
                         ' as fixed text, so only ids of exactly this form are found.
-                        If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='IntangibleAssets' And ContextRefence = 'I2013-Intangible-" & dtData.Rows(J)("MemberName").ToString & "-GrossCarryingAmountMember'").Length > 0 Then
+                        If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='IntangibleAssets' And ContextRefence = 'I" & Microsoft.VisualBasic.Right(strYearDetail, 4) & "-Intangible-" & dtData.Rows(J)("MemberName").ToString & "-GrossCarryingAmountMember'").Length > 0 Then
                             GoTo TaggingRow
                         Else
                             GoTo OtherTagging
                         End If
                     Else
-                        If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='IntangibleAssets' And ContextRefence = 'I2013-Intangible-" & dtData.Rows(J)("SubMember").ToString & "-" & dtData.Rows(J)("MemberName").ToString & "-GrossCarryingAmountMember'").Length > 0 Then
+                        If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='IntangibleAssets' And ContextRefence = 'I" & Microsoft.VisualBasic.Right(strYearDetail, 4) & "-Intangible-" & dtData.Rows(J)("SubMember").ToString & "-" & dtData.Rows(J)("MemberName").ToString & "-GrossCarryingAmountMember'").Length > 0 Then
                             GoTo TaggingRow
                         End If
                     End If
                 Else
                     If blnAllMember Then
-                        If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='IntangibleAssets' And ContextRefence = 'I2013'").Length > 0 Then
+                        If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='IntangibleAssets' And ContextRefence = 'I" & Microsoft.VisualBasic.Right(strYearDetail, 4) & "'").Length > 0 Then
                             GoTo TaggingRow
                         End If
                     End If
@@ -416,7 +416,7 @@ TaggingRow:
                             Select Case dtTaxonomy.Select("ElementName='" & Element & "'")(0)("DataType")
                                 ' Numeric elements are tagged only when their value is non-zero
                                 ' after rounding.
-                                Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "pure"
+                                Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "xbrli:pureItemType"
 
                                     ' The net carrying amount is the Gross column minus its Amort
                                     ' twin, found by swapping "Gross" for "Amort" in the column
@@ -827,7 +827,6 @@ TaggingRow:
 
                                             End Select
                                         Case "nonnum:textBlockItemType"
-                                            web = New System.Windows.Forms.WebBrowser
                                             ' A value starting with "{\" is loaded as RTF;
                                             ' anything else is loaded as plain text.
                                             If IIf(IsDBNull(dtData.Rows(J)(strColumnName)), "", dtData.Rows(J)(strColumnName)).ToString.StartsWith("{\") Then
@@ -845,6 +844,7 @@ TaggingRow:
                                                 ' written.
                                                 If ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim() = "" Then
                                                     Dim objRT As New RTFtoHTML
+                                                    web = New System.Windows.Forms.WebBrowser
                                                     objRT.rtf = rDisclosure.Rtf
                                                     File.WriteAllText(Application.StartupPath & "\Temp\" & "TPDisclosureCY" & lnDisclosure.ToString & ".htm", objRT.html)
                                                     web.Visible = False
