@@ -203,7 +203,6 @@ Partial Public Class frmGenerateInstanceDocument
                                         End Select
                                         textWriter.WriteString(strBooleanStatus)
                                     Case "nonnum:textBlockItemType"
-                                        wbTemp = New System.Windows.Forms.WebBrowser
                                         ' Text starting with "{\" is treated as RTF. Anything else
                                         ' is loaded as plain text, so both forms end up as RTF in
                                         ' rDisclosure for conversion.
@@ -222,6 +221,7 @@ Partial Public Class frmGenerateInstanceDocument
                                                 rtfHTML = New RTFtoHTML()
                                                 rtfHTML.rtf = rDisclosure.Rtf
                                                 File.WriteAllText(Application.StartupPath & "\Temp\TPDisclosureCY" & TPXBRL.lnDisclosure.ToString() & ".htm", rtfHTML.html)
+                                                wbTemp = New System.Windows.Forms.WebBrowser
                                                 wbTemp.Visible = False
                                                 wbTemp.Navigate(Application.StartupPath & "\Temp\TPDisclosureCY" & TPXBRL.lnDisclosure.ToString() & ".htm")
                                                 ' DoEvents lets other form events run while the page
@@ -264,7 +264,7 @@ Err_Handler:
         ' Any error ends this schedule. Rows after the failing one are not written, and tag
         ' numbers already used are not reused.
         MsgBox(Err.Description)
-        If flgStartElement = True Then textWriter.WriteEndElement()
+        If CreateElement = True Then textWriter.WriteEndElement()
         MsgBox("There is some problem in writing the " & strTableName & vbCrLf & "Error : " & Err.Description, MsgBoxStyle.Information)
         Resume Exit_Handler
     End Sub
