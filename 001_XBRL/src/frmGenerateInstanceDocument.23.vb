@@ -28,7 +28,7 @@ Partial Public Class frmGenerateInstanceDocument
         Dim strClassificationBasedOnTimePeriodAxis As String, strClassificationOfBorrowingsAxis As String, strSubclassificationOfBorrowingsAxis As String
         Dim strClassificationBasedOnTimePeriodMember As String, strClassificationOfBorrowingsMember As String, strSubclassificationOfBorrowingsMember As String
         Dim strClassificationBasedOnTimePeriodAxisPrefix As String, strSubclassificationMember As String
-        Dim strFieldName As String, strContext As String
+        Dim strFieldName As String, strContext As String, strBareName As String
         Dim strElementPrefix As String
         Dim strElementValue As String
         Dim strNonZeroVal As String
@@ -88,25 +88,25 @@ Partial Public Class frmGenerateInstanceDocument
                 blnDataExists = False
                 strColumnName = ""
                 strFieldName = dtTable.Columns.Item(j).ColumnName
-                strFieldName = strFieldName.Replace("*", "").Trim
+                strBareName = strFieldName.Replace("*", "").Trim
                 ' Known suffixes are cut to get the element name. For example,
                 ' "Borrowings-Opening" minus 8 characters gives "Borrowings", and "-Carried to
                 ' Balance Sheet" is 25 characters.
-                If strFieldName.EndsWith("-Opening") Then
-                    strColumnName = strFieldName.Substring(0, strFieldName.Length - 8)
-                ElseIf strFieldName.EndsWith("-Closing") Then
-                    strColumnName = strFieldName.Substring(0, strFieldName.Length - 8)
-                ElseIf strFieldName.EndsWith("-Brought Forward") Then
-                    strColumnName = strFieldName.Substring(0, strFieldName.Length - 16)
-                ElseIf strFieldName.EndsWith("-Carried to Balance Sheet") Then 'Added New at 14 Jan 2020
-                    strColumnName = strFieldName.Substring(0, strFieldName.Length - 25)
+                If strBareName.EndsWith("-Opening") Then
+                    strColumnName = strBareName.Substring(0, strBareName.Length - 8)
+                ElseIf strBareName.EndsWith("-Closing") Then
+                    strColumnName = strBareName.Substring(0, strBareName.Length - 8)
+                ElseIf strBareName.EndsWith("-Brought Forward") Then
+                    strColumnName = strBareName.Substring(0, strBareName.Length - 16)
+                ElseIf strBareName.EndsWith("-Carried to Balance Sheet") Then 'Added New at 14 Jan 2020
+                    strColumnName = strBareName.Substring(0, strBareName.Length - 25)
                 Else
-                    strColumnName = strFieldName
+                    strColumnName = strBareName
                 End If
 
                 ' In a first year of filing, opening columns for the current year have no earlier
                 ' balance and are left out.
-                If strFieldName.EndsWith("-Opening") And (strYearDetail = TPXBRL.strFY) And chkFirstYearOfFiling.Checked = True Then
+                If strBareName.EndsWith("-Opening") And (strYearDetail = TPXBRL.strFY) And chkFirstYearOfFiling.Checked = True Then
                     GoTo NextColumn
                 End If
 
@@ -194,7 +194,7 @@ Partial Public Class frmGenerateInstanceDocument
                         ' Opening and brought-forward balances are instants at the previous year
                         ' end. For example, a year detail ending "2020" gives context "I2019-"
                         ' followed by strNonZeroVal.
-                        If strFieldName.EndsWith("-Opening") Or strFieldName.EndsWith("-Brought Forward") Then
+                        If strBareName.EndsWith("-Opening") Or strBareName.EndsWith("-Brought Forward") Then
                             CreateContextReferenceNew("I", Val(Strings.Right(strYearDetail, 4) - 1).ToString, strTableName, strNonZeroVal, textWriter, strSubclassificationMember, strClassificationBasedOnTimePeriodAxisPrefix, strClassificationBasedOnTimePeriodAxis, strClassificationBasedOnTimePeriodMember, strClassificationOfBorrowingsAxis, strClassificationOfBorrowingsMember, strSubclassificationOfBorrowingsAxis, strSubclassificationOfBorrowingsMember, "", "", False, "")
                             strContext = "I" & Val(Strings.Right(strYearDetail, 4) - 1).ToString & "-" & strNonZeroVal
                         Else
@@ -301,6 +301,7 @@ Partial Public Class frmGenerateInstanceDocument
                                     textWriter.WriteString(CleanHtml(ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim))
                                 End If
                             End If
+                            WebControlDis.Dispose()
                         Case Else
                             ' Other types are written trimmed and passed through
                             ' ReplaceSpecialCharacter.
