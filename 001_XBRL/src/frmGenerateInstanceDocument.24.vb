@@ -137,7 +137,7 @@ Partial Public Class frmGenerateInstanceDocument
                             If IIf(IsDBNull(cmdTable.Rows(lnCount).Item(strPrefix)), "", cmdTable.Rows(lnCount).Item(strPrefix)) <> "" Then
 
                                 Select Case dtTaxonomy.Select("ElementName='" & strElementName & "'")(0)("DataType")
-                                    Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "pure"
+                                    Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "xbrli:pureItemType"
                                         If Val(IIf(IsDBNull(cmdTable.Rows(lnCount).Item(strPrefix)), "", cmdTable.Rows(lnCount).Item(strPrefix))) <> 0 Then
                                             bIsMandatory = True
 
@@ -285,7 +285,6 @@ Partial Public Class frmGenerateInstanceDocument
                                     textWriter.WriteString(strGet)
                                 Case "nonnum:textBlockItemType"
                                     Dim WebBQT As WebBrowser
-                                    WebBQT = New WebBrowser()
                                     ' A value starting with "{\" is loaded as RTF and anything
                                     ' else as plain text, so both reach the HTML conversion in the
                                     ' same form.
@@ -309,6 +308,7 @@ Partial Public Class frmGenerateInstanceDocument
                                             rtfHTML = New RTFtoHTML
                                             rtfHTML.rtf = rDisclosure.Rtf
                                             File.WriteAllText(Application.StartupPath & "\Temp\TPDisclosureCY" & lnDisclosure.ToString() & ".htm", rtfHTML.html)
+                                            WebBQT = New WebBrowser()
                                             WebBQT.Visible = False
                                             WebBQT.Navigate(Application.StartupPath & "\Temp\TPDisclosureCY" & lnDisclosure.ToString() & ".htm")
                                             While WebBQT.ReadyState <> WebBrowserReadyState.Complete
