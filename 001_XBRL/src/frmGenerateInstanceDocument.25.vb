@@ -38,6 +38,7 @@ Partial Public Class frmGenerateInstanceDocument
         Dim strDimensionPath As String
         Dim strBooleanValue As String
         Dim rtHTML As RTFtoHTML
+        Dim wbDisclosure As WebBrowser = Nothing
 
         IsCreateTAG = False
 
@@ -268,7 +269,6 @@ Partial Public Class frmGenerateInstanceDocument
                                     End Select
                                     textWriter.WriteString(strBooleanValue)
                                 Case "nonnum:textBlockItemType"
-                                    Dim wbDisclosure As New WebBrowser
                                     ' Text starting with "{\" is loaded as RTF. Anything else is
                                     ' loaded as plain text, so both reach the converter as RTF.
                                     If IIf(IsDBNull(dtTable.Rows(RowNumber)(colName)), "", dtTable.Rows(RowNumber)(colName)).ToString.StartsWith("{\") Then
@@ -288,6 +288,7 @@ Partial Public Class frmGenerateInstanceDocument
                                             rtHTML.rtf = rDisclosure.Rtf
                                             System.IO.File.WriteAllText(Application.StartupPath & "\Temp\TPDisclosureCY" & lnDisclosure.ToString & ".htm", rtHTML.html)
 
+                                            wbDisclosure = New WebBrowser
                                             wbDisclosure.Visible = False
                                             wbDisclosure.Navigate(Application.StartupPath & "\Temp\TPDisclosureCY" & lnDisclosure.ToString & ".htm")
 
@@ -303,6 +304,7 @@ Partial Public Class frmGenerateInstanceDocument
 
                                             wbDisclosure.Stop()
                                             wbDisclosure.Dispose()
+                                            wbDisclosure = Nothing
                                         Else
                                             textWriter.WriteString(CleanHtml(ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim))
                                         End If
@@ -336,7 +338,11 @@ LoopUp:
         Exit Sub
 ErrHandler:
         MsgBox(Err.Description)
-        If IsCreateTAG Then
+        If Not wbDisclosure Is Nothing Then
+            wbDisclosure.Dispose()
+            wbDisclosure = Nothing
+        End If
+        If isTagOpen Then
             textWriter.WriteEndElement()
         End If
         MsgBox("There is some problem in writing the " & strTableName & vbCrLf & "Error : " & Err.Description, vbInformation)
