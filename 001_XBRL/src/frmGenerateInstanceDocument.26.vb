@@ -236,7 +236,6 @@ Partial Public Class frmGenerateInstanceDocument
                                 End Select
                                 textWriter.WriteString(strValue)
                             Case "nonnum:textBlockItemType"
-                                wb = New WebBrowser
 
                                 ' Text starting with "{\" is loaded as RTF; anything else goes in
                                 ' as plain text, so rDisclosure.Rtf is RTF either way.
@@ -254,6 +253,7 @@ Partial Public Class frmGenerateInstanceDocument
                                     If ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim = "" Then
                                         rtftohtml = New RTFtoHTML
                                         rtftohtml.rtf = rDisclosure.Rtf
+                                        wb = New WebBrowser
                                         File.WriteAllText(Application.StartupPath & "\Temp\TPDisclosureCY" & lnDisclosure.ToString & ".htm", rtftohtml.html)
                                         wb.Visible = False
                                         wb.Navigate(Application.StartupPath & "\Temp\TPDisclosureCY" & lnDisclosure.ToString & ".htm")
