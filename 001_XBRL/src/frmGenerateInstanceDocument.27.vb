@@ -93,6 +93,7 @@ Partial Public Class frmGenerateInstanceDocument
                 If (strColumnName.EndsWith("-Opening") And strYearDetail = TPXBRL.strFY And chkFirstYearOfFiling.Checked = True) Then
                     GoTo NextColumn
                 End If
+                strColumnName = dtGeneral.Columns(lnColumnIndex).ColumnName
 
 
                 ' Columns with no matching taxonomy element, such as key or filter columns,
@@ -113,7 +114,7 @@ Partial Public Class frmGenerateInstanceDocument
                                     ' A numeric element is written only when Val of the cell is
                                     ' non-zero. Text that is not numeric also gives 0, so it is
                                     ' skipped as well.
-                                    Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "pure"
+                                    Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "xbrli:pureItemType"
                                         If Val(IIf(IsDBNull(dtGeneral.Rows(lnRowIndex).Item(strColumnName)), "", dtGeneral.Rows(lnRowIndex).Item(strColumnName))) <> 0 Then
                                             boolIsValue = True
                                         End If
@@ -138,7 +139,7 @@ Partial Public Class frmGenerateInstanceDocument
                                 ' the year before, so their context uses the last four year digits
                                 ' minus one. For example, digits 2020 give 2019. Any other instant
                                 ' uses the year itself.
-                                If strColumnName.EndsWith("-Opening") Or strColumnName.EndsWith("-Brought Forward") Then
+                                If strColumnName.Replace("*", "").Trim.EndsWith("-Opening") Or strColumnName.Replace("*", "").Trim.EndsWith("-Brought Forward") Then
                                     CreateContextReferenceNew("I", Val(Microsoft.VisualBasic.Right(strYearDetail, 4) - 1).ToString, strTableName, strClassOfElements, textWriter, strMember, strPrefix, strIndividualAssetsOrCashGeneratingUnitsAxis, strIndividualAssetsOrCashGeneratingUnitsAxisValue, strClassesOfAssetsAxis, strClassesOfAssetsAxisValue, strPrimaryReportableSegmentsAxis, strMemberName, "", "", False, "")
                                     StrElement = "I" & Val(Microsoft.VisualBasic.Right(strYearDetail, 4) - 1).ToString & "-" & strClassOfElements
                                 Else
@@ -207,7 +208,6 @@ Partial Public Class frmGenerateInstanceDocument
                                     End Select
                                     textWriter.WriteString(strDecimalItemType)
                                 Case "nonnum:textBlockItemType"
-                                    wb = New WebBrowser
                                     ' A value that starts with "{\" is loaded as RTF. Anything
                                     ' else is loaded as plain text.
                                     If IIf(IsDBNull(dtGeneral.Rows(lnRowIndex).Item(strColumnName)), "", dtGeneral.Rows(lnRowIndex).Item(strColumnName)).ToString.StartsWith("{\") Then
@@ -225,6 +225,7 @@ Partial Public Class frmGenerateInstanceDocument
                                             rtfConvertToHTML = New RTFtoHTML
                                             rtfConvertToHTML.rtf = rDisclosure.Rtf
                                             System.IO.File.WriteAllText(System.Windows.Forms.Application.StartupPath & "\Temp\TPDisclosureCY" & TPXBRL.lnDisclosure.ToString & ".htm", rtfConvertToHTML.html)
+                                            wb = New WebBrowser
                                             wb.Visible = False
                                             wb.Navigate(System.Windows.Forms.Application.StartupPath & "\Temp\TPDisclosureCY" & TPXBRL.lnDisclosure.ToString & ".htm")
 
