@@ -290,7 +290,6 @@ Partial Public Class frmGenerateInstanceDocument
                             End Select
                             textWriter.WriteString(strBlnElementValue)
                         Case "nonnum:textBlockItemType"
-                            WbTextBlock = New WebBrowser
                             ' Text starting with "{\" is loaded as RTF, otherwise as plain text,
                             ' so rDisclosure always holds RTF to convert. Blank text leaves the
                             ' element empty.
@@ -306,6 +305,7 @@ Partial Public Class frmGenerateInstanceDocument
                                 ' file name distinct.
                                 If ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim = "" Then
                                     rtfDisclosure = New RTFtoHTML
+                                    WbTextBlock = New WebBrowser
                                     rtfDisclosure.rtf = rDisclosure.Rtf
                                     File.WriteAllText(Application.StartupPath & "\Temp\TPDisclosureCY" & lnDisclosure.ToString & ".htm", rtfDisclosure.html)
                                     WbTextBlock.Visible = False
