@@ -228,7 +228,6 @@ Partial Public Class frmGenerateInstanceDocument
                                 End Select
                                 textWriter.WriteString(strBooleanValue)
                             Case "nonnum:textBlockItemType"
-                                wb = New System.Windows.Forms.WebBrowser
                                 ' Values starting with "{\" are loaded as RTF and anything else as
                                 ' plain text, so rDisclosure.Rtf yields RTF in both cases.
                                 If IIf(IsDBNull(dtData.Rows(i).Item(strStatusType)), "", dtData.Rows(i).Item(strStatusType)).ToString.StartsWith("{\") Then
@@ -245,6 +244,7 @@ Partial Public Class frmGenerateInstanceDocument
                                     If ConvertToHTML.ConvertToHTMLFile(Me.rDisclosure.Rtf).Trim = "" Then
                                         m = New RTFtoHTML
                                         m.rtf = Me.rDisclosure.Rtf
+                                        wb = New System.Windows.Forms.WebBrowser
                                         File.WriteAllText(Application.StartupPath & "\Temp\TPDisclosureCY" & lnDisclosure.ToString & ".htm", m.html)
                                         wb.Visible = False
                                         wb.Navigate(Application.StartupPath & "\Temp\TPDisclosureCY" & lnDisclosure.ToString & ".htm")
