@@ -467,10 +467,10 @@ Partial Public Class frmGenerateInstanceDocument
                 textWriter.WriteStartElement("xbrli:period", "")
                 ' This is the opening instant of the previous period. It normally takes the
                 ' current end day-month in the year before the previous year. If that date falls
-                ' after the previous-year start date, the day before that start is used instead,
-                ' so the opening balance never lands inside the previous period. When the start
-                ' and that date are equal, the first form is kept.
-                If CDate(CDate(frmCompanyIndex.mskEndDate.Text.Substring(0, 6) & (Val(Strings.Right(strPreviousYear, 4)) - 1).ToString).ToString("yyyy-MM-dd")) > CDate(frmCompanyIndex.mskStartDatePY.Text) Then
+                ' on or after the previous-year start date, the day before that start is used
+                ' instead, so the opening balance never lands inside the previous period. When the
+                ' start and that date are equal, the day before the start is used as well.
+                If CDate(CDate(frmCompanyIndex.mskEndDate.Text.Substring(0, 6) & (Val(Strings.Right(strPreviousYear, 4)) - 1).ToString).ToString("yyyy-MM-dd")) >= CDate(frmCompanyIndex.mskStartDatePY.Text) Then
                     textWriter.WriteElementString("xbrli:instant", CDate(frmCompanyIndex.mskStartDatePY.Text).AddDays(-1).ToString("yyyy-MM-dd"))
                 Else
                     textWriter.WriteElementString("xbrli:instant", CDate(frmCompanyIndex.mskEndDate.Text.Substring(0, 6) & (Val(Strings.Right(strPreviousYear, 4)) - 1).ToString).ToString("yyyy-MM-dd"))
