@@ -12,16 +12,18 @@ Partial Public Class frmGenerateInstanceDocument
     ''' </summary>
     Private Sub PrepareLoansAndAdvanceSummaryTable()
         ' Any error in any step jumps to L1, is logged, and the sub returns normally, so the
-        ' caller is not told. The statements run without a transaction, so steps finished before
-        ' the error stay in the database. For example, a failure in the third insert leaves the
-        ' summary holding only the advance-tax and related-party rows.
+        ' caller is not told. The statements run in one transaction that is rolled back on an
+        ' error, so steps finished before the error are undone. For example, a failure in the
+        ' third insert leaves the summary holding the rows it had before this call.
         On Error GoTo L1
 
         Dim cmd As New SqlClient.SqlCommand
+        Dim tran As SqlClient.SqlTransaction = Nothing
+        tran = TPXBRL.cnTpXBRL.BeginTransaction()
         ' Clearing every summary row for this company, year and report type first lets the method
         ' be rerun without duplicating rows. The four inserts below rebuild the whole summary.
         TPXBRL.StrSql = "Delete From [NotesSubclassificationFY12-LoansAndAdvancesFY12Summary]  Where CompanyID =@CompanyID And FY =@FY And ReportType=@ReportType"
-        cmd = New SqlClient.SqlCommand(TPXBRL.StrSql, TPXBRL.cnTpXBRL)
+        cmd = New SqlClient.SqlCommand(TPXBRL.StrSql, TPXBRL.cnTpXBRL, tran)
         cmd.Parameters.AddWithValue("@CompanyID", TPXBRL.intCompanyID)
         cmd.Parameters.AddWithValue("@FY", TPXBRL.strFY)
         cmd.Parameters.AddWithValue("@ReportType", TPXBRL.intNatureOfReport)
@@ -38,7 +40,7 @@ Partial Public Class frmGenerateInstanceDocument
             " Group By CompanyID,FY,YearDetail,ReportType, ClassificationBasedOnTimePeriodMember,ClassificationOfAssetsBasedOnSecurityMember"
         ' A classification pair with no matching detail rows gets no summary row at all, not a row
         ' of zeros. The same holds for the other inserts.
-        cmd = New SqlClient.SqlCommand(TPXBRL.StrSql, TPXBRL.cnTpXBRL)
+        cmd = New SqlClient.SqlCommand(TPXBRL.StrSql, TPXBRL.cnTpXBRL, tran)
         cmd.Parameters.AddWithValue("@CompanyID", TPXBRL.intCompanyID)
         cmd.Parameters.AddWithValue("@FY", TPXBRL.strFY)
         cmd.Parameters.AddWithValue("@ReportType", TPXBRL.intNatureOfReport)
@@ -52,7 +54,7 @@ Partial Public Class frmGenerateInstanceDocument
         ' Each statement gets a new command, so the three parameters are added again every time.
         ' They take the same values as in the delete, which keeps every insert scoped to the rows
         ' just cleared.
-        cmd = New SqlClient.SqlCommand(TPXBRL.StrSql, TPXBRL.cnTpXBRL)
+        cmd = New SqlClient.SqlCommand(TPXBRL.StrSql, TPXBRL.cnTpXBRL, tran)
         cmd.Parameters.AddWithValue("@CompanyID", TPXBRL.intCompanyID)
         cmd.Parameters.AddWithValue("@FY", TPXBRL.strFY)
         cmd.Parameters.AddWithValue("@ReportType", TPXBRL.intNatureOfReport)
@@ -67,7 +69,7 @@ Partial Public Class frmGenerateInstanceDocument
         ' The five advance-tax members summed in the first insert are also in this list. Their
         ' amounts therefore appear in both the AdvanceTaxMember row and the
         ' OtherLoansAndAdvancesMember row for the same year and classification pair.
-        cmd = New SqlClient.SqlCommand(TPXBRL.StrSql, TPXBRL.cnTpXBRL)
+        cmd = New SqlClient.SqlCommand(TPXBRL.StrSql, TPXBRL.cnTpXBRL, tran)
         cmd.Parameters.AddWithValue("@CompanyID", TPXBRL.intCompanyID)
         cmd.Parameters.AddWithValue("@FY", TPXBRL.strFY)
         cmd.Parameters.AddWithValue("@ReportType", TPXBRL.intNatureOfReport)
@@ -80,20 +82,32 @@ Partial Public Class frmGenerateInstanceDocument
         ' Unlike the three group inserts, this one takes every MemberName. It skips rows where
         ' either classification column is null or empty. The group inserts keep such rows, and
         ' GROUP BY puts them in separate groups keyed by the null or empty classification value.
-        cmd = New SqlClient.SqlCommand(TPXBRL.StrSql, TPXBRL.cnTpXBRL)
+        cmd = New SqlClient.SqlCommand(TPXBRL.StrSql, TPXBRL.cnTpXBRL, tran)
         cmd.Parameters.AddWithValue("@CompanyID", TPXBRL.intCompanyID)
         cmd.Parameters.AddWithValue("@FY", TPXBRL.strFY)
         cmd.Parameters.AddWithValue("@ReportType", TPXBRL.intNatureOfReport)
         cmd.ExecuteNonQuery()
         cmd = Nothing
 
+        tran.Commit()
+        tran = Nothing
 L0:
         Exit Sub
 L1:
         ' The second argument names the form and method so the log shows which rebuild failed.
         ' Err.Description holds the database message, for example a failed float conversion.
         LogError(Err.Description, "frmGenerateInstanceDocument-PrepareLoansAndAdvanceSummaryTable")
+        RollbackQuietly(tran)
         Resume L0
+    End Sub
+
+    Private Sub RollbackQuietly(ByVal tran As SqlClient.SqlTransaction)
+        If tran Is Nothing Then Exit Sub
+        Try
+            tran.Rollback()
+        Catch ex As Exception
+            ' The transaction has already ended on the server, so there is nothing to undo.
+        End Try
     End Sub
 
     ''' <summary>
