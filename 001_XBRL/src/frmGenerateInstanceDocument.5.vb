@@ -15,11 +15,10 @@ Partial Public Class frmGenerateInstanceDocument
     ''' tagging and ends with footnotes.
     ''' </summary>
     Private Sub btnGenerateBalanceSheet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerateBalanceSheet.Click
-        ' Any runtime error in this handler skips to the next statement, so a failed query, delete
-        ' or write does not stop the run. The completion message at the end therefore shows even
-        ' when earlier steps failed, and a failed lookup can leave a table holding data from an
-        ' earlier click.
-        On Error Resume Next
+        ' Any runtime error in this handler sends control to the handler at the end. A failed
+        ' query, delete or write therefore stops the run, the file is closed, the error is logged
+        ' and no completion message is shown.
+        On Error GoTo ErrHandler
         lblStatus.Text = ""
         Dim SaveFD As SaveFileDialog
         Dim Dshtml As DataSet
@@ -564,10 +563,10 @@ Partial Public Class frmGenerateInstanceDocument
             daIIAD.Fill(dsIIAD, "NotesInvestmentInAssociatesDisclosure")
             dtIIAD = dsIIAD.Tables("NotesInvestmentInAssociatesDisclosure")
             If dtIIAD.Rows.Count > 0 Then
-                If dtIIAD.Rows(0).Item("DisclosureOfInvestmentInAssociatesExplanatory") <> "" Then
+                If IIf(IsDBNull(dtIIAD.Rows(0).Item("DisclosureOfInvestmentInAssociatesExplanatory")), "", dtIIAD.Rows(0).Item("DisclosureOfInvestmentInAssociatesExplanatory")) <> "" Then
                     lblStatus.Text = "Please wait checking and writing [202400] Notes - Investments in associates"
                     WriteTaxonomyElement(XWriter, NoteSrNo1, strFactDecimals, "DisclosureOfNotesOnInvestmentInAssociatesExplanatoryTextBlock", dtIIAD.Rows(0).Item("DisclosureOfInvestmentInAssociatesExplanatory"), "", "")
-                    WriteTaxonomyElement(XWriter, NoteSrNo1, strFactDecimals, "WhetherCompanyHasInvestedInAssociates", dtIIAD.Rows(0).Item("WhetherInvested"), "", "")
+                    WriteTaxonomyElement(XWriter, NoteSrNo1, strFactDecimals, "WhetherCompanyHasInvestedInAssociates", IIf(IsDBNull(dtIIAD.Rows(0).Item("WhetherInvested")), "", dtIIAD.Rows(0).Item("WhetherInvested")), "", "")
                 End If
             End If
             ' The associates detail table is written whenever the report type is 0, even if the
@@ -619,11 +618,11 @@ Partial Public Class frmGenerateInstanceDocument
             dtSIO = dsSIO.Tables("NotesSubsidiaryInformationOthers")
             If dtSIO.Rows.Count > 0 Then
                 lblStatus.Text = "Please wait checking and writing  [202800] Notes - Subsidiary information"
-                If dtSIO.Rows(0).Item("DisclosureOfSubsidiary") <> "" Then
+                If IIf(IsDBNull(dtSIO.Rows(0).Item("DisclosureOfSubsidiary")), "", dtSIO.Rows(0).Item("DisclosureOfSubsidiary")) <> "" Then
                     WriteTaxonomyElement(XWriter, NoteSrNo1, strFactDecimals, "DisclosureOfSubsidiaryInformationExplanatoryTextBlock", dtSIO.Rows(0).Item("DisclosureOfSubsidiary"), "", "")
                 End If
                 Dim strSub As String
-                If dtSIO.Rows(0).Item("CompanySubsidary") <> "" Then
+                If IIf(IsDBNull(dtSIO.Rows(0).Item("CompanySubsidary")), "", dtSIO.Rows(0).Item("CompanySubsidary")) <> "" Then
                     ' The flag is compared in upper case. "TRUE", "1", "YES" and "Y" give "true",
                     ' and any other non-empty text gives "false". For example, "y" gives "true"
                     ' and "No" gives "false", while an empty value writes no fact.
@@ -639,7 +638,7 @@ Partial Public Class frmGenerateInstanceDocument
                 ' NotesSubsidiaryInformationOthers has no row.
                 WriteScheduleDetailsWithoutMember("NoteSubsidiaryInformationFY12", "SubsidiariesAxis", XWriter, NoteSrNo1, strFactDecimals, "DetailsOfSubsidiariesTable", strFY, -1, "")
 
-                If dtSIO.Rows(0).Item("DetailsOfExemption") <> "" Then
+                If IIf(IsDBNull(dtSIO.Rows(0).Item("DetailsOfExemption")), "", dtSIO.Rows(0).Item("DetailsOfExemption")) <> "" Then
                     WriteTaxonomyElement(XWriter, NoteSrNo1, strFactDecimals, "DetailsIfExemptionIsGrantedForStatementUnderSection212", dtSIO.Rows(0).Item("DetailsOfExemption"), "", "")
                 End If
             End If
@@ -831,9 +830,9 @@ Partial Public Class frmGenerateInstanceDocument
                     WriteScheduleDetailsWithOneAxisAndMembers("Notes - Segments - DetailsOfPrimaryReportableSegmentsFY12", "EnterprisesPrimaryReportableSegmentsAxis", XWriter, NoteSrNo1, strFactDecimals, "DisclosureOfPrimaryReportableSegmentsTable", strPreviousYear, 0, "NatureOfPrimaryReportableSegment", False)
                 End If
 
-                WriteScheduleDetailsWithOneAxisAndMembers("Notes - Segments - DetailsOfSecondaryReportableSegmentsFY12", "EnterprisesSecondaryReportableSegmentsAxis", XWriter, NoteSrNo1, strFactDecimals, "DisclosureOfPrimaryReportableSegmentsTable", strFY, 0, "NatureOfSecondaryReportableSegment", False)
+                WriteScheduleDetailsWithOneAxisAndMembers("Notes - Segments - DetailsOfSecondaryReportableSegmentsFY12", "EnterprisesSecondaryReportableSegmentsAxis", XWriter, NoteSrNo1, strFactDecimals, "DisclosureOfSecondaryReportableSegmentsTable", strFY, 0, "NatureOfSecondaryReportableSegment", False)
                 If chkFirstYearOfFiling.Checked = False Then
-                    WriteScheduleDetailsWithOneAxisAndMembers("Notes - Segments - DetailsOfSecondaryReportableSegmentsFY12", "EnterprisesSecondaryReportableSegmentsAxis", XWriter, NoteSrNo1, strFactDecimals, "DisclosureOfPrimaryReportableSegmentsTable", strPreviousYear, 0, "NatureOfSecondaryReportableSegment", False)
+                    WriteScheduleDetailsWithOneAxisAndMembers("Notes - Segments - DetailsOfSecondaryReportableSegmentsFY12", "EnterprisesSecondaryReportableSegmentsAxis", XWriter, NoteSrNo1, strFactDecimals, "DisclosureOfSecondaryReportableSegmentsTable", strPreviousYear, 0, "NatureOfSecondaryReportableSegment", False)
                 End If
                 '------------------------------------------
                 'Details of Revenue from Customers
@@ -1187,8 +1186,12 @@ Partial Public Class frmGenerateInstanceDocument
         ' Close releases the file. Until then the saved document may be incomplete on disk.
         XWriter.Close()
         lblStatus.Text = "File Writing Completed"
-        ' This message appears even when errors were skipped earlier, because of the error
-        ' handling at the top.
         MsgBox("XBRL Instance Document for Balance Sheet Created Successfully", vbInformation)
+        Exit Sub
+ErrHandler:
+        If XWriter IsNot Nothing Then XWriter.Close()
+        Errors.LogError(Err.Description, "btnGenerateBalanceSheet_Click")
+        Resume L1
+L1:
     End Sub
 End Class
