@@ -153,6 +153,8 @@ Partial Public Class frmGenerateInstanceDocument
                     strSched = ""
                 Case "[400400] Disclosures - Directors report", "DirectorsReport"
                     strSched = "DisclosuresDirectorReport"
+                Case Else
+                    strSched = ""
             End Select
             If strSched <> "" Then
                 ' strSched is spliced in as a table name, so it must match an existing table
