@@ -439,6 +439,7 @@ Partial Public Class frmGenerateInstanceDocument
                                         End If
 
                                     End If
+                                    wbObj.Dispose()
 
                                 Case Else
                                     textWriter.WriteString(ReplaceSpecialCharacter(CStr(IIf(IsDBNull(dtTable.Rows(i)("CYAmount")), "", dtTable.Rows(i)("CYAmount")))))
@@ -468,7 +469,7 @@ Partial Public Class frmGenerateInstanceDocument
                                     ' consumed.
                                     GoTo NextRecord
                                 End If
-                                CreateContextReferenceCYPY("D", VB.Right(strPreviousYear, 4), textWriter)
+                                CreateContextReferenceCYPY("I", VB.Right(strPreviousYear, 4), textWriter)
                                 strValue = "I" & VB.Right(strPreviousYear, 4)
                             ElseIf (strOpenCloseElementName.EndsWith("-Closing")) Or (strOpenCloseElementName.EndsWith("-Carried to Balance Sheet")) Then
                                 CreateContextReferenceCYPY("I", VB.Right(strFY, 4), textWriter)
@@ -611,6 +612,7 @@ Partial Public Class frmGenerateInstanceDocument
                                             End If
 
                                         End If
+                                        wbObj.Dispose()
 
                                     Case Else
                                         textWriter.WriteString(ReplaceSpecialCharacter(CStr(IIf(IsDBNull(dtTable.Rows(i)("CYAmount")), "", dtTable.Rows(i)("CYAmount")))))
@@ -752,6 +754,7 @@ Partial Public Class frmGenerateInstanceDocument
                                         End If
 
                                     End If
+                                    wbObj.Dispose()
 
                                 Case "xbrli:booleanItemType"
                                     Dim strElse As String
@@ -1099,6 +1102,7 @@ Prefix:
                                             End If
 
                                         End If
+                                        wbObj.Dispose()
 
 
                                     Case Else
@@ -1241,6 +1245,7 @@ Prefix:
                                         End If
 
                                     End If
+                                    wbObj.Dispose()
 
 
                                 Case Else
@@ -1262,6 +1267,8 @@ Prefix:
             End If
 
 NextRecord:
+            If rtCY IsNot Nothing Then rtCY.Dispose()
+            If rtPY IsNot Nothing Then rtPY.Dispose()
         Next
 ExitSchedule:
         Exit Sub
