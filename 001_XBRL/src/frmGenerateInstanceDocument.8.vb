@@ -27,6 +27,7 @@ Partial Public Class frmGenerateInstanceDocument
         Dim strPeriod As String
         Dim strElement As String
         Dim strPrefix As String
+        Dim wbPendingBrowser As WebBrowser = Nothing
 
         ' The lengths 8, 8, 16 and 25 are the suffix lengths, hyphen included, so "X-Brought
         ' Forward" becomes "X". Only "-Opening" and "-Closing" later change the chosen instant.
@@ -154,6 +155,7 @@ Partial Public Class frmGenerateInstanceDocument
                         textWriter.WriteString(CDate(strCY).ToString("yyyy-MM-dd"))
                     Case "nonnum:textBlockItemType"
                         Dim wbWebBrowser As New WebBrowser
+                        wbPendingBrowser = wbWebBrowser
 
                         ' Text beginning with "{\" is loaded as RTF and anything else as plain
                         ' text. Either way, rDisclosure.Rtf then holds RTF for the converters.
@@ -194,6 +196,8 @@ Partial Public Class frmGenerateInstanceDocument
                                 textWriter.WriteString(CleanHtml(ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim))
                             End If
                         End If
+                        wbWebBrowser.Dispose()
+                        wbPendingBrowser = Nothing
                     Case "xbrli:booleanItemType"
                         ' After UCase, only "TRUE", "1", "YES" and "Y" count as true, in any
                         ' letter case. Every other value, empty included, is written as "false".
@@ -296,6 +300,7 @@ Partial Public Class frmGenerateInstanceDocument
                             textWriter.WriteString(CDate(strCY).ToString("yyyy-MM-dd"))
                         Case "nonnum:textBlockItemType"
                             Dim wbWebBrowser As New WebBrowser
+                            wbPendingBrowser = wbWebBrowser
                             If strCY.ToString.StartsWith("{\") = True Then
                                 rDisclosure.Rtf = strCY
                             Else
@@ -321,6 +326,7 @@ Partial Public Class frmGenerateInstanceDocument
                                     textWriter.WriteString(CleanHtml(ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim))
                                 End If
                             End If
+                            wbWebBrowser.Dispose()
                         Case "xbrli:booleanItemType"
                             Select Case UCase(strCY)
                                 Case "TRUE", "1", "YES", "Y", "True", "Yes"
@@ -407,6 +413,7 @@ Partial Public Class frmGenerateInstanceDocument
                                 textWriter.WriteString(CDate(strCY).ToString("yyyy-MM-dd"))
                             Case "nonnum:textBlockItemType"
                                 Dim wbWebBrowser As New WebBrowser
+                                wbPendingBrowser = wbWebBrowser
                                 If strCY.ToString.StartsWith("{\") = True Then
                                     rDisclosure.Rtf = strCY
                                 Else
@@ -434,6 +441,7 @@ Partial Public Class frmGenerateInstanceDocument
                                         textWriter.WriteString(CleanHtml(ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim))
                                     End If
                                 End If
+                                wbWebBrowser.Dispose()
                             Case "xbrli:booleanItemType"
                                 Select Case UCase(strCY)
                                     Case "TRUE", "1", "YES", "Y", "True", "Yes"
@@ -520,6 +528,7 @@ Partial Public Class frmGenerateInstanceDocument
                         textWriter.WriteString(CDate(strPY).ToString("yyyy-MM-dd"))
                     Case "nonnum:textBlockItemType"
                         Dim wbWebBrowser As New WebBrowser
+                        wbPendingBrowser = wbWebBrowser
 
                         If strPY.ToString.StartsWith("{\") = True Then
                             rDisclosure.Rtf = strPY
@@ -549,6 +558,7 @@ Partial Public Class frmGenerateInstanceDocument
                                 textWriter.WriteString(CleanHtml(ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim))
                             End If
                         End If
+                        wbWebBrowser.Dispose()
                     Case "xbrli:booleanItemType"
                         Select Case UCase(strPY)
                             Case "TRUE", "1", "YES", "Y", "True", "Yes"
@@ -632,6 +642,7 @@ Partial Public Class frmGenerateInstanceDocument
                                 textWriter.WriteString(CDate(strPY).ToString("yyyy-MM-dd"))
                             Case "nonnum:textBlockItemType"
                                 Dim wbWebBrowser As New WebBrowser
+                                wbPendingBrowser = wbWebBrowser
                                 ' The Boolean is compared through its text form, which selects RTF
                                 ' in the same cases as the other blocks.
                                 Dim blnValue As Boolean = strPY.ToString.StartsWith("{\")
@@ -660,6 +671,7 @@ Partial Public Class frmGenerateInstanceDocument
                                         textWriter.WriteString(CleanHtml(ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim))
                                     End If
                                 End If
+                                wbWebBrowser.Dispose()
                             Case "xbrli:booleanItemType"
                                 Select Case UCase(strPY)
                                     Case "TRUE", "1", "YES", "Y", "True", "Yes"
@@ -692,8 +704,13 @@ Partial Public Class frmGenerateInstanceDocument
                                 Call CreateContextReferenceCYPY("D", Right(strPreviousYear, 4), textWriter)
                                 strDuration = "D" & Right(strPreviousYear, 4)
                             ElseIf dtTaxonomy.Select("ElementName='" & strElement & "'")(0)("PeriodType") = "instant" Then
-                                Call CreateContextReferenceCYPY("I", Right(strPreviousYear, 4), textWriter)
-                                strDuration = "I" & Right(strPreviousYear, 4)
+                                If strElementName.EndsWith("-Opening") = True Then
+                                    Call CreateContextReferenceCYPY("I", Val(Right(strPreviousYear, 4) - 1).ToString, textWriter)
+                                    strDuration = "I" & Val(Right(strPreviousYear, 4) - 1).ToString
+                                Else
+                                    Call CreateContextReferenceCYPY("I", Right(strPreviousYear, 4), textWriter)
+                                    strDuration = "I" & Right(strPreviousYear, 4)
+                                End If
                             End If
 
                             textWriter.WriteStartElement(strPrefix & ":" & strElement)
@@ -732,6 +749,7 @@ Partial Public Class frmGenerateInstanceDocument
                                     textWriter.WriteString(CDate(strPY).ToString("yyyy-MM-dd"))
                                 Case "nonnum:textBlockItemType"
                                     Dim wbWebBrowser As New WebBrowser
+                                    wbPendingBrowser = wbWebBrowser
 
                                     If strPY.ToString.StartsWith("{\") = True Then
                                         rDisclosure.Rtf = strPY
@@ -758,6 +776,7 @@ Partial Public Class frmGenerateInstanceDocument
                                             textWriter.WriteString(CleanHtml(ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim))
                                         End If
                                     End If
+                                    wbWebBrowser.Dispose()
                                 Case "xbrli:booleanItemType"
                                     Select Case UCase(strPY)
                                         Case "TRUE", "1", "YES", "Y", "True", "Yes"
@@ -788,6 +807,7 @@ ErrorHandler:
         ' Closing the open element keeps the XML balanced, so later elements can still be written
         ' after a failed fact.
         If blnTaxonomyElement = True Then textWriter.WriteEndElement()
+        If wbPendingBrowser IsNot Nothing Then wbPendingBrowser.Dispose()
         ' The message reports the element name as passed in, suffix included, together with the
         ' error text.
         MsgBox("There is some problem in writing the Element" & strElementName & vbCrLf & "Error : " & Err.Description, MsgBoxStyle.Information)
