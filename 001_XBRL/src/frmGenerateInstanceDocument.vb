@@ -268,13 +268,16 @@ Partial Public Class frmGenerateInstanceDocument
     Friend WithEvents lblStatus As System.Windows.Forms.Label
 
     Private Sub btnMCAFileValidationUtility_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMCAFileValidationUtility.Click
-        ' A missing or failing executable is ignored here, so the click then does nothing visible.
-        On Error Resume Next
+        ' A missing or failing executable is reported to the user with the error message.
         ' The utility is expected beside this program's own executable, not on the search path.
         Dim pat As String = Application.StartupPath + "\" + "XBRLToolNew.exe"
         ' Shell starts the utility without waiting for it to close, so this form stays usable
         ' meanwhile.
-        Shell(pat, AppWinStyle.NormalFocus)
+        Try
+            Shell(pat, AppWinStyle.NormalFocus)
+        Catch ex As Exception
+            MsgBox("Unable to start the validation utility: " & ex.Message, MsgBoxStyle.Exclamation, Me.Text)
+        End Try
     End Sub
     Private Sub UpdateElementTaging()
 
