@@ -10,7 +10,7 @@ Imports Microsoft.Office.Interop.Excel
 Public Class frmIncomeStatementMain
 
     ''' <summary>
-    ''' Set by editor changes and footnote Ok/Clear. Schedule fill and Delete/Escape blanking do not
+    ''' Set by editor changes, Delete/Escape blanking and footnote Ok/Clear. Schedule fill does not
     ''' set it.
     ''' </summary>
     Dim blnDataChange As Boolean
@@ -32,9 +32,8 @@ Public Class frmIncomeStatementMain
                     frmNotesSubClassificationIncomeExpense.Show()
                     frmNotesSubClassificationIncomeExpense.BringToFront()
                 ' These are rows that btnFillFromSchedules reads from
-                ' AdditionalDetailsIncomeStatement. Row 35 is filled from the same table but is
-                ' not listed here.
-                Case 20, 32, 33
+                ' AdditionalDetailsIncomeStatement.
+                Case 20, 32, 33, 35
                     frmAdditionalDetIncomeTaxStmt.Show()
                     frmAdditionalDetIncomeTaxStmt.BringToFront()
             End Select
@@ -66,8 +65,8 @@ Public Class frmIncomeStatementMain
         ' LoadVerticleSpreadDetails and btnDelete.
         SaveVerticleSpreadDetails((sprIncomeStatement_Sheet1), "IncomeStatementMain")
 
-        ' The flag is cleared whatever blnSaved reports afterwards.
-        blnDataChange = False
+        ' The flag is cleared only when blnSaved reports that the data was saved.
+        If blnSaved Then blnDataChange = False
 
         If blnSaved Then
             MsgBox("Saved Successfully")
@@ -78,7 +77,8 @@ Public Class frmIncomeStatementMain
 ExitPart:
         Exit Sub
 ErrPart:
-        ' On error no message box is shown, so the failure is only in the log.
+        ' On error a message box is shown and the failure is logged.
+        MsgBox("Data Not Saved", MsgBoxStyle.Critical)
         LogError(Err.Description, "frmIncomeStatementMain _ btnSave_Click")
         Resume ExitPart
 
@@ -107,11 +107,15 @@ ErrPart:
     End Sub
 
     Private Sub frmIncomeStatementMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If blnDataChange Then
+        If blnDataChange And btnSave.Enabled Then
             If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", vbQuestion + vbYesNo) = vbYes Then
-                ' The FormClosingEventArgs is passed on as plain EventArgs. The close goes ahead
-                ' even if the save fails.
+                ' The FormClosingEventArgs is passed on as plain EventArgs. The close is
+                ' cancelled if the save fails.
                 btnSave_Click(sender, e) 'Save data
+                If blnDataChange Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
             End If
         End If
 
@@ -485,6 +489,7 @@ ErrPart:
 ExitPart:
         Exit Sub
 ErrPart:
+        MsgBox("Filling From Schedules was not completed", MsgBoxStyle.Critical)
         LogError(Err.Description, "frmIncomeStatementMain - btnFillFromSchedules_Click")
         Resume ExitPart
     End Sub
@@ -536,10 +541,10 @@ ErrPart:
         intCurrentCol = sprIncomeStatement_Sheet1.ActiveColumnIndex
         ' Blank the currently selected unlocked cell when Delete or Escape is pressed
         If e.KeyCode = Keys.Delete Or e.KeyCode = Keys.Escape Then
-            ' Only unlocked cells are blanked, so headings and formula totals are left alone. This
-            ' does not set blnDataChange.
+            ' Only unlocked cells are blanked, so headings and formula totals are left alone.
             If sprIncomeStatement_Sheet1.IsSelected((intLastRow), (intCurrentCol)) = True And sprIncomeStatement_Sheet1.Cells(intLastRow, intCurrentCol).Locked = False Then
                 sprIncomeStatement_Sheet1.Cells(intLastRow, intCurrentCol).ResetText()
+                blnDataChange = True
             End If
         End If
 
