@@ -94,6 +94,7 @@ TryAgain:
 
         strSqlConnection = strRegConnectionString
 
+        If cnTpXBRL IsNot Nothing Then cnTpXBRL.Close()
         cnTpXBRL = New SqlConnection(strSqlConnection)
         cnTpXBRL.Open()
         StrSql = "Select GetDate() "
@@ -206,7 +207,7 @@ ERR1:
         sqlCmdTPXBRL = Nothing
         Exit Sub
 ERR2:
-        If Err.Description.Substring(0, 7) = "Timeout" Then Resume TryAgain
+        If Err.Description.Substring(0, 7) = "Timeout" AndAlso MsgBox(Err.Description, MsgBoxStyle.RetryCancel) = MsgBoxResult.Retry Then Resume TryAgain
         Call LogError(Err.Description, "frmGalreRenMainForm_Load")
         Resume ERR1
     End Sub
