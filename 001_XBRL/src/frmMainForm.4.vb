@@ -109,7 +109,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub GalreRenXBRLUserGuideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GalreRenXBRLUserGuideToolStripMenuItem.Click, TaxProXBRLUserGuideToolStripMenuItem.Click
-        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE " & Application.StartupPath & "\GalreRen XBRL User Guide.pdf", AppWinStyle.MaximizedFocus)
+        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE """ & Application.StartupPath & "\GalreRen XBRL User Guide.pdf""", AppWinStyle.MaximizedFocus)
     End Sub
 
     ''' <summary>
@@ -139,7 +139,7 @@ Partial Public Class frmMainForm
         End If
     End Sub
     Private Sub GalreRenXBRLExcelTemplateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GalreRenXBRLExcelTemplateToolStripMenuItem.Click, TaxProXBRLExcelTemplateToolStripMenuItem.Click
-        Shell("EXPLORER.EXE " & Application.StartupPath & "\GalreRen XBRL Excel Templates.xls", AppWinStyle.MaximizedFocus)
+        Shell("EXPLORER.EXE """ & Application.StartupPath & "\GalreRen XBRL Excel Templates.xls""", AppWinStyle.MaximizedFocus)
     End Sub
     Private Sub ImportDataFromExcelTemplateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportDataFromExcelTemplateToolStripMenuItem.Click
         frmImportFromExcell.Show()
@@ -188,9 +188,8 @@ Partial Public Class frmMainForm
         End If
 
         ' The active MDI child's Tag holds its step number in the Next walk. A Tag of Nothing
-        ' compares equal to "" here, so an untagged child makes Next do nothing. An MDI child must
-        ' be active when Next is clicked, because ActiveMdiChild is read without a check.
-        If Me.ActiveMdiChild.Tag <> "" Then
+        ' compares equal to "" here, so an untagged child, or none, makes Next do nothing.
+        If Me.ActiveMdiChild IsNot Nothing AndAlso Me.ActiveMdiChild.Tag <> "" Then
             ' Val reads leading digits and gives 0 for non-numeric text. A Tag such as "abc"
             ' therefore falls through to Case Else and opens the balance sheet. A fractional value
             ' such as 7.5 also matches no case.
@@ -233,6 +232,7 @@ Partial Public Class frmMainForm
                     frmNotesSubclassification.Show()
                     frmNotesSubclassification.BringToFront()
                 Case 9
+                    frmNotesSubclassification.Close()
                     frmAddtInfoRegToBalSht.Show()
                     frmAddtInfoRegToBalSht.BringToFront()
                 Case 10
