@@ -31,7 +31,7 @@ Partial Public Class frmMainForm
 
         ' An empty Tag means the active child is not a numbered schedule, so no form is closed or
         ' opened.
-        If ActiveMdiChild.Tag <> "" Then
+        If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild.Tag <> "" Then
             ' Val reads only the leading number of the Tag. A non-numeric Tag gives 0, and 0 or
             ' anything above 43 falls to Case Else.
             Select Case Val(ActiveMdiChild.Tag)
@@ -74,6 +74,7 @@ Partial Public Class frmMainForm
                     frmNotesNonCurrentInvestment.Show()
                     frmNotesNonCurrentInvestment.BringToFront()
                 Case 9
+                    frmNotesSubclassification.Close()
                     frmNotesCurrentInvestment.Show()
                     frmNotesCurrentInvestment.BringToFront()
                 Case 10
@@ -259,31 +260,31 @@ Partial Public Class frmMainForm
 
     ''' <summary>
     ''' The form PDFs are expected in the application's startup folder. The path is appended to the
-    ''' browser command line as it stands.
+    ''' browser command line.
     ''' </summary>
     Private Sub Form23ACXBRLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Form23ACXBRLToolStripMenuItem.Click
         On Error Resume Next
-        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE " & Application.StartupPath & "\1103-Form23ACXbrl.pdf", AppWinStyle.MaximizedFocus)
+        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE """ & Application.StartupPath & "\1103-Form23ACXbrl.pdf""", AppWinStyle.MaximizedFocus)
     End Sub
 
     Private Sub Form23ACXBRLHelpDocumentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Form23ACXBRLHelpDocumentToolStripMenuItem.Click
         On Error Resume Next
-        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE " & Application.StartupPath & "\1103-Form23ACXbrl_help.pdf", AppWinStyle.MaximizedFocus)
+        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE """ & Application.StartupPath & "\1103-Form23ACXbrl_help.pdf""", AppWinStyle.MaximizedFocus)
     End Sub
 
     Private Sub Form23ACAXBRLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Form23ACAXBRLToolStripMenuItem.Click
         On Error Resume Next
-        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE " & Application.StartupPath & "\1104-Form23ACAXbrl.PDF", AppWinStyle.MaximizedFocus)
+        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE """ & Application.StartupPath & "\1104-Form23ACAXbrl.PDF""", AppWinStyle.MaximizedFocus)
     End Sub
 
     Private Sub Form23ACAXBRLHelpDocumentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Form23ACAXBRLHelpDocumentToolStripMenuItem.Click
         On Error Resume Next
-        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE " & Application.StartupPath & "\1104-Form23ACAXbrl_help.PDF", AppWinStyle.MaximizedFocus)
+        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE """ & Application.StartupPath & "\1104-Form23ACAXbrl_help.PDF""", AppWinStyle.MaximizedFocus)
     End Sub
 
     Private Sub StepsForEFilingXBRLInstanceDocumentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StepsForEFilingXBRLInstanceDocumentToolStripMenuItem.Click
         On Error Resume Next
-        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE " & Application.StartupPath & "\steps_efiling_XBRL_document.PDF", AppWinStyle.MaximizedFocus)
+        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE """ & Application.StartupPath & "\steps_efiling_XBRL_document.PDF""", AppWinStyle.MaximizedFocus)
     End Sub
 
     ''' <summary>
