@@ -38,12 +38,20 @@ Partial Public Class frmMainForm
         ' Chr(13) + Chr(10) puts the question on its own line. Any answer other than Yes changes
         ' nothing and falls through to Ext.
         If MsgBox("This will delete all present Master Index and Import Master from Previous Year XBRL S/w. Make sure previous year data is present." + Chr(13) + Chr(10) + "Do you want to continue", vbYesNo) = vbYes Then
+            ' The previous version's tables are read with the columns the inserts take before
+            ' anything is deleted, so a missing source database, table or column fails here and
+            ' the present master data stays.
+            StrSql = "Select [CompanyName] ,[CorporateID] ,[PAN] ,[CompanyAddrress] ,[City] ,[CompanyState] ,[Pincode],[TypeOfIndustry],[DateOfIncorporation],[EfilingID],[EfilingPassword] ,[CompanyType] ,[EmailID] From [GalreRen XBRL].[dbo].[CompanyInfo] Where 1 = 0"
+            CmdSql = New SqlCommand(StrSql, cnTpXBRL)
+            CmdSql.ExecuteScalar()
+            StrSql = "Select [CompanyID],[DIN] ,[FirstName] ,[MiddleName] ,[LastName],[FullName] ,[Designation],[DOB],[Qualification] From [GalreRen XBRL].[dbo].[Director Details] Where 1 = 0"
+            CmdSql = New SqlCommand(StrSql, cnTpXBRL)
+            CmdSql.ExecuteScalar()
             StrSql = "Delete From [GalreRen XBRL 2012].[dbo].[CompanyInfo]"
             ' ExecuteNonQuery throws unless cnTpXBRL is already open. Every StrSql assignment
             ' replaces the previous statement text.
             CmdSql = New SqlCommand(StrSql, cnTpXBRL)
-            ' Each Delete commits on its own before its Insert runs, and nothing wraps the four
-            ' statements. If an Insert fails, its 2012 table stays empty and control jumps to L1.
+            ' Each Delete commits on its own before its Insert runs.
             CmdSql.ExecuteNonQuery()
             ' This copies from [GalreRen XBRL] into [GalreRen XBRL 2012] in one server-side
             ' statement, so both databases must be reachable through cnTpXBRL. The column list
@@ -238,22 +246,22 @@ L1:
         On Error Resume Next
         ' The PDF is looked for next to the running executable. A missing file is reported by the
         ' browser, not by this code.
-        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE " + Windows.Forms.Application.StartupPath + "\1142-FormIXBRL.pdf", vbMaximizedFocus)
+        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE """ + Windows.Forms.Application.StartupPath + "\1142-FormIXBRL.pdf""", vbMaximizedFocus)
     End Sub
 
     Private Sub FormIXBRLHelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FormIXBRLHelpToolStripMenuItem.Click
         On Error Resume Next
-        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE " + Windows.Forms.Application.StartupPath + "\1142-FormIXBRL_help.pdf", vbMaximizedFocus)
+        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE """ + Windows.Forms.Application.StartupPath + "\1142-FormIXBRL_help.pdf""", vbMaximizedFocus)
     End Sub
 
     Private Sub FormToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FormToolStripMenuItem.Click
         On Error Resume Next
-        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE " + Windows.Forms.Application.StartupPath + "\1143-FormAXBRL.pdf", vbMaximizedFocus)
+        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE """ + Windows.Forms.Application.StartupPath + "\1143-FormAXBRL.pdf""", vbMaximizedFocus)
     End Sub
 
     Private Sub FormAXBRLHelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FormAXBRLHelpToolStripMenuItem.Click
         On Error Resume Next
-        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE " + Windows.Forms.Application.StartupPath + "\1143-FormAXBRL_help.pdf", vbMaximizedFocus)
+        Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE """ + Windows.Forms.Application.StartupPath + "\1143-FormAXBRL_help.pdf""", vbMaximizedFocus)
     End Sub
 
     Private Sub FindAuditorNameFromMemberShipNoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindAuditorNameFromMemberShipNoToolStripMenuItem.Click
