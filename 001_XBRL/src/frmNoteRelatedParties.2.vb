@@ -298,10 +298,9 @@ Err_Handler:
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
 
         If Me.ActiveControl.Equals(sprRelatedParty) = True Then
-            sprRelatedParty_Sheet1.ActiveRow.Remove()
             lblRowID.Text = sprRelatedParty_Sheet1.ActiveRowIndex
-            ' RelatedID comes from the active row index read after the removal, and the grid row
-            ' is already gone whatever the answer to the prompt is.
+            ' RelatedID comes from the active row index read before the removal, and the grid row
+            ' is removed only after a Yes to the prompt and a successful delete.
             DeleteTableDetailsRowWise(sprTransactionDetails_Sheet1, DiscloserFY, "NotesDetailsOfRelatedPartyTransactionFY12", 1)
         ElseIf Me.ActiveControl.Equals(sprTransactionDetails) = True Then
             ' Transaction rows are removed from the grid only; nothing is deleted in the database
@@ -311,8 +310,9 @@ Err_Handler:
     End Sub
 
     ''' <summary>
-    ''' Same delete as DeleteTableDetails1 but leaves the grid untouched; a No answer deletes
-    ''' nothing.
+    ''' Same delete as DeleteTableDetails1 but, instead of clearing the grid, moves the later
+    ''' parties' transactions up one row index and removes the active party row after the delete;
+    ''' a No answer deletes nothing.
     ''' </summary>
     Private Sub DeleteTableDetailsRowWise(ByRef Spread As FarPoint.Win.Spread.SheetView, ByVal FY As String, ByVal TableNameToDelete As String, Optional ByVal StartColumn As Integer = 0)
         On Error GoTo Err_Handler
@@ -327,7 +327,18 @@ Err_Handler:
             cmdUpdate.Parameters.AddWithValue("@FY", If(strFY, ""))
             cmdUpdate.Parameters.AddWithValue("@RelatedID", lblRowID.Text)
             cmdUpdate.ExecuteNonQuery()
+            ' The parties below move up one row, and their transactions move with them to the
+            ' row index one lower.
+            StrSql = "Update [" & TableNameToDelete & "] Set RelatedID = CAST(RelatedID AS int) - 1 Where CompanyID = @CompanyID And YearDetail = @YearDetail And FY = @FY And ReportType = @ReportType And CAST(RelatedID AS int) > @RelatedID"
+            cmdUpdate = New SqlClient.SqlCommand(StrSql, cnTpXBRL)
+            cmdUpdate.Parameters.AddWithValue("@CompanyID", intCompanyID)
+            cmdUpdate.Parameters.AddWithValue("@YearDetail", If(FY, ""))
+            cmdUpdate.Parameters.AddWithValue("@FY", If(strFY, ""))
+            cmdUpdate.Parameters.AddWithValue("@ReportType", intNatureOfReport)
+            cmdUpdate.Parameters.AddWithValue("@RelatedID", Val(lblRowID.Text))
+            cmdUpdate.ExecuteNonQuery()
             cmdUpdate = Nothing
+            sprRelatedParty_Sheet1.ActiveRow.Remove()
         End If
 Exit_Handler:
         Exit Sub
