@@ -31,9 +31,9 @@ Partial Public Class frmNoteRelatedParties
             btnsubmit_Click(sender, e)
         Else
             TPXBRL.SaveVerticleSpreadDetails(sprNotes_Sheet1, "NotesRelatedParty")
-            ' The change flag is cleared even when the save failed, so closing the form will not
-            ' prompt again.
-            blnDataChange = False
+            ' The change flag is cleared only when the save succeeded, so closing the form will
+            ' prompt again after a failed save.
+            If blnSaved = True Then blnDataChange = False
             If blnSaved = True Then
                 MsgBox("Saved Successfully")
             Else
@@ -76,7 +76,12 @@ L1:
             cnTpXBRL.Open()
         End If
         ' Saving replaces rather than appends. Every stored row for this company, year detail, FY,
-        ' related ID and report type is deleted first, then the grid is written back in full.
+        ' related ID and report type is deleted first, then the grid is written back in full; the
+        ' delete and the inserts run in one transaction that L1 rolls back.
+        Dim blnInTransaction As Boolean = False
+        Dim cmdTransaction As New SqlCommand("BEGIN TRANSACTION", cnTpXBRL)
+        cmdTransaction.ExecuteNonQuery()
+        blnInTransaction = True
         TPXBRL.StrSql = "Delete From " & TableNameToSave & " Where CompanyID =" & intCompanyID.ToString & " And YearDetail = @YearDetail And FY = @FY And RelatedID = @RelatedID And ReportType = " & intNatureOfReport.ToString
         Dim updateCom As New SqlCommand(TPXBRL.StrSql, cnTpXBRL)
         updateCom.Parameters.AddWithValue("@YearDetail", If(FYDetail, ""))
@@ -123,12 +128,20 @@ L1:
         ' command. All rows here are new, so Update issues only inserts.
         cb = New SqlCommandBuilder(da)
         da.Update(dt)
+        cmdTransaction.CommandText = "COMMIT TRANSACTION"
+        cmdTransaction.ExecuteNonQuery()
+        blnInTransaction = False
         ' This is reached only if every step succeeds. Any error jumps to L1 and leaves blnSaved
         ' False, which is the flag the callers check.
         blnSaved = True
 L0:
         Exit Sub
 L1:
+        If blnInTransaction = True And cnTpXBRL.State = ConnectionState.Open Then
+            blnInTransaction = False
+            cmdTransaction.CommandText = "ROLLBACK TRANSACTION"
+            cmdTransaction.ExecuteNonQuery()
+        End If
         LogError(Err.Description, "frmNoteRelatedParties - SaveHoriZontalSpreadDetails")
         Resume L0
     End Sub
@@ -219,7 +232,7 @@ L1:
     End Sub
 
     Private Sub frmNoteRelatedParties_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If blnDataChange = True Then
+        If blnDataChange = True AndAlso btnSave.Enabled Then
             If MsgBox("Do you want to Save the Changes Made in " + Me.Text + "?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                 btnSave_Click(sender, e)
             End If
@@ -298,6 +311,8 @@ L0:
         Exit Sub
 L1:
         LogError(Err.Description, "frmNoteRelatedParties_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume L0
     End Sub
 
