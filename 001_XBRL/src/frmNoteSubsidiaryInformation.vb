@@ -56,7 +56,12 @@ Public Class frmNoteSubsidiaryInformation
 
         ' Save replaces the whole set for this company and year. The delete runs first, so the
         ' following select returns an empty table and Update sends only inserts. Errors jump to
-        ' L1, which logs and leaves; steps already run are not undone.
+        ' L1, which logs and leaves; the deletes and inserts of both tables run in one
+        ' transaction that L1 rolls back.
+        Dim blnInTransaction As Boolean = False
+        Dim cmdTransaction As SqlCommand = New SqlCommand("BEGIN TRANSACTION", cnTpXBRL)
+        cmdTransaction.ExecuteNonQuery()
+        blnInTransaction = True
         StrSql = "Delete From [NoteSubsidiaryInformationFY12] Where CompanyID = @CompanyID And FY = @FY"
 
         Dim cmdDeleteTPXBRL_Txn As SqlCommand = New SqlCommand(StrSql, cnTpXBRL)
@@ -183,6 +188,9 @@ Public Class frmNoteSubsidiaryInformation
         cbNotesSubsidiaryInformationOthers = New SqlCommandBuilder
         cbNotesSubsidiaryInformationOthers = New SqlCommandBuilder(daNotesSubsidiaryInformationOthers)
         daNotesSubsidiaryInformationOthers.Update(dtNotesSubsidiaryInformationOthers)
+        cmdTransaction.CommandText = "COMMIT TRANSACTION"
+        cmdTransaction.ExecuteNonQuery()
+        blnInTransaction = False
 
         ' Cleared only after both tables are written, so a save that fails part-way still prompts
         ' on close.
@@ -192,6 +200,11 @@ Public Class frmNoteSubsidiaryInformation
 L0:
         Exit Sub
 L1:
+        If blnInTransaction = True And cnTpXBRL.State = ConnectionState.Open Then
+            blnInTransaction = False
+            cmdTransaction.CommandText = "ROLLBACK TRANSACTION"
+            cmdTransaction.ExecuteNonQuery()
+        End If
         LogError(Err.Description, "frmSubsidiaryInformation _ btnSave")
         Resume L0
     End Sub
@@ -308,7 +321,7 @@ L1:
     End Sub
     Private Sub frmNoteSubsidiaryInformation_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         'When user clicks on close button in the form, then the user is asked for saving the data (if there are changes in the data.)
-        If blnDataChange = True Then
+        If blnDataChange = True AndAlso btnSave.Enabled Then
             ' Only grid edits set blnDataChange. Changes made only in the combo box, the text
             ' boxes or the guarantee panel close without this prompt.
             If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
@@ -356,6 +369,8 @@ L0:
         Exit Sub
 L1:
         LogError(Err.Description, "frmSubsidiaryInformation _ frmSubsidiaryInformation_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume L0
     End Sub
     Private Sub btnPreviewPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreviewPrint.Click
@@ -415,7 +430,7 @@ L1:
 
             RtxtDiscloser.Text = ""
             ' True limits the clear to data, so column cell types and formatting stay in place.
-            sprSubsidiary_Sheet1.ClearRange(0, 0, sprSubsidiary_Sheet1.RowCount - 1, sprSubsidiary_Sheet1.ColumnCount - 1, True)
+            sprSubsidiary_Sheet1.ClearRange(0, 0, sprSubsidiary_Sheet1.RowCount, sprSubsidiary_Sheet1.ColumnCount, True)
             ClearSpread(sprGurantee_Sheet1, 0)
             MsgBox("Data Deleted Successfully", MsgBoxStyle.Information)
             lblFillFrom.Visible = False
@@ -490,6 +505,11 @@ L1:
         End If
 
         Dim lngRows As Integer
+        ' The delete and the inserts run in one transaction that L1 rolls back.
+        Dim blnInTransaction As Boolean = False
+        Dim cmdTransaction As SqlCommand = New SqlCommand("BEGIN TRANSACTION", cnTpXBRL)
+        cmdTransaction.ExecuteNonQuery()
+        blnInTransaction = True
 
         If grpGurantee.Text = "Guarantee given for loans borrowed by subsidiary" Then
 
@@ -575,6 +595,9 @@ L1:
         cmbGurantee = New SqlCommandBuilder
         cmbGurantee = New SqlCommandBuilder(daGurantee)
         daGurantee.Update(dtGurantee)
+        cmdTransaction.CommandText = "COMMIT TRANSACTION"
+        cmdTransaction.ExecuteNonQuery()
+        blnInTransaction = False
 
         MsgBox("Saved Successfully")
 L0:
@@ -582,6 +605,11 @@ L0:
         grpGurantee.Visible = False
         Exit Sub
 L1:
+        If blnInTransaction = True And cnTpXBRL.State = ConnectionState.Open Then
+            blnInTransaction = False
+            cmdTransaction.CommandText = "ROLLBACK TRANSACTION"
+            cmdTransaction.ExecuteNonQuery()
+        End If
         LogError(Err.Description, "frmNoteSubsidiaryInformation _ btnSaveGurantee_Click")
         Resume L0
     End Sub
@@ -669,8 +697,20 @@ L1:
     End Sub
 
     Private Sub btnDeleteGurantee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteGurantee.Click
-        DeleteTableDetails(sprGurantee_Sheet1, strFY, "NotesSubsidiaryInformation-GuaranteeGivenForLoansBorrowedBySubsidiary", 0)
+        If grpGurantee.Text = "Guarantee by subsidiary for loans borrowed by company" Then
+            DeleteTableDetails(sprGurantee_Sheet1, strFY, "NotesSubsidiaryInformation-GuaranteeBySubsidiaryForLoansBorrowedByCompany", 0)
+        Else
+            DeleteTableDetails(sprGurantee_Sheet1, strFY, "NotesSubsidiaryInformation-GuaranteeGivenForLoansBorrowedBySubsidiary", 0)
+        End If
     End Sub
+
+    Private Function CountSubsidiaryRows() As Integer
+        Dim intCount As Integer = 0
+        For intRow As Integer = 0 To sprSubsidiary_Sheet1.NonEmptyRowCount - 1
+            If sprSubsidiary_Sheet1.Cells(intRow, 0).Text <> "" Then intCount = intCount + 1
+        Next
+        Return intCount
+    End Function
 
     Private Sub btnValidateData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnValidateData.Click
         ' frmValidation is closed here and shown again below. ValidationRow is shared across
@@ -678,7 +718,7 @@ L1:
         frmValidation.Close()
 
         If Trim(cboSubsidary.Text) = "Yes" Then
-            If sprSubsidiary_Sheet1.NonEmptyRowCount = 0 Then
+            If CountSubsidiaryRows() = 0 Then
                 If ValidationRow > frmValidation.sprvalidation_Sheet1.RowCount - 1 Then
                     frmValidation.sprvalidation_Sheet1.RowCount = frmValidation.sprvalidation_Sheet1.RowCount + 1
                 End If
@@ -689,12 +729,12 @@ L1:
                 ValidationRow = ValidationRow + 1
             End If
         ElseIf Trim(cboSubsidary.Text) = "No" Then
-            If sprSubsidiary_Sheet1.NonEmptyRowCount > 0 Then
+            If CountSubsidiaryRows() > 0 Then
                 If ValidationRow > frmValidation.sprvalidation_Sheet1.RowCount - 1 Then
                     frmValidation.sprvalidation_Sheet1.RowCount = frmValidation.sprvalidation_Sheet1.RowCount + 1
                 End If
                 frmValidation.sprvalidation_Sheet1.Cells(ValidationRow, 0).Text = "Details Of Subsidiaries"
-                frmValidation.sprvalidation_Sheet1.Cells(ValidationRow, 1).Text = "Details of atleast one subsidiary shall be mandatory if yes is selected in field 'WhetherCompanyHasSubsidiaryCompanies'."
+                frmValidation.sprvalidation_Sheet1.Cells(ValidationRow, 1).Text = "Subsidiary details can be entered only if yes is selected in field 'WhetherCompanyHasSubsidiaryCompanies'."
                 frmValidation.sprvalidation_Sheet1.Cells(ValidationRow, 2).Text = strFY
                 frmValidation.sprvalidation_Sheet1.Rows(ValidationRow).Height = frmValidation.sprvalidation_Sheet1.Rows(ValidationRow).GetPreferredHeight
                 ValidationRow = ValidationRow + 1
