@@ -21,8 +21,8 @@ Partial Public Class frmNotesInvestmentsinointentures
         On Error GoTo ErrHandler
 
         TPXBRL.SaveVerticleSpreadDetails(sprNotes_Sheet1, "NotesFinancialReportingofInterestsinJointVenturesFY12")
-        blnDataChange = False
         If TPXBRL.blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data Not Saved")
@@ -57,7 +57,7 @@ ErrHandler:
         Resume Handler
     End Sub
     Private Sub frmNotesInvestmentsinointentures_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If blnDataChange = True Then
+        If blnDataChange = True AndAlso btnSave.Enabled Then
             ' Choosing No discards the edits. The close is never cancelled here.
             If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 btnSave_Click(sender, e)
@@ -152,6 +152,8 @@ Handler:
         Exit Sub
 ErrHandler:
         LogError(Err.Description, "frmInvestmentsinointentures_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Handler
     End Sub
     Private Sub btnPreviewPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreviewPrint.Click
