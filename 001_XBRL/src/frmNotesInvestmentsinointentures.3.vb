@@ -101,15 +101,16 @@ ErrHand:
         ' that year, so nothing opens.
         If Trim(sprNotes_Sheet1.Cells(1, e.Column).Text) = "No" Then Exit Sub
         ' Column 1 is the current year and column 2 the previous year.
+        Dim strOldFY As String = DiscloserFY
         Select Case e.Column
             Case 1
                 DiscloserFY = strFY
             Case 2
                 DiscloserFY = strPreviousYear
         End Select
-        ' Sizing and loading happen only when the panel is shown; while it is open, the grid is
-        ' not reloaded.
-        If grpDiscloser.Visible = False Then
+        ' Sizing and loading happen when the panel is shown or the year changes; while it is open
+        ' on the same year, the grid is not reloaded.
+        If grpDiscloser.Visible = False Or strOldFY <> DiscloserFY Then
             grpDiscloser.Visible = True
             grpDiscloser.BringToFront()
             ' For example, a main form 1000 wide gives a panel 980 wide and a grid 940 wide.
@@ -181,7 +182,7 @@ ErrHand:
                 frmDisclosure.Show()
                 frmDisclosure.BringToFront()
                 frmDisclosure.Text = " Disclosure : " & Text & " For F.Y. " & strPreviousYear
-                frmDisclosure.rtxtDisclosure.Rtf = sprNotes_Sheet1.Cells(sprNotes_Sheet1.ActiveRowIndex, 2).Value
+                frmDisclosure.rtxtDisclosure.Text = sprNotes_Sheet1.Cells(sprNotes_Sheet1.ActiveRowIndex, 2).Text
             End If
         End If
     End Sub
