@@ -213,7 +213,7 @@ Partial Class frmNotesReservesAndSurplus
         Me.sprStatemetofChangesInReserves_Sheet1.Columns.Get(2).Tag = "ProfitLossForPeriod"
         Me.sprStatemetofChangesInReserves_Sheet1.Columns.Get(2).Width = 120.0!
         NumberCellType35.DecimalPlaces = 2
-        NumberCellType35.MaximumValue = 9999999999999.99R
+        NumberCellType35.MaximumValue = 99999999999999.0R
         NumberCellType35.MinimumValue = -99999999999999.0R
         Me.sprStatemetofChangesInReserves_Sheet1.Columns.Get(3).CellType = NumberCellType35
         Me.sprStatemetofChangesInReserves_Sheet1.Columns.Get(3).Label = "Other additions to reserves"
