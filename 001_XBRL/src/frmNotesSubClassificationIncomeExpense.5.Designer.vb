@@ -282,6 +282,7 @@ Partial Public Class frmNotesSubClassificationIncomeExpense
         Me.sprNotes_Sheet1.Cells.Get(141, 1).CellType = NumberCellType15
         Me.sprNotes_Sheet1.Cells.Get(141, 1).Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
         Me.sprNotes_Sheet1.Cells.Get(141, 1).Formula = "SUM(R[-5]C:R[-1]C)"
+        Me.sprNotes_Sheet1.Cells.Get(141, 1).Locked = True
         Me.sprNotes_Sheet1.Cells.Get(141, 1).TabStop = False
         Me.sprNotes_Sheet1.Cells.Get(141, 1).Value = 0
         Me.sprNotes_Sheet1.Cells.Get(141, 2).BackColor = System.Drawing.Color.FromArgb(CType(CType(195, Byte), Integer), CType(CType(225, Byte), Integer), CType(CType(255, Byte), Integer))
@@ -291,6 +292,7 @@ Partial Public Class frmNotesSubClassificationIncomeExpense
         Me.sprNotes_Sheet1.Cells.Get(141, 2).CellType = NumberCellType16
         Me.sprNotes_Sheet1.Cells.Get(141, 2).Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
         Me.sprNotes_Sheet1.Cells.Get(141, 2).Formula = "SUM(R[-5]C:R[-1]C)"
+        Me.sprNotes_Sheet1.Cells.Get(141, 2).Locked = True
         Me.sprNotes_Sheet1.Cells.Get(141, 2).TabStop = False
         Me.sprNotes_Sheet1.Cells.Get(141, 2).Value = 0
         Me.sprNotes_Sheet1.Cells.Get(142, 0).BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
