@@ -52,8 +52,8 @@ Partial Public Class frmStmtOfCashFlowDirectMethod
 
 
         SaveVerticleSpreadDetails(sprStmtOfCashFlowDirtMethod_Sheet1, "CashFlowDirectMethod")
-        ' Cleared whether or not blnSaved reports success, so closing will not ask again.
-        blnDataChange = False
+        ' Cleared only when blnSaved reports success, so closing asks again after a failed save.
+        If blnSaved = True Then blnDataChange = False
 
         ' The message reflects blnSaved as it stands after the save call.
         If blnSaved = True Then
@@ -100,7 +100,7 @@ Err_Handler:
     Private Sub frmStmtOfCashFlowDirectMethod_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         'On closing of the form, ask user if he wants to save'
-        If blnDataChange = True Then
+        If blnDataChange = True And btnSave.Enabled Then
             If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Call btnSave_Click(sender, e)
             End If
@@ -309,6 +309,7 @@ Err_Handler:
             ' their values.
             If sprStmtOfCashFlowDirtMethod_Sheet1.IsSelected(Row, Column) = True And sprStmtOfCashFlowDirtMethod_Sheet1.Cells(Row, Column).Locked = False Then
                 sprStmtOfCashFlowDirtMethod_Sheet1.Cells(Row, Column).ResetText()
+                blnDataChange = True
             End If
         End If
     End Sub
