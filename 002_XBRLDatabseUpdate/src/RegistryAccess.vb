@@ -41,14 +41,14 @@ Module RegistryAccess
         End Try
     End Function
     ''' <summary>
-    ''' Same as GetKeyValue but under the local machine; CreateSubKey asks for write access there,
-    ''' and only a NullReferenceException is caught.
+    ''' Same as GetKeyValue but under the local machine; the key is opened read-only and is not
+    ''' created, and only a NullReferenceException is caught.
     ''' </summary>
     Function GetKeyValueHKLU(ByVal KeyName As String, ByVal SubKeyEntry As String) As String
         Dim regKey As Microsoft.Win32.RegistryKey
         Try
             'Open the subkey in Local Machine 
-            regKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(KeyName)
+            regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(KeyName)
             'Return key's value 
             GetKeyValueHKLU = regKey.GetValue(SubKeyEntry, "").ToString
         Catch ex As NullReferenceException
