@@ -12,6 +12,9 @@ Public Class SessionDatabase
     Private BrowseMode As Boolean
     Private NoCount As Boolean
     Private ReadOnly Attached As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+    ''' <summary>Descriptor of the open transaction (SqlConnection.BeginTransaction); 0 when none.</summary>
+    Private TransactionId As Long
+    Private LastTransactionId As Long
 
     Sub New(name As String)
         Me.Name = name
@@ -58,6 +61,23 @@ Public Class SessionDatabase
         BrowseMode = False
         NoCount = False
     End Sub
+
+    ''' <summary>Begins the session's transaction; returns its descriptor.</summary>
+    Public Function BeginTransaction() As Long
+        Run("BEGIN")
+        LastTransactionId += 1
+        TransactionId = LastTransactionId
+        Return TransactionId
+    End Function
+
+    ''' <summary>Commits or rolls back the open transaction; returns its descriptor (0 when none was open).</summary>
+    Public Function EndTransaction(commit As Boolean) As Long
+        Dim id = TransactionId
+        If id = 0 Then Return 0
+        Run(If(commit, "COMMIT", "ROLLBACK"))
+        TransactionId = 0
+        Return id
+    End Function
 
     Public Sub Close()
         Connection.Close()

@@ -1,9 +1,9 @@
 ' Stand-in for Microsoft SQL Server: one client connection. Reads the TDS messages SqlClient sends
-' (PRELOGIN, LOGIN7, SQL batch, RPC sp_executesql, ATTENTION) and answers them; its statements run
-' one after another on the connection's own SessionDatabase.
+' (PRELOGIN, LOGIN7, SQL batch, RPC sp_executesql, ATTENTION, transaction manager) and answers
+' them; its statements run one after another on the connection's own SessionDatabase.
 
 Public Class TdsSession
-    Private Const PreLogin As Byte = &H12, Login7 As Byte = &H10, SqlBatch As Byte = &H1, Rpc As Byte = &H3, Attention As Byte = &H6
+    Private Const PreLogin As Byte = &H12, Login7 As Byte = &H10, SqlBatch As Byte = &H1, Rpc As Byte = &H3, Attention As Byte = &H6, TransactionManager As Byte = &HE
     Private Const Reply As Byte = &H4
 
     Private ReadOnly Client As TcpClient
@@ -25,11 +25,14 @@ Public Class TdsSession
                 If message Is Nothing Then Exit Do
                 ' a pooled connection handed out again starts with its session options reset
                 If (status And &H18) <> 0 AndAlso Database IsNot Nothing Then Database.ResetOptions()
+                ' and, unless it keeps its transaction (RESETCONNECTIONSKIPTRAN), with none open
+                If (status And &H8) <> 0 AndAlso Database IsNot Nothing Then Database.EndTransaction(False)
                 Select Case type
                     Case PreLogin : AnswerPreLogin()
                     Case Login7 : AnswerLogin(message)
                     Case SqlBatch : AnswerBatch(message)
                     Case Rpc : AnswerRpc(message)
+                    Case TransactionManager : AnswerTransaction(message)
                     Case Attention
                         Dim w As New TdsWriter
                         w.Done(TdsWriter.TokenDone, TdsWriter.DoneAttention, 0, 0)
@@ -144,6 +147,27 @@ Public Class TdsSession
         Dim text = Encoding.Unicode.GetString(message, start, message.Length - start)
         Dim w As New TdsWriter
         Database.ExecuteBatch(text, New Dictionary(Of String, RpcParameter), w, False)
+        Send(w.ToArray)
+    End Sub
+
+    ''' <summary>Transaction manager request of SqlConnection.BeginTransaction (5), SqlTransaction.Commit (7)
+    ''' and .Rollback (8), answered with the ENVCHANGE of the transaction's descriptor.</summary>
+    Private Sub AnswerTransaction(message As Byte())
+        Dim request As Integer = BitConverter.ToUInt16(message, AllHeadersLength(message))
+        Dim w As New TdsWriter
+        Try
+            Select Case request
+                Case 5 : w.EnvChangeTransaction(8, Database.BeginTransaction(), 0)
+                Case 7 : w.EnvChangeTransaction(9, 0, Database.EndTransaction(True))
+                Case 8 : w.EnvChangeTransaction(10, 0, Database.EndTransaction(False))
+                Case Else : Throw New NotSupportedException("Transaction manager request " & request & " is not supported by the SQL Server stand-in.")
+            End Select
+            w.Done(TdsWriter.TokenDone, TdsWriter.DoneFinal, 0, 0)
+        Catch ex As Exception
+            Program.Log("Rejected transaction manager request " & request & ": " & ex.Message)
+            w.ErrorMessage(50000, ex.Message)
+            w.Done(TdsWriter.TokenDone, TdsWriter.DoneError, 0, 0)
+        End Try
         Send(w.ToArray)
     End Sub
 

@@ -81,6 +81,17 @@ Public Class TdsWriter
         Token(&HE3, body)
     End Sub
 
+    ''' <summary>ENVCHANGE of a transaction (8 begun, 9 committed, 10 rolled back): the new and the old
+    ''' descriptor as B_VARBYTE, 0 for none.</summary>
+    Public Sub EnvChangeTransaction(type As Integer, newDescriptor As Long, oldDescriptor As Long)
+        Dim body As New TdsWriter
+        body.B(type)
+        For Each descriptor In {newDescriptor, oldDescriptor}
+            If descriptor = 0 Then body.B(0) Else body.B(8) : body.I64(descriptor)
+        Next
+        Token(&HE3, body)
+    End Sub
+
     Public Sub EnvChangeCollation()
         Dim body As New TdsWriter
         body.B(7) : body.B(Collation.Length) : body.Bytes(Collation) : body.B(0)
