@@ -38,7 +38,7 @@ Public Class ExistingFormsTests
     ''' Runs a step that ends in message boxes and answers each of them with answer, as the user
     ''' would; returns how many there were.
     ''' </summary>
-    Private Shared Function Answering(ByVal stepToRun As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As Integer
+    Friend Shared Function Answering(ByVal stepToRun As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As Integer
         Dim intBoxes As Integer = 0
         Using tmrAnswer As New Timer With {.Interval = 50}
             AddHandler tmrAnswer.Tick, Sub()
@@ -150,6 +150,30 @@ Public Class ExistingFormsTests
 
         Dim frmAgain As XBRL.FrmDisclosuresAuditorsReport = Opened(New XBRL.FrmDisclosuresAuditorsReport)
         Assert.Equal("Emphasis of matter on going concern", frmAgain.rtxtDisclosure.Text.Trim)
+        Answering(AddressOf frmAgain.Close, DialogResult.No)
+    End Sub
+
+    <Fact>
+    Public Sub AuditorsReportOpenOnAnotherComputerIsNotSavedOnClose()
+        Dim frmAuditors As XBRL.FrmDisclosuresAuditorsReport = Opened(New XBRL.FrmDisclosuresAuditorsReport)
+        frmAuditors.rtxtDisclosure.Text = "Unmodified opinion"
+        Assert.Equal(1, Answering(AddressOf frmAuditors.btnSave.PerformClick))
+        Answering(AddressOf frmAuditors.Close, DialogResult.No)
+
+        ' Opened while another computer has the form open: view-only. Text typed here and a Yes to
+        ' every question on closing leave that computer's data as it is.
+        Dim cmdLock As New SqlCommand("Insert Into ManageXBRLForms (CompanyID, ComputerName, FormName, FormDescription) Values (3, 'ACCOUNTS-PC2', 'FrmDisclosuresAuditorsReport', 'Auditors report')", XBRL.TPXBRL.cnTpXBRL)
+        cmdLock.ExecuteNonQuery()
+        Dim frmViewOnly As XBRL.FrmDisclosuresAuditorsReport = Opened(New XBRL.FrmDisclosuresAuditorsReport)
+        cmdLock.CommandText = "Delete From ManageXBRLForms Where ComputerName = 'ACCOUNTS-PC2'"
+        cmdLock.ExecuteNonQuery()
+        Assert.False(frmViewOnly.btnSave.Enabled)
+        frmViewOnly.rtxtDisclosure.Focus()
+        frmViewOnly.rtxtDisclosure.Text = "Qualified opinion"
+        Assert.Equal(0, Answering(AddressOf frmViewOnly.Close, DialogResult.Yes))
+
+        Dim frmAgain As XBRL.FrmDisclosuresAuditorsReport = Opened(New XBRL.FrmDisclosuresAuditorsReport)
+        Assert.Equal("Unmodified opinion", frmAgain.rtxtDisclosure.Text.Trim)
         Answering(AddressOf frmAgain.Close, DialogResult.No)
     End Sub
 End Class
