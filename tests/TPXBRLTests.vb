@@ -278,6 +278,50 @@ Public Class TPXBRLTests
     End Sub
 
     <Fact>
+    Public Sub DirectorsReportSavedHereIsNotSavedOverWhereItIsOpenOnAnotherComputer()
+        XBRL.TPXBRL.LoadMandatoryElement()
+        Dim frm As New XBRL.FrmDisclosuresDirectorsReport
+        Press(frm, "FrmDisclosuresDirectorsReport_Load", frm)
+        frm.sprDisclosure_Sheet1.Cells(1, 1).Text = "The company did well."
+        Assert.Equal(1, ExistingFormsTests.Answering(Sub() Press(frm, "btnSave_Click", frm.btnSave)))
+        Dim strAffairs As String = "Select CYAmount From DisclosuresDirectorReport Where CompanyID = 7 And FY = '2013-2014' And ElementName = 'DescriptionOfStateOfCompanysAffairs'"
+        Assert.Equal("The company did well.", Scalar(strAffairs))
+        frm.Dispose()
+
+        ' Opened while another computer has the form open: view-only. A value and a footnote typed
+        ' here and a Yes to every question on closing leave that computer's data as it is.
+        Execute("Insert Into ManageXBRLForms (CompanyID, ComputerName, FormName, FormDescription) Values (7, 'ACCOUNTS-PC2', 'FrmDisclosuresDirectorsReport', 'Directors report')")
+        Dim frmViewOnly As New XBRL.FrmDisclosuresDirectorsReport
+        Press(frmViewOnly, "FrmDisclosuresDirectorsReport_Load", frmViewOnly)
+        Execute("Delete From ManageXBRLForms Where ComputerName = 'ACCOUNTS-PC2'")
+        Assert.False(frmViewOnly.btnSave.Enabled)
+        frmViewOnly.sprDisclosure_Sheet1.SetActiveCell(1, 1)
+        frmViewOnly.sprDisclosure_Sheet1.Cells(1, 1).Text = "The company did badly."
+        frmViewOnly.txtFootNote.Text = "Typed on this computer"
+        Press(frmViewOnly, "btnOk_Click", frmViewOnly.btnOk)
+        Dim closing As New FormClosingEventArgs(CloseReason.UserClosing, False)
+        Assert.Equal(0, ExistingFormsTests.Answering(Sub() frmViewOnly.GetType.GetMethod("FrmDisclosuresDirectorsReport_FormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frmViewOnly, New Object() {frmViewOnly, closing}), DialogResult.Yes))
+        Assert.Equal("The company did well.", Scalar(strAffairs))
+        frmViewOnly.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub DirectorsSigningTheReportValidatedWithASigningDateThatIsNoDate()
+        Dim frm As New XBRL.FrmDisclosuresDirectorsReport
+        Press(frm, "FrmDisclosuresDirectorsReport_Load", frm)
+        frm.sprDisclosure_Sheet1.Cells(30, 1).Text = "15/05/2014"
+        frm.SprDirecorReport_Sheet1.Cells(0, 0).Text = "Anil"
+        frm.SprDirecorReport_Sheet1.Cells(0, 5).Text = "after the meeting"
+        ' Text that is no date is not compared with the meeting's date; the validation still ends
+        ' in its list.
+        Press(frm, "btnValidateDataDirectorSigningBoardReport_Click", frm.btnValidateDataDirectorSigningBoardReport)
+        Assert.True(XBRL.My.MyProject.Forms.frmValidation.Visible)
+        XBRL.My.MyProject.Forms.frmValidation.Close()
+        XBRL.TPXBRL.ValidationRow = 0
+        frm.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub RuleAndReferenceOfACellAreThoseOfItsTaxonomyElement()
         Execute("Delete From [BusinessRules] Where ElementName = 'ReservesAndSurplus'")
         Execute("Insert Into [BusinessRules] (ElementName, BusinessRule) Values ('ReservesAndSurplus', 'ReservesAndSurplus = Reserves')")
