@@ -124,6 +124,81 @@ Public Class ExistingFormsTests
     End Sub
 
     <Fact>
+    Public Sub PartyRowDeletedFromTheMenuKeepsTheOtherPartiesTransactions()
+        Dim frmRelated As XBRL.frmNoteRelatedParties = Opened(New XBRL.frmNoteRelatedParties)
+        ' The previous year's related parties (notes row 3, column 2), two parties each with a
+        ' purchase.
+        ClickButtonCell(frmRelated, "sprNotes_ButtonClicked", frmRelated.sprNotes, 3, 2)
+        frmRelated.sprRelatedParty_Sheet1.Cells(0, 0).Text = "Gamma Traders Ltd"
+        frmRelated.sprRelatedParty_Sheet1.Cells(1, 0).Text = "Delta Exports Ltd"
+        Answering(AddressOf frmRelated.btnsubmit.PerformClick)
+        For Each intParty As Integer In {0, 1}
+            ClickButtonCell(frmRelated, "sprRelatedParty_ButtonClicked", frmRelated.sprRelatedParty, intParty, 8)
+            frmRelated.sprTransactionDetails_Sheet1.Cells(1, 1).Text = ((intParty + 1) * 100).ToString
+            Answering(AddressOf frmRelated.btnSaveDetailsOfTransaction.PerformClick)
+            frmRelated.btnCloseDetailsOfTransaction.PerformClick()
+        Next
+        frmRelated.ActiveControl = frmRelated.sprRelatedParty
+
+        ' Delete Row on the second party, answered No: the party stays.
+        frmRelated.sprRelatedParty_Sheet1.SetActiveCell(1, 0)
+        Answering(AddressOf frmRelated.ToolStripMenuItem1.PerformClick, DialogResult.No)
+        Assert.Equal("Delta Exports Ltd", frmRelated.sprRelatedParty_Sheet1.Cells(1, 0).Text)
+        ' Delete Row on the first party, answered Yes: the second party moves up with its purchase.
+        frmRelated.sprRelatedParty_Sheet1.SetActiveCell(0, 0)
+        Answering(AddressOf frmRelated.ToolStripMenuItem1.PerformClick, DialogResult.Yes)
+        Assert.Equal("Delta Exports Ltd", frmRelated.sprRelatedParty_Sheet1.Cells(0, 0).Text)
+        ClickButtonCell(frmRelated, "sprRelatedParty_ButtonClicked", frmRelated.sprRelatedParty, 0, 8)
+        Assert.Equal(200.0, Val(frmRelated.sprTransactionDetails_Sheet1.Cells(1, 1).Text))
+        Answering(AddressOf frmRelated.Close, DialogResult.No)
+    End Sub
+
+    <Fact>
+    Public Sub SubsidiarySavedAndItsShownGuaranteesDeleted()
+        Dim frmSubsidiary As XBRL.frmNoteSubsidiaryInformation = Opened(New XBRL.frmNoteSubsidiaryInformation)
+        frmSubsidiary.cboSubsidary.SelectedIndex = 0
+        frmSubsidiary.sprSubsidiary_Sheet1.Cells(0, 0).Text = "Omega Subsidiary Ltd"
+        Assert.Equal(1, Answering(AddressOf frmSubsidiary.btnSave.PerformClick))
+        ' The first subsidiary's guarantees of both kinds (its row's buttons in columns 32 and 33).
+        frmSubsidiary.sprSubsidiary_Sheet1.SetActiveCell(0, 0)
+        For Each intColumn As Integer In {32, 33}
+            ClickButtonCell(frmSubsidiary, "sprSubsidiary_ButtonClicked", frmSubsidiary.sprSubsidiary, 0, intColumn)
+            frmSubsidiary.sprGurantee_Sheet1.Cells(0, 0).Text = "Bank " & intColumn.ToString
+            frmSubsidiary.sprGurantee_Sheet1.Cells(0, 2).Text = "5000"
+            Assert.Equal(1, Answering(AddressOf frmSubsidiary.btnSaveGurantee.PerformClick))
+        Next
+        ' Delete in the panel of guarantees by the subsidiary for the company's loans.
+        ClickButtonCell(frmSubsidiary, "sprSubsidiary_ButtonClicked", frmSubsidiary.sprSubsidiary, 0, 33)
+        Assert.Equal("Bank 33", frmSubsidiary.sprGurantee_Sheet1.Cells(0, 0).Text)
+        Answering(AddressOf frmSubsidiary.btnDeleteGurantee.PerformClick, DialogResult.Yes)
+        ClickButtonCell(frmSubsidiary, "sprSubsidiary_ButtonClicked", frmSubsidiary.sprSubsidiary, 0, 33)
+        Assert.Equal("", frmSubsidiary.sprGurantee_Sheet1.Cells(0, 0).Text)
+        ClickButtonCell(frmSubsidiary, "sprSubsidiary_ButtonClicked", frmSubsidiary.sprSubsidiary, 0, 32)
+        Assert.Equal("Bank 32", frmSubsidiary.sprGurantee_Sheet1.Cells(0, 0).Text)
+        Answering(AddressOf frmSubsidiary.Close, DialogResult.No)
+
+        Dim frmAgain As XBRL.frmNoteSubsidiaryInformation = Opened(New XBRL.frmNoteSubsidiaryInformation)
+        Assert.Equal("Omega Subsidiary Ltd", frmAgain.sprSubsidiary_Sheet1.Cells(0, 0).Text)
+        Answering(AddressOf frmAgain.Close, DialogResult.No)
+    End Sub
+
+    <Fact>
+    Public Sub JointVentureDisclosureOfTheOtherYearShownWhenItsButtonIsPressed()
+        Dim frmJoint As XBRL.frmNotesInvestmentsinointentures = Opened(New XBRL.frmNotesInvestmentsinointentures)
+        ' The current year's significant joint ventures (notes row 14, column 1).
+        ClickButtonCell(frmJoint, "sprNotes_ButtonClicked", frmJoint.sprNotes, 14, 1)
+        frmJoint.sprInvestmentsInJoint_sheet1.Cells(0, 0).Text = "Jointly controlled entity"
+        Assert.Equal(1, Answering(AddressOf frmJoint.btnSaveDiscloser.PerformClick))
+        ' The previous year's button while the panel is open shows that year's (empty) list.
+        ClickButtonCell(frmJoint, "sprNotes_ButtonClicked", frmJoint.sprNotes, 14, 2)
+        Assert.Contains(XBRL.TPXBRL.strPreviousYear, frmJoint.grpDiscloser.Text)
+        Assert.Equal("", frmJoint.sprInvestmentsInJoint_sheet1.Cells(0, 0).Text)
+        ClickButtonCell(frmJoint, "sprNotes_ButtonClicked", frmJoint.sprNotes, 14, 1)
+        Assert.Equal("Jointly controlled entity", frmJoint.sprInvestmentsInJoint_sheet1.Cells(0, 0).Text)
+        Answering(AddressOf frmJoint.Close, DialogResult.No)
+    End Sub
+
+    <Fact>
     Public Sub CostSubTableTypedSavedAndShownAgain()
         Dim frmQuantity As XBRL.frmCostQuantitativeInformation = Opened(New XBRL.frmCostQuantitativeInformation)
         Dim sheet As SheetView = frmQuantity.sprProductOrActivityGroup_Sheet1
