@@ -109,8 +109,8 @@ ErrHandler:
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo ErrHandler
         XBRLCostAudit.SaveVerticleSpreadSubTableDetail(sprTypeOfIndirectTaxesOfCompany_Sheet1, strFY, cboFY.Text, "Cost - AbridgedCostStatementOfProductOrActivityGroupDetails", 1)
-        blnDataChange = False
         If blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")
@@ -129,11 +129,12 @@ ErrHandler:
                 cnTpXBRL = New SqlConnection(strRegConnectionString)
                 cnTpXBRL.Open()
             End If
-            StrSql = "Delete From [Cost - AbridgedCostStatementOfProductOrActivityGroupDetails] Where CompanyID = @CompanyID And FY = @FY And ReportType = @ReportType"
+            StrSql = "Delete From [Cost - AbridgedCostStatementOfProductOrActivityGroupDetails] Where CompanyID = @CompanyID And FY = @FY And ReportType = @ReportType And YearDetail = @YearDetail"
             Dim cmd As New SqlCommand(StrSql, cnTpXBRL)
             cmd.Parameters.AddWithValue("@CompanyID", intCompanyID)
             cmd.Parameters.AddWithValue("@FY", If(strFY, ""))
             cmd.Parameters.AddWithValue("@ReportType", intNatureOfReport)
+            cmd.Parameters.AddWithValue("@YearDetail", If(cboFY.Text, ""))
             cmd.ExecuteNonQuery()
             cmd = Nothing
             ClearSpread(sprTypeOfIndirectTaxesOfCompany_Sheet1, 0)
