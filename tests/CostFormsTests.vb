@@ -109,4 +109,51 @@ Public Class CostFormsTests
         frmCost.Close()
     End Sub
 
+    <Fact>
+    Public Sub MaterialConsumedDeleteRemovesOnlyTheYearShown()
+        Dim frmCost = Opened(New XBRL.frmCostAbridgeCostDetaildOfMeterialConsumed)
+        frmCost.sprAbridgedCost_Sheet1.Cells(0, 2).Text = "MaterialConsumed1Member"
+        frmCost.sprAbridgedCost_Sheet1.Cells(0, 3).Text = "Limestone"
+        Handle(frmCost, "btnSave_Click", EventArgs.Empty)
+        frmCost.cboFY.SelectedIndex = 1
+        frmCost.sprAbridgedCost_Sheet1.Cells(0, 2).Text = "MaterialConsumed1Member"
+        frmCost.sprAbridgedCost_Sheet1.Cells(0, 3).Text = "Gypsum"
+        Handle(frmCost, "btnSave_Click", EventArgs.Empty)
+        ' Delete with the previous year shown removes that year's rows, not the current year's.
+        Handle(frmCost, "btnDelete_Click", EventArgs.Empty)
+        frmCost.Close()
+        Assert.Equal(0, CInt(Scalar("Select Count(*) From [Cost - AbridgedCostStatementDetailsOfMaterialConsumed] Where CompanyID = 15 And YearDetail = '2012-2013'")))
+        Assert.Equal("Limestone", Scalar("Select DescriptionOfMaterial From [Cost - AbridgedCostStatementDetailsOfMaterialConsumed] Where CompanyID = 15 And YearDetail = '2013-2014'"))
+    End Sub
+
+    <Fact>
+    Public Sub CompanyDetailsFetchedByCINKeepTheNumbersTyped()
+        ' The web stand-in answers the prefill service as the program's HTTP proxy.
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim intPort As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim strExe As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "stubs", "WebServices", "bin", "Debug", "WebServices.exe"))
+        Dim prcWeb As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", """" & strExe & """ --port " & intPort) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim proxyBefore As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+        Try
+            prcWeb.StandardOutput.ReadLine()  ' listening
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & intPort)
+            Dim frmDetails = Opened(New XBRL.frmCINDINDetails)
+            frmDetails.DetailsTab.SelectedIndex = 1
+            frmDetails.txtDIN.Text = "01234567"
+            frmDetails.DetailsTab.SelectedIndex = 0
+            frmDetails.txtCIN.Text = "U72200MH2005PTC153741"
+            Handle(frmDetails, "btnCINDetails_Click", EventArgs.Empty)
+            Assert.Equal("SAMPLE SOFTWARE SERVICES PRIVATE LIMITED", frmDetails.txtCompanyName.Text)
+            Assert.Equal("U72200MH2005PTC153741", frmDetails.txtCIN.Text)
+            Assert.Equal("01234567", frmDetails.txtDIN.Text)
+            frmDetails.Close()
+        Finally
+            Net.WebRequest.DefaultWebProxy = proxyBefore
+            prcWeb.Kill()
+            prcWeb.WaitForExit()
+        End Try
+    End Sub
+
 End Class
