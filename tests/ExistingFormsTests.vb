@@ -216,6 +216,19 @@ Public Class ExistingFormsTests
     End Sub
 
     <Fact>
+    Public Sub CostSubTableWithoutGroupsValidatedShowsTheTableIsMandatory()
+        Dim frmQuantity As XBRL.frmCostQuantitativeInformation = Opened(New XBRL.frmCostQuantitativeInformation)
+        ' The previous year has no product group saved.
+        frmQuantity.cboFY.SelectedIndex = 1
+        Answering(AddressOf frmQuantity.btnValidate.PerformClick)
+        Dim frmFindings As XBRL.frmValidation = XBRL.My.MyProject.Forms.frmValidation
+        Assert.True(frmFindings.Visible)
+        Assert.StartsWith("This Table is mandatory", frmFindings.sprvalidation_Sheet1.Cells(0, 1).Text)
+        frmFindings.Close()
+        frmQuantity.Close()
+    End Sub
+
+    <Fact>
     Public Sub AuditorsReportTextBlockTypedInTheBoxSavedAndShownAgain()
         Dim frmAuditors As XBRL.FrmDisclosuresAuditorsReport = Opened(New XBRL.FrmDisclosuresAuditorsReport)
         frmAuditors.rtxtDisclosure.Text = "Emphasis of matter on going concern"
