@@ -132,4 +132,23 @@ Public Class DesignerFormsTests
         frmCost.Close()
     End Sub
 
+    <Fact>
+    Public Sub AbridgedCostStatementDeleteRemovesOnlyTheYearShown()
+        Dim frmCost = Opened(Of XBRL.frmCostAbridgedCostStatement)()
+        frmCost.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells(5, 1).Text = "500"    ' ActualProductionQuantity
+        Handle(frmCost, "btnSave_Click", EventArgs.Empty)
+        frmCost.cboFY.SelectedIndex = 1
+        frmCost.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells(5, 1).Text = "450"
+        Handle(frmCost, "btnSave_Click", EventArgs.Empty)
+        ' Delete with the previous year shown removes that year's groups, not the current year's.
+        Handle(frmCost, "btnDelete_Click", EventArgs.Empty)
+        frmCost.Close()
+
+        frmCost = Opened(Of XBRL.frmCostAbridgedCostStatement)()
+        Assert.Equal(500, Val(frmCost.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells(5, 1).Text))
+        frmCost.cboFY.SelectedIndex = 1
+        Assert.Equal("", frmCost.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells(5, 1).Text)
+        frmCost.Close()
+    End Sub
+
 End Class
