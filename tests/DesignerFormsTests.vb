@@ -116,6 +116,18 @@ Public Class DesignerFormsTests
     End Sub
 
     <Fact>
+    Public Sub EquityShareWarrantsOpeningIsThePreviousYearsClosing()
+        Dim frmDisclosures = Opened(Of XBRL.frmAddtInfoRegToBalSht)()
+        ' Rows 63 to 68: opening, additions, deductions, changes and closing of the warrants.
+        frmDisclosures.sprAdditionalInfoRelBaSheet1_Sheet1.Cells(63, 2).Text = "100"
+        frmDisclosures.sprAdditionalInfoRelBaSheet1_Sheet1.Cells(65, 2).Text = "30"
+        frmDisclosures.sprAdditionalInfoRelBaSheet1_Sheet1.Cells(66, 2).Text = "10"
+        Assert.Equal(120, Val(frmDisclosures.sprAdditionalInfoRelBaSheet1_Sheet1.Cells(68, 2).Text))
+        Assert.Equal(120, Val(frmDisclosures.sprAdditionalInfoRelBaSheet1_Sheet1.Cells(63, 1).Text))
+        frmDisclosures.Close()
+    End Sub
+
+    <Fact>
     Public Sub AbridgedCostStatementSavedComesBackForItsYear()
         Dim frmCost = Opened(Of XBRL.frmCostAbridgedCostStatement)()
         frmCost.sprTypeOfIndirectTaxesOfCompany_Sheet1.Cells(5, 1).Text = "500"    ' ActualProductionQuantity
