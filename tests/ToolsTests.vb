@@ -5,7 +5,8 @@ Imports FarPoint.Win.Spread
 ''' <summary>
 ''' The tools windows through their own handlers, against a database made by XBRLDatabseUpdate:
 ''' a validation finding clicked in frmValidation, the applicability of the schedules as the
-''' instance generator reads it, the element search and the product / activity group look-up.
+''' instance generator reads it, the element search, the product / activity group look-up and
+''' the master import from the previous version.
 ''' </summary>
 Public Class ToolsTests
     Implements IClassFixture(Of SqlServerFixture)
@@ -152,5 +153,31 @@ Public Class ToolsTests
         Assert.Equal("1701", frmProduct.sprProduct_Sheet1.Cells(0, 0).Text)
         Assert.Equal("Sugar Confectionery or Chocolates", frmProduct.sprProduct_Sheet1.Cells(1, 1).Text)
         frmProduct.Dispose()
+    End Sub
+
+    ' Import Master answered Yes while the previous version's database is not on the server: the
+    ' companies of the present database stay.
+    <Fact>
+    Public Sub MasterImportWithoutThePreviousVersionsDatabaseKeepsThePresentCompanies()
+        Using cnPresent As New SqlConnection(XBRL.TPXBRL.strRegConnectionString.Replace("Initial Catalog=TPXBRL", "Initial Catalog=GalreRen XBRL 2012"))
+            cnPresent.Open()
+            Dim cmdPresent As New SqlCommand("Create Table [CompanyInfo] ([CompanyID] int IDENTITY(1,1) PRIMARY KEY, [CompanyName] nvarchar(100))", cnPresent)
+            cmdPresent.ExecuteNonQuery()
+            cmdPresent = New SqlCommand("Insert Into [CompanyInfo] ([CompanyName]) Values ('Present Co')", cnPresent)
+            cmdPresent.ExecuteNonQuery()
+
+            Dim frmMain As New XBRL.frmMainForm
+            Dim tmrAnswer As New Timer With {.Interval = 50}
+            AddHandler tmrAnswer.Tick, Sub()
+                                           For intForm As Integer = Application.OpenForms.Count - 1 To 0 Step -1
+                                               If Application.OpenForms(intForm).Modal Then Application.OpenForms(intForm).DialogResult = DialogResult.Yes
+                                           Next
+                                       End Sub
+            tmrAnswer.Start()
+            frmMain.GetType.GetMethod("ImportMasterFromGalreRenXBRL20102011ToolStripMenuItem_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmMain, New Object() {Nothing, EventArgs.Empty})
+            tmrAnswer.Dispose()
+            frmMain.Dispose()
+            Assert.Equal("Present Co", New SqlCommand("Select CompanyName From [CompanyInfo]", cnPresent).ExecuteScalar())
+        End Using
     End Sub
 End Class
