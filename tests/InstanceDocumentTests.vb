@@ -176,6 +176,29 @@ Public Class InstanceDocumentTests
     End Sub
 
     <Fact>
+    Public Sub ShareClassesAreWrittenPastEmptyCells()
+        ' The share capital grid saves one row per element with a column per class; the classes
+        ' not in use and the cells left blank stay null.
+        XBRL.TPXBRL.intCompanyID = 263
+        Execute("Insert Into [Applicability Of Schedule] (CompanyID, FY, ReportType, ID, ScheduleName, Applicability) Values (263, '2013-2014', 0, 1, 'ShareCapital', 'Balance sheet')")
+        Execute("Insert Into [DetailsOfClassesOfShareCapitalFY12] (CompanyID, FY, ReportType, YearDetail, ElementName, EquityShares1Member, PreferenceShares1Member) Values (263, '2013-2014', 0, '2013-2014', 'TypeOfShare *', 'Equity shares', 'Preference shares')")
+        Execute("Insert Into [DetailsOfClassesOfShareCapitalFY12] (CompanyID, FY, ReportType, YearDetail, ElementName, EquityShares1Member, PreferenceShares1Member) Values (263, '2013-2014', 0, '2013-2014', 'NumberOfSharesAuthorised', '1000', '500')")
+        Execute("Insert Into [DetailsOfClassesOfShareCapitalFY12] (CompanyID, FY, ReportType, YearDetail, ElementName, EquityShares1Member, PreferenceShares1Member) Values (263, '2013-2014', 0, '2013-2014', 'NumberOfSharesIssuedInPublicOffering', NULL, '200')")
+        Dim frmGenerate As New XBRL.frmGenerateInstanceDocument
+        frmGenerate.Show()
+        Dim lstDialogs As List(Of String) = Click(frmGenerate, "btnGenerateBalanceSheet_Click")
+        frmGenerate.Close()
+        ' the save dialog and the closing message, no error message between them
+        Assert.Equal(2, lstDialogs.Count)
+
+        Dim nsmPrefixes As XmlNamespaceManager = Nothing
+        Dim xmlDocument As XmlDocument = Written("Acme Ltd-BS.xml", nsmPrefixes)
+        Assert.Equal("1000", xmlDocument.SelectSingleNode("//in-gaap:NumberOfSharesAuthorised[@contextRef='I2014-EquityShares1Member']", nsmPrefixes).InnerText)
+        Assert.Equal("500", xmlDocument.SelectSingleNode("//in-gaap:NumberOfSharesAuthorised[@contextRef='I2014-PreferenceShares1Member']", nsmPrefixes).InnerText)
+        Assert.Equal("200", xmlDocument.SelectSingleNode("//in-gaap:NumberOfSharesIssuedInPublicOffering[@contextRef='D2014-PreferenceShares1Member']", nsmPrefixes).InnerText)
+    End Sub
+
+    <Fact>
     Public Sub ProfitAndLossIsRefusedUnderTheDemoLicence()
         XBRL.TPXBRL.intCompanyID = 22
         Execute("Insert Into ElementTagging (CompanyID, ElementName, TAGName, ContextRefence) Values (22, 'Revenue', 'TAG1', 'D2014')")
