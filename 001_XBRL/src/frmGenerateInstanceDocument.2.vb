@@ -285,7 +285,7 @@ Partial Public Class frmGenerateInstanceDocument
                 textWriter.WriteEndElement()
                 textWriter.WriteEndElement()
                 textWriter.WriteStartElement("xbrli:period", "")
-                If CDate(CDate(frmCompanyIndex.mskEndDate.Text.Substring(0, 6) & (Val(Microsoft.VisualBasic.Right(strPreviousYear, 4)) - 1).ToString).ToString("yyyy-MM-dd")) > CDate(frmCompanyIndex.mskStartDatePY.Text) Then
+                If CDate(CDate(frmCompanyIndex.mskEndDate.Text.Substring(0, 6) & (Val(Microsoft.VisualBasic.Right(strPreviousYear, 4)) - 1).ToString).ToString("yyyy-MM-dd")) >= CDate(frmCompanyIndex.mskStartDatePY.Text) Then
                     textWriter.WriteElementString("xbrli:instant", CDate(frmCompanyIndex.mskStartDatePY.Text).AddDays(-1).ToString("yyyy-MM-dd"))
                 Else
                     textWriter.WriteElementString("xbrli:instant", CDate(frmCompanyIndex.mskEndDate.Text.Substring(0, 6) & (Val(Microsoft.VisualBasic.Right(strPreviousYear, 4)) - 1).ToString).ToString("yyyy-MM-dd"))
