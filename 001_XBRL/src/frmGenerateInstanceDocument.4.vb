@@ -161,10 +161,10 @@ Partial Public Class frmGenerateInstanceDocument
                 textWriter.WriteStartElement("xbrli:period", "")
 
                 ' The year-end two years back is compared with the prior period's start. If it is
-                ' later, the day before that start is written instead, so this instant never falls
-                ' inside the prior period. Example: a prior period starting 01/01/2015 and a
+                ' the same or later, the day before that start is written instead, so this instant
+                ' never falls inside the prior period. Example: a prior period starting 01/01/2015 and a
                 ' computed date of 31/03/2015 give 2014-12-31.
-                If CDate(frmCompanyIndex.mskEndDate.Text.Substring(0, 6) & (Val(Right(strPreviousYear, 4)) - 1).ToString).ToString("yyyy-MM-dd") > CDate(frmCompanyIndex.mskStartDatePY.Text) Then
+                If CDate(frmCompanyIndex.mskEndDate.Text.Substring(0, 6) & (Val(Right(strPreviousYear, 4)) - 1).ToString).ToString("yyyy-MM-dd") >= CDate(frmCompanyIndex.mskStartDatePY.Text) Then
                     textWriter.WriteElementString("xbrli:instant", CDate(frmCompanyIndex.mskStartDatePY.Text).AddDays(-1).ToString("yyyy-MM-dd"))
                 Else
                     textWriter.WriteElementString("xbrli:instant", CDate(frmCompanyIndex.mskEndDate.Text.Substring(0, 6) & (Val(Right(strPreviousYear, 4)) - 1).ToString).ToString("yyyy-MM-dd"))
@@ -362,10 +362,10 @@ Partial Public Class frmGenerateInstanceDocument
             Dim dtDate As Date
             dtDate = CDate(frmCompanyIndex.mskEndDate.Text.Substring(0, 6) & (Val(Right(strPreviousYear, 4)) - 1).ToString)
 
-            ' This follows the rule in CreateContextReferenceCYPY: a computed date later than the
+            ' This follows the rule in CreateContextReferenceCYPY: a computed date on or after the
             ' prior period's start becomes the day before that start. Both methods therefore emit
             ' the same instant for this id.
-            If dtDate.ToString("yyyy-MM-dd") > CDate(frmCompanyIndex.mskStartDatePY.Text) Then
+            If dtDate.ToString("yyyy-MM-dd") >= CDate(frmCompanyIndex.mskStartDatePY.Text) Then
                 textWriter.WriteElementString("xbrli:instant", CDate(frmCompanyIndex.mskStartDatePY.Text).AddDays(-1).ToString("yyyy-MM-dd"))
             Else
                 textWriter.WriteElementString("xbrli:instant", CDate(frmCompanyIndex.mskEndDate.Text.Substring(0, 6) & (Val(Right(strPreviousYear, 4)) - 1).ToString).ToString("yyyy-MM-dd"))
