@@ -121,7 +121,7 @@ Partial Public Class frmGenerateInstanceDocument
                                     ' in a numeric column is suppressed.
                                     If IIf(IsDBNull(dt.Rows(intRow).Item(strDimensionName)), "", dt.Rows(intRow).Item(strDimensionName)) <> "" Then
                                         Select Case dtTaxonomy.Select("ElementName='" & strDisclosure & "'")(0).Item("DataType")
-                                            Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "pure"
+                                            Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "xbrli:pureItemType"
                                                 If Val(IIf(IsDBNull(dt.Rows(intRow).Item(strDimensionName)), 0, dt.Rows(intRow).Item(strDimensionName))) <> 0 Then blnDatawriten = True
                                             Case Else
                                                 blnDatawriten = True
@@ -249,7 +249,6 @@ Partial Public Class frmGenerateInstanceDocument
                                                         End Select
                                                         textWriter.WriteString(xTrue)
                                                     Case "nonnum:textBlockItemType"
-                                                        webDisclosureCY = New Windows.Forms.WebBrowser
                                                         ' Text starting with "{\" is loaded as RTF, and
                                                         ' anything else is loaded as plain text.
                                                         If IIf(IsDBNull(dt.Rows(intRow).Item(strDimensionName)), "", dt.Rows(intRow).Item(strDimensionName)).ToString.StartsWith("{\") Then
@@ -263,6 +262,7 @@ Partial Public Class frmGenerateInstanceDocument
                                                             ' file and loaded in a hidden browser. The browser's
                                                             ' DocumentText is then written.
                                                             If ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim = "" Then
+                                                                webDisclosureCY = New Windows.Forms.WebBrowser
                                                                 objHTML = New RTFtoHTML
                                                                 objHTML.rtf = rDisclosure.Rtf
                                                                 ' lnDisclosure numbers the temp files and is
