@@ -181,7 +181,7 @@ Partial Public Class frmGenerateInstanceDocument
                             ' reads as 0 is dropped. All other types are shown when non-blank.
                             If CStr(IIf(IsDBNull(dtDetails.Rows(i).Item(strLocalElementName)), "", dtDetails.Rows(i).Item(strLocalElementName))) <> "" Then
                                 Select Case dtTaxonomy.Select("ElementName='" & strColumnNameWithoutBracket & "'")(0).Item("DataType")
-                                    Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "pure"
+                                    Case "xbrli:monetaryItemType", "num:perShareItemType", "xbrli:sharesItemType", "num:percentItemType", "xbrli:decimalItemType", "xbrli:pureItemType"
                                         If Val(IIf(IsDBNull(dtDetails.Rows(i).Item(strLocalElementName)), "", dtDetails.Rows(i).Item(strLocalElementName))) <> 0 Then
                                             blnDisplayElement = True
                                         End If
@@ -471,7 +471,6 @@ Partial Public Class frmGenerateInstanceDocument
                                             End Select
                                             textWriter.WriteString(strAudited)
                                         Case "nonnum:textBlockItemType"
-                                            Dim web As New System.Windows.Forms.WebBrowser
                                             ' A value starting with "{\" is loaded as RTF.
                                             ' Anything else is loaded as plain text into the
                                             ' shared rDisclosure control.
@@ -487,6 +486,7 @@ Partial Public Class frmGenerateInstanceDocument
                                                 ' WebBrowser. The loop pumps messages until loading
                                                 ' completes.
                                                 If ConvertToHTML.ConvertToHTMLFile(rDisclosure.Rtf).Trim = "" Then
+                                                    Dim web As New System.Windows.Forms.WebBrowser
                                                     Dim obj As RTFtoHTML
                                                     obj = New RTFtoHTML()
                                                     obj.rtf = rDisclosure.Rtf
