@@ -199,6 +199,41 @@ Public Class InstanceDocumentTests
     End Sub
 
     <Fact>
+    Public Sub LaterYearCarryingAmountsAndComparativesAreWritten()
+        ' A filing for 2014-2015. The depletion charge of the pre-producing properties lowers their
+        ' carrying amount; the tangible and intangible assets, all bought in the current year, get
+        ' their previous-year totals written as comparatives.
+        XBRL.TPXBRL.intCompanyID = 262
+        XBRL.TPXBRL.strFY = "2014-2015"
+        XBRL.TPXBRL.strPreviousYear = "2013-2014"
+        With XBRL.My.MyProject.Forms.frmCompanyIndex
+            .mskStartDate.Text = "01/04/2014"
+            .mskEndDate.Text = "31/03/2015"
+            .mskStartDatePY.Text = "01/04/2013"
+            .mskEndDatePY.Text = "31/03/2014"
+        End With
+        Execute("Insert Into [Applicability Of Schedule] (CompanyID, FY, ReportType, ID, ScheduleName, Applicability) Values (262, '2014-2015', 0, 1, 'EarningsPerShare', 'Profit and Loss')")
+        Execute("Insert Into [NotesSubclassificationFY12-DisclosurePreproducingPropertiesFY12] (CompanyID, FY, ReportType, YearDetail, MemberName, [GrossPreproducingProperties-Opening], [GrossPreproducingProperties-Closing], [DepletionPreproducingProperties-Opening], [DepletionDepreciationOrDepletionPreproducingProperties], [DepletionPreproducingProperties-Closing], [NetCarrying-Closing]) " &
+                "Values (262, '2014-2015', 0, '2014-2015', 'CompanyTotalOfPreproducingPropertiesMember', '500', '500', '120', '30', '150', '350')")
+        Execute("Insert Into [Notes - Tangible assets - DisclosureOfTangibleAssetsFY12] (CompanyID, FY, ReportType, YearDetail, ClassesOfTangibleAssetsAxis, SubClassesOfTangibleAssetsAxis, MemberName, [GrossTangibleAssets-Opening], GrossAdditionsOtherThanThroughBusinessCombinationsTangibleAssets, [GrossTangibleAssets-Closing], DeprDepreciationTangibleAssets, [DeprTangibleAssets-Closing], [NetCarrying-Closing]) " &
+                "Values (262, '2014-2015', 0, '2014-2015', 'BuildingsMember', 'OwnedAssetsMember', 'BuildingsMember', '0', '100', '100', '10', '10', '90')")
+        Execute("Insert Into [Notes - Intangible assets - DisclosureOfIntangibleAssetsFY12] (CompanyID, FY, ReportType, YearDetail, SubMember, MemberName, CompanyTotalIntangibleAssetsMember, [GrossIntangibleAssets-Opening], GrossAdditionsOtherThanThroughBusinessCombinationsIntangibleAssets, [GrossIntangibleAssets-Closing], AmortAmortizationIntangibleAssets, [AmortIntangibleAssets-Closing], [NetCarrying-Closing]) " &
+                "Values (262, '2014-2015', 0, '2014-2015', 'GoodwillMember', 'InternallyGeneratedIntangibleAssetsMember', 'GoodwillMember', '0', '80', '80', '8', '8', '72')")
+        Dim frmGenerate As New XBRL.frmGenerateInstanceDocument
+        frmGenerate.Show()
+        Dim lstDialogs As List(Of String) = Click(frmGenerate, "btnGenerateBalanceSheet_Click")
+        frmGenerate.Close()
+        Assert.Equal(2, lstDialogs.Count)
+
+        Dim nsmPrefixes As XmlNamespaceManager = Nothing
+        Dim xmlDocument As XmlDocument = Written("Acme Ltd-BS.xml", nsmPrefixes)
+        Assert.Equal("-30000", xmlDocument.SelectSingleNode("//in-gaap:DepreciationOrDepletionPreproducingProperties[@contextRef='D2015']", nsmPrefixes).InnerText)
+        Assert.Equal("-10000", xmlDocument.SelectSingleNode("//in-gaap:DepreciationTangibleAssets[@contextRef='D2015']", nsmPrefixes).InnerText)
+        Assert.Equal("0", xmlDocument.SelectSingleNode("//in-gaap:DepreciationTangibleAssets[@contextRef='D2014']", nsmPrefixes).InnerText)
+        Assert.Equal("0", xmlDocument.SelectSingleNode("//in-gaap:AmortizationIntangibleAssets[@contextRef='D2014']", nsmPrefixes).InnerText)
+    End Sub
+
+    <Fact>
     Public Sub ProfitAndLossIsRefusedUnderTheDemoLicence()
         XBRL.TPXBRL.intCompanyID = 22
         Execute("Insert Into ElementTagging (CompanyID, ElementName, TAGName, ContextRefence) Values (22, 'Revenue', 'TAG1', 'D2014')")
