@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports FarPoint.Win.Spread
 
 ''' <summary>
-''' The note forms of issue 12 (tangible and intangible assets, associates, consolidated statements,
+''' The note forms (tangible and intangible assets, associates, consolidated statements,
 ''' foreign exchange, revenue, additional P&amp;L information) through their own Save, Load and Delete
 ''' code, against the SQL Server stand-in with a database made by XBRLDatabseUpdate: a schedule kept
 ''' over a close and reopen, a grid of fixed member rows, a list grid, the associates form and the

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports FarPoint.Win.Spread
 
 ''' <summary>
-''' The balance sheet and its note forms (issue 11) through their own Save, Load and fill code,
+''' The balance sheet and its note forms through their own Save, Load and fill code,
 ''' against the SQL Server stand-in with a database made by XBRLDatabseUpdate: the balance sheet
 ''' kept over a close and reopen and filled from the notes, and one round trip for each kind of
 ''' detail grid (a list grid, a grid of fixed element rows, and a child grid keyed by RelatedID).

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports FarPoint.Win.Spread
 
 ''' <summary>
-''' The cost audit report forms of issue 15: values typed into a statement form and a list form,
+''' The cost audit report forms: values typed into a statement form and a list form,
 ''' saved with the form's own Save and read back by opening the form again, against the SQL Server
 ''' stand-in with a database made by DBPatches.
 ''' </summary>

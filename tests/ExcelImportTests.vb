@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' The Excel import (issue 18) against the SQL Server stand-in with a database made by DBPatches:
+''' The Excel import against the SQL Server stand-in with a database made by DBPatches:
 ''' filled template copies (Data\ExcelImport*.xls) imported into the schedule tables through the
 ''' schedule forms' grids, with the values it cannot place reported, and the fill of a schedule
 ''' cell from the workbook shown in frmFillFromExcelFile.

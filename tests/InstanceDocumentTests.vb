@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Xml
 
 ''' <summary>
-''' The balance sheet and P&amp;L instance documents (issue 16) through frmGenerateInstanceDocument's own
+''' The balance sheet and P&amp;L instance documents through frmGenerateInstanceDocument's own
 ''' buttons, against the SQL Server stand-in with a database made by XBRLDatabseUpdate, for a company
 ''' whose details stand in frmCompanyIndex as its Select sets them.
 ''' </summary>
