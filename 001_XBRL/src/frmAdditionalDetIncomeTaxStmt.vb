@@ -28,8 +28,8 @@ Partial Public Class frmAdditionalDetIncomeTaxStmt
         On Error GoTo Err_Handler
 
         SaveVerticleSpreadDetails(sprNotes_Sheet1, "AdditionalDetailsIncomeStatement")
-        blnDataChange = False
         If blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")

@@ -52,8 +52,8 @@ Public Class frmBalanceSheet
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo ErrPart
         SaveVerticleSpreadDetails((sprBalanceSheet_Sheet1), "BalanceSheetFY12")
-        blnDataChange = False
         If blnSaved Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data Not Saved")

@@ -101,8 +101,8 @@ ErrHandler:
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo ErrHandler
         SaveVerticleSpreadSubTableDetail(sprReconciliationStatement_Sheet1, strFY, strFY, "Cost - ComplianceReconciliationStatement", 1)
-        blnDataChange = False
         If blnSaved Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")

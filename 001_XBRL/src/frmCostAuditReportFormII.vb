@@ -383,10 +383,10 @@ ErrorHandler:
         On Error GoTo ErrorHandler
 
         XBRLCostAudit.SaveVerticleSpreadSubTableDetail(sprCostAuditor_Sheet1, strFY, strFY, "Cost - CostAuditReport", 1)
-        ' The flag is cleared whether or not the save succeeded, so closing afterwards does not
-        ' prompt again.
-        blnDataChange = False
+        ' The flag is cleared only when the save succeeded, so closing after a failed save prompts
+        ' again.
         If blnSaved Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")

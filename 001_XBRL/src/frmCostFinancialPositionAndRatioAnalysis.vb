@@ -107,8 +107,8 @@ ErrHandler:
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo ErrHandler
         SaveVerticleSpreadSubTableDetail(sprFinancialPosition_Sheet1, strFY, cboFY.Text, "Cost - FinancialPositionAndRatioAnalysis", 1)
-        blnDataChange = False
         If blnSaved Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")

@@ -109,8 +109,8 @@ ErrHandler:
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo ErrHandler
         SaveVerticleSpreadSubTableDetail(sprOperatingRatioAnalysis_Sheet1, strFY, cboFY.Text, "Cost - OperatingRatioAnalysis", 1)
-        blnDataChange = False
         If blnSaved Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")

@@ -61,8 +61,8 @@ ErrHandler:
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo ErrHandler
         SaveHoriZontalSpreadDetailsWithHeader(sprProductOrActivityGroup_Sheet1, cboFY.Text, "[Cost - ProductOrActivityGroup]", 0)
-        blnDataChange = False
         If blnSaved Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")

@@ -60,8 +60,8 @@ ErrHandler:
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo ErrHandler
         SaveHoriZontalSpreadDetailsWithHeader(sprDetailsOfIncomesNotConsideredInCostAccounts_Sheet1, cboFY.Text, "[Cost - ProfitReconciliationDetailsOfIncomesNotConsidered]", 0)
-        blnDataChange = False
         If blnSaved Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")

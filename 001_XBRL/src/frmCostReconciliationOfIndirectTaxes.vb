@@ -59,8 +59,8 @@ ErrHandler:
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo ErrHandler
         SaveHoriZontalSpreadDetailsWithHeader(sprTypeOfIndirectTaxesOfCompany_Sheet1, cboFY.Text, "[Cost - ReconciliationOfIndirectTaxes]", 0)
-        blnDataChange = False
         If blnSaved Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")

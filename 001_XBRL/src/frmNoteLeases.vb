@@ -28,8 +28,8 @@ Partial Public Class frmNoteLeases
         On Error GoTo Err_Handler
 
         SaveVerticleSpreadDetails(sprNotes_Sheet1, "NotesLeases")
-        blnDataChange = False
         If blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")

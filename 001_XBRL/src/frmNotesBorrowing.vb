@@ -16,8 +16,8 @@ Public Class frmNotesBorrowing
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo ErrHandler
         SaveVerticleSpreadDetails(sprNotes_Sheet1, "NotesBorrowingFY12")
-        blnDataChange = False
         If blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data Not Saved")

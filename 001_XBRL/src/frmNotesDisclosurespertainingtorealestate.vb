@@ -21,8 +21,8 @@ Partial Public Class frmNotesDisclosurespertainingtorealestate
         On Error GoTo Err_Handler
 
         SaveVerticleSpreadDetails(sprNotes_Sheet1, "NotesDisclosurespertainingtorealestateFY12")
-        blnDataChange = False
         If blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")

@@ -28,8 +28,8 @@ Partial Public Class frmNotesOtherProvisions
         On Error GoTo Err_Handler
 
         SaveVerticleSpreadDetails(sprNotes_Sheet1, "NotesOtherProvisionsContingentLiabilitiesandContingentAssetsFY12")
-        blnDataChange = False
         If blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")

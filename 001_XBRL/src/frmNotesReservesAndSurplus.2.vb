@@ -111,8 +111,8 @@ Err_Handler:
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         On Error GoTo Err_Handler
         SaveVerticleSpreadDetails(sprReservesAndSurplus_Sheet1, "ReservsAndSurplus")
-        blnDataChange = False
         If blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")

@@ -21,8 +21,8 @@ Partial Public Class frmNotesRevenue
         On Error GoTo Err_Handler
 
         SaveVerticleSpreadDetails(sprNotes_Sheet1, "NotesRevenueFY12")
-        blnDataChange = False
         If blnSaved = True Then
+            blnDataChange = False
             MsgBox("Saved Successfully")
         Else
             MsgBox("Data not Saved")
