@@ -68,7 +68,7 @@ L1:
     End Sub
 
     Private Sub frmCostAbridgeCostDetaildOfMeterialConsumed_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If blnDataChange = True Then
+        If blnDataChange = True AndAlso btnSave.Enabled Then
             If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 ' The save runs before the marker is released, so the form still holds the lock
                 ' while it writes.

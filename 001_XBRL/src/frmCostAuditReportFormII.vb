@@ -31,7 +31,7 @@ Public Class frmCostAuditReportFormII
     End Sub
 
     Private Sub frmCostAuditReportFormII_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If blnDataChange Then
+        If blnDataChange AndAlso btnSave.Enabled Then
             If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 ' Declining the prompt still closes the form and drops the changes.
                 Call btnSave_Click(sender, e)

@@ -54,7 +54,7 @@ Err_Handler:
 
     Private Sub frmNoteForeignExchangeTransaction_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'On closing of the form, ask user if he wants to save'
-        If blnDataChange = True Then
+        If blnDataChange = True AndAlso btnSave.Enabled Then
             If MsgBox("Do you want to Save the Changes Made in " & Me.Text & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Call btnSave_Click(sender, e)
             End If
