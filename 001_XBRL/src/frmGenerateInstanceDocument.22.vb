@@ -20,12 +20,10 @@ Partial Public Class frmGenerateInstanceDocument
         On Error GoTo Err_Handler
         Dim CreateElement As Boolean
         Dim IsMandatory As Boolean
-        Dim flgStartElement As Boolean
         Dim da As System.Data.SqlClient.SqlDataAdapter
         Dim dr As DataRow
         Dim ds As New DataSet
         Dim dt As New DataTable
-        flgStartElement = False
         ' A closed or broken shared connection is replaced with a new one before the query runs.
         If TPXBRL.cnTpXBRL.State = ConnectionState.Closed Or TPXBRL.cnTpXBRL.State = ConnectionState.Broken Then
             TPXBRL.cnTpXBRL = New SqlConnection(strRegConnectionString)

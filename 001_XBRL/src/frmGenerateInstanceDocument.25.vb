@@ -27,7 +27,6 @@ Partial Public Class frmGenerateInstanceDocument
         Dim dtTable As New DataTable
         Dim DaRs As SqlDataAdapter
         Dim dRow As DataRow
-        Dim IsCreateTAG As Boolean
         Dim strGroupName As String
         Dim strClassOfIntangibleAsset As String
         Dim strSubClass As String
@@ -39,8 +38,6 @@ Partial Public Class frmGenerateInstanceDocument
         Dim strBooleanValue As String
         Dim rtHTML As RTFtoHTML
         Dim wbDisclosure As WebBrowser = Nothing
-
-        IsCreateTAG = False
 
         If cnTpXBRL.State = ConnectionState.Closed Or cnTpXBRL.State = ConnectionState.Broken Then
             cnTpXBRL = New SqlConnection(strRegConnectionString)
