@@ -229,7 +229,7 @@ Partial Public Class frmGenerateInstanceDocument
                                             blnDisplayElement = True
                                         End If
                                         'Repeating Prev Year Column
-                                        If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='TradeReceivablesDueByPrivateCompaniesInWhichAnyDirectorIsDirector' And ContextRefence = " & "'I2013-" & strMember & "'").Length() > 0 Then
+                                        If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='TradeReceivablesDueByPrivateCompaniesInWhichAnyDirectorIsDirector' And ContextRefence = " & "'I" & Microsoft.VisualBasic.Right(strYearDetail, 4) & "-" & strMember & "'").Length() > 0 Then
                                             blnDisplayElement = True
                                         End If
                                     End If
@@ -245,7 +245,7 @@ Partial Public Class frmGenerateInstanceDocument
                                         blnDisplayElement = True
                                     End If
                                     'Repeating Prev Year Column
-                                    If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='TradeReceivables' And ContextRefence = " & "'I2013-" & strMember & "'").Length() > 0 Then
+                                    If strYearDetail = strPreviousYear And dtElementTaging.Select("ElementName ='TradeReceivables' And ContextRefence = " & "'I" & Microsoft.VisualBasic.Right(strYearDetail, 4) & "-" & strMember & "'").Length() > 0 Then
                                         blnDisplayElement = True
                                     End If
                             End Select
