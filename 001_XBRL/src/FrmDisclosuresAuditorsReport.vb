@@ -208,6 +208,8 @@ err_Renamed:
         Exit Sub
 err_Renamed:
         Errors.LogError(Err.Description, "FrmDisclosuresAuditorsReport_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
     End Sub
 
     Private Sub LoadDisclosuresAuditorsReport()

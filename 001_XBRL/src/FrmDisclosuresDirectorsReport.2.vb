@@ -260,6 +260,8 @@ exit_Renamed:
         Exit Sub
 err_Renamed:
         LogError(Err.Description, "FrmDisclosuresDirectorsReport_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume exit_Renamed
 
     End Sub

@@ -129,6 +129,8 @@ Exit_Sub:
         Exit Sub
 Err_Handler:
         LogError(Err.Description, "FrmNotesCashFlowStatementAndBalances _ FrmNotesCashFlowStatementAndBalances_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Exit_Sub
     End Sub
 

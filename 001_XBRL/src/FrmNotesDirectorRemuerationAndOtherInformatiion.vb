@@ -190,6 +190,8 @@ L1:
 L0:   Exit Sub
 L1:
     Call LogError(Err.Description, "FrmNotesDirectorRemuerationAndOtherInformatiion_Load")
+    btnSave.Enabled = False
+    btnDelete.Enabled = False
     Resume L0
   End Sub
 

@@ -142,6 +142,8 @@ Exit_Sub:
         Exit Sub
 Err_Handler:
         LogError(Err.Description, "FrmNotesSegmentReporting _ FrmNotesSegmentReporting_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Exit_Sub
     End Sub
 

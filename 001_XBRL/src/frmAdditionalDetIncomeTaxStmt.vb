@@ -144,6 +144,8 @@ Exit_Sub:
         Exit Sub
 Err_Handler:
         LogError(Err.Description, "frmAdditionalDetIncomeTaxStmt _ frmAdditionalDetIncomeTaxStmt_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Exit_Sub
     End Sub
 

@@ -82,6 +82,8 @@ Exit_Sub:
         Exit Sub
 Err_Handler:
         LogError(Err.Description, "frmAddtInfoRegToBalSht_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Exit_Sub
     End Sub
 

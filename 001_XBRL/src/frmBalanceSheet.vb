@@ -152,6 +152,8 @@ ExitPart:
         Exit Sub
 ErrPart:
         LogError(Err.Description, "frmBalanceSheet_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume ExitPart
     End Sub
 

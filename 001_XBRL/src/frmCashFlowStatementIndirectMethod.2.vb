@@ -124,6 +124,8 @@ L0:
         Exit Sub
 L1:
         LogError(Err.Description, "frmCashFlowStatementIndirectMethod_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume L0
     End Sub
 

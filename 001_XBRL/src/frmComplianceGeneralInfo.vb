@@ -87,6 +87,8 @@ ExitSub:
         Exit Sub
 ErrHandler:
         LogError(Err.Description, "frmComplianceGeneralInfo_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume ExitSub
     End Sub
 

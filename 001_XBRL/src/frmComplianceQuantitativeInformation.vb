@@ -82,6 +82,8 @@ ExitSub:
         Exit Sub
 ErrHandler:
         LogError(Err.Description, "frmComplianceQuantitativeInformation_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume ExitSub
     End Sub
 

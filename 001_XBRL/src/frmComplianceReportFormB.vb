@@ -86,6 +86,8 @@ ExitSub:
         Exit Sub
 ErrHandler:
         LogError(Err.Description, "frmComplianceReportFormB_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume ExitSub
     End Sub
 

@@ -139,6 +139,8 @@ L0:
         Exit Sub
 L1:
         LogError(Err.Description, "frmCostAbridgeCostDetaildOfMaterialConsumed_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume L0
     End Sub
 

@@ -83,6 +83,8 @@ Proc:
         Exit Sub
 ErrHandler:
         Errors.LogError(Err.Description, "frmCostAbridgedCostStatement_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Proc
     End Sub
 

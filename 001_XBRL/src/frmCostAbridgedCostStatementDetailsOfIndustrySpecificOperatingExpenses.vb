@@ -130,6 +130,8 @@ L0:
         Exit Sub
 L1:
         LogError(Err.Description, "frmCostAbridgedCostStatementDetailsOfIndustrySpecificOperatingExpenses_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume L0
     End Sub
 

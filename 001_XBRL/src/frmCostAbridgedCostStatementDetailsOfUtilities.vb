@@ -153,6 +153,8 @@ ExitSub:
         Exit Sub
 Err:
         LogError(Err.Description, "frmCostAbridgedCostStatementDetailsOfUtilities_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume ExitSub
 
     End Sub

@@ -120,6 +120,8 @@ ExitLine:
         Exit Sub
 ErrorHandler:
         LogError(Err.Description, "frmCostAuditReportFormII_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume ExitLine
     End Sub
 

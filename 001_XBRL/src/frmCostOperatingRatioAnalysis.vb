@@ -83,6 +83,8 @@ ExitSub:
         Exit Sub
 ErrHandler:
         LogError(Err.Description, "frmCostOperatingRatioAnalysis_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume ExitSub
     End Sub
 

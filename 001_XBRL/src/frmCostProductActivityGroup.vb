@@ -46,6 +46,8 @@ ExitSub:
         Exit Sub
 ErrHandler:
         LogError(Err.Description, "frmCostProductActivityGroup_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume ExitSub
     End Sub
 

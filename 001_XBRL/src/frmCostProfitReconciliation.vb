@@ -86,6 +86,8 @@ ExitSub:
         Exit Sub
 ErrHandler:
         LogError(Err.Description, "frmCostProfitReconciliation_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume ExitSub
     End Sub
 

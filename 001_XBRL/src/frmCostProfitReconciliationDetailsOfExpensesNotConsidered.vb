@@ -45,6 +45,8 @@ ExitSub:
         Exit Sub
 ErrHandler:
         LogError(Err.Description, "frmCostProfitReconciliationDetailsOfExpensesNotConsidered_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume ExitSub
     End Sub
 

@@ -192,6 +192,8 @@ Proc:
         Exit Sub
 ErrHandler:
         Errors.LogError(Err.Description, "frmCostQuantitativeInformation_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Proc
     End Sub
 

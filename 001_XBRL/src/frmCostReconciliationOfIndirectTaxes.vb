@@ -44,6 +44,8 @@ ExitSub:
         Exit Sub
 ErrHandler:
         LogError(Err.Description, "frmCostReconciliationOfIndirectTaxes_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume ExitSub
     End Sub
 

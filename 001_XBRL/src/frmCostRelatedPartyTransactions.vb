@@ -71,6 +71,8 @@ L0:
         Exit Sub
 L1:
         LogError(Err.Description, "frmRelatedPartyTransactions_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume L0
     End Sub
     Private Sub btnPreviewPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreviewPrint.Click

@@ -209,6 +209,8 @@ ExitPart:
         Exit Sub
 ErrPart:
         LogError(Err.Description, "frmIncomeStatementMain_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume ExitPart
     End Sub
 

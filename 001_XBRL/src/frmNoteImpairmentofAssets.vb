@@ -141,6 +141,8 @@ Exit_Sub:
         Exit Sub
 Err_Handler:
         LogError(Err.Description, "frmNoteImpairmentofAssets _ frmNoteImpairmentofAssets_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Exit_Sub
     End Sub
 

@@ -150,6 +150,8 @@ L0:
         Exit Sub
 L1:
         LogError(Err.Description, "frmNoteInvestmentsinAssociates _ frmNoteInvestmentsinAssociates_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume L0
     End Sub
 

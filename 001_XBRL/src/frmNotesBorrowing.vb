@@ -111,6 +111,8 @@ Handler:
         Exit Sub
 ErrHandler:
         LogError(Err.Description, "frmNotesBorrowing_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Handler
     End Sub
 

@@ -139,6 +139,8 @@ Exit_Sub:
         Exit Sub
 Err_Handler:
         LogError(Err.Description, "frmNotesDiscontinuingOperations _ frmNotesDiscontinuingOperations_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Exit_Sub
     End Sub
 

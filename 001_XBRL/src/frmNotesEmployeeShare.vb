@@ -141,6 +141,8 @@ Exit_Sub:
         Exit Sub
 Err_Handler:
         LogError(Err.Description, "frmNotesEmployeeShare _ frmNotesEmployeeShare_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Exit_Sub
     End Sub
 

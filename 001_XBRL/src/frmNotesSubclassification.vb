@@ -129,6 +129,8 @@ Handler:
         Exit Sub
 ErrHandler:
         LogError(Err.Description, "frmNotesSubclassification_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Handler
     End Sub
 

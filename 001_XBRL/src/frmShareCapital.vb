@@ -121,6 +121,8 @@ Handler:
         Exit Sub
 ErrHandler:
         LogError(Err.Description, "frmShareCapital_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Handler
     End Sub
 

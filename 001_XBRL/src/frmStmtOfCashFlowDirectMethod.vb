@@ -192,6 +192,8 @@ Exit_Sub:
         Exit Sub
 Err_Handler:
         LogError(Err.Description, "frmStmtOfCashFlowDirectMethod _ frmStmtOfCashFlowDirectMethod_Load")
+        btnSave.Enabled = False
+        btnDelete.Enabled = False
         Resume Exit_Sub
     End Sub
 
