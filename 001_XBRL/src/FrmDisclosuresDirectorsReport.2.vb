@@ -143,17 +143,9 @@ err_Renamed:
         ' LogError logs the error and shows it to the user. The delete is rolled back and the
         ' unsaved-changes flag stays set.
         LogError(Err.Description, "SaveVerticlesprDisclosure_Sheet1Details")
-        RollbackSave(sqlTran)
+        RollbackQuietly(sqlTran)
         Resume exit_Renamed
 
-    End Sub
-
-    Private Sub RollbackSave(ByVal sqlTran As SqlTransaction)
-        If sqlTran Is Nothing Then Exit Sub
-        Try
-            sqlTran.Rollback()
-        Catch
-        End Try
     End Sub
 
     Private Sub FrmDisclosuresDirectorsReport_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

@@ -906,4 +906,14 @@ L1:
     End Sub
 #End Region
 
+    ''' <summary>Rolls back a save's transaction after an error; one that has already ended is left alone.</summary>
+    Public Sub RollbackQuietly(ByVal tran As SqlTransaction)
+        If tran Is Nothing Then Exit Sub
+        Try
+            tran.Rollback()
+        Catch ex As Exception
+            ' The transaction has already ended on the server, so there is nothing to undo.
+        End Try
+    End Sub
+
 End Module

@@ -101,15 +101,6 @@ L1:
         Resume L0
     End Sub
 
-    Private Sub RollbackQuietly(ByVal tran As SqlClient.SqlTransaction)
-        If tran Is Nothing Then Exit Sub
-        Try
-            tran.Rollback()
-        Catch ex As Exception
-            ' The transaction has already ended on the server, so there is nothing to undo.
-        End Try
-    End Sub
-
     ''' <summary>
     ''' Copies the additional details of the 'OtherIntangibleAssetsMember' group into rows whose
     ''' SubMember is also 'OtherIntangibleAssetsMember', replacing the copies from any earlier run.
