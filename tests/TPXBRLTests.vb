@@ -362,20 +362,14 @@ Public Class TPXBRLTests
         Execute("Delete From IncomeStatementMain Where CompanyID = 7")
         Execute("Insert Into ManageXBRLForms (CompanyID, ComputerName, FormName, FormDescription) Values (7, 'ACCOUNTS-PC2', 'frmIncomeStatementMain', 'Statement of profit and loss')")
         XBRL.TPXBRL.LoadMandatoryElement()
-        Dim tmrAnswer As New Timer With {.Interval = 50}
-        AddHandler tmrAnswer.Tick, Sub()
-                                       For intForm As Integer = Application.OpenForms.Count - 1 To 0 Step -1
-                                           If Application.OpenForms(intForm).Modal Then Application.OpenForms(intForm).DialogResult = DialogResult.Yes
-                                       Next
-                                   End Sub
-        tmrAnswer.Start()
         Dim frm As New XBRL.frmIncomeStatementMain
-        Press(frm, "frmIncomeStatementMain_Load", frm)
-        Assert.False(frm.btnSave.Enabled)
-        frm.sprIncomeStatement_Sheet1.Cells(3, 1).Text = "500"
-        frm.GetType.GetMethod("sprIncomeStatement_EditChange", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, New Object() {frm.sprIncomeStatement, Nothing})
-        frm.GetType.GetMethod("frmIncomeStatementMain_FormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, New Object() {frm, New FormClosingEventArgs(CloseReason.UserClosing, False)})
-        tmrAnswer.Dispose()
+        ExistingFormsTests.Answering(Sub()
+                                         Press(frm, "frmIncomeStatementMain_Load", frm)
+                                         Assert.False(frm.btnSave.Enabled)
+                                         frm.sprIncomeStatement_Sheet1.Cells(3, 1).Text = "500"
+                                         frm.GetType.GetMethod("sprIncomeStatement_EditChange", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, New Object() {frm.sprIncomeStatement, Nothing})
+                                         frm.GetType.GetMethod("frmIncomeStatementMain_FormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, New Object() {frm, New FormClosingEventArgs(CloseReason.UserClosing, False)})
+                                     End Sub, DialogResult.Yes)
         frm.Dispose()
         Assert.Equal(0, CInt(Scalar("Select Count(*) From IncomeStatementMain Where CompanyID = 7")))
         Execute("Delete From ManageXBRLForms")

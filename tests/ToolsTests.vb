@@ -167,15 +167,7 @@ Public Class ToolsTests
             cmdPresent.ExecuteNonQuery()
 
             Dim frmMain As New XBRL.frmMainForm
-            Dim tmrAnswer As New Timer With {.Interval = 50}
-            AddHandler tmrAnswer.Tick, Sub()
-                                           For intForm As Integer = Application.OpenForms.Count - 1 To 0 Step -1
-                                               If Application.OpenForms(intForm).Modal Then Application.OpenForms(intForm).DialogResult = DialogResult.Yes
-                                           Next
-                                       End Sub
-            tmrAnswer.Start()
-            frmMain.GetType.GetMethod("ImportMasterFromGalreRenXBRL20102011ToolStripMenuItem_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmMain, New Object() {Nothing, EventArgs.Empty})
-            tmrAnswer.Dispose()
+            ExistingFormsTests.Answering(Sub() frmMain.GetType.GetMethod("ImportMasterFromGalreRenXBRL20102011ToolStripMenuItem_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmMain, New Object() {Nothing, EventArgs.Empty}), DialogResult.Yes)
             frmMain.Dispose()
             Assert.Equal("Present Co", New SqlCommand("Select CompanyName From [CompanyInfo]", cnPresent).ExecuteScalar())
         End Using
