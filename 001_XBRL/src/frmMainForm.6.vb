@@ -41,7 +41,7 @@ Partial Public Class frmMainForm
             ' The previous version's tables are read with the columns the inserts take before
             ' anything is deleted, so a missing source database, table or column fails here and
             ' the present master data stays.
-            StrSql = "Select [CompanyName] ,[CorporateID] ,[PAN] ,[CompanyAddrress] ,[City] ,[CompanyState] ,[Pincode],[TypeOfIndustry],[DateOfIncorporation],[EfilingID],[EfilingPassword] ,[CompanyType] ,[EmailID] From [GalreRen XBRL].[dbo].[CompanyInfo] Where 1 = 0"
+            StrSql = "Select [CompanyID],[CompanyName] ,[CorporateID] ,[PAN] ,[CompanyAddrress] ,[City] ,[CompanyState] ,[Pincode],[TypeOfIndustry],[DateOfIncorporation],[EfilingID],[EfilingPassword] ,[CompanyType] ,[EmailID] From [GalreRen XBRL].[dbo].[CompanyInfo] Where 1 = 0"
             CmdSql = New SqlCommand(StrSql, cnTpXBRL)
             CmdSql.ExecuteScalar()
             StrSql = "Select [CompanyID],[DIN] ,[FirstName] ,[MiddleName] ,[LastName],[FullName] ,[Designation],[DOB],[Qualification] From [GalreRen XBRL].[dbo].[Director Details] Where 1 = 0"
@@ -54,16 +54,16 @@ Partial Public Class frmMainForm
             ' Each Delete commits on its own before its Insert runs.
             CmdSql.ExecuteNonQuery()
             ' This copies from [GalreRen XBRL] into [GalreRen XBRL 2012] in one server-side
-            ' statement, so both databases must be reachable through cnTpXBRL. The column list
-            ' leaves out any key column, so the target table assigns its own values for it.
-            StrSql = "INSERT INTO [GalreRen XBRL 2012].[dbo].[CompanyInfo]([CompanyName],[CorporateID],[PAN],[CompanyAddrress] ,[City],[CompanyState],[Pincode],[TypeOfIndustry],[DateOfIncorporation],[EfilingID],[EfilingPassword] ,[CompanyType] ,[EmailID]) Select [CompanyName] ,[CorporateID] ,[PAN] ,[CompanyAddrress] ,[City] ,[CompanyState] ,[Pincode],[TypeOfIndustry],[DateOfIncorporation],[EfilingID],[EfilingPassword] ,[CompanyType] ,[EmailID] From [GalreRen XBRL].[dbo].[CompanyInfo]"
+            ' statement, so both databases must be reachable through cnTpXBRL. The companies keep
+            ' their CompanyID, so the director rows copied below stay with their companies.
+            StrSql = "SET IDENTITY_INSERT [GalreRen XBRL 2012].[dbo].[CompanyInfo] ON; INSERT INTO [GalreRen XBRL 2012].[dbo].[CompanyInfo]([CompanyID],[CompanyName],[CorporateID],[PAN],[CompanyAddrress] ,[City],[CompanyState],[Pincode],[TypeOfIndustry],[DateOfIncorporation],[EfilingID],[EfilingPassword] ,[CompanyType] ,[EmailID]) Select [CompanyID],[CompanyName] ,[CorporateID] ,[PAN] ,[CompanyAddrress] ,[City] ,[CompanyState] ,[Pincode],[TypeOfIndustry],[DateOfIncorporation],[EfilingID],[EfilingPassword] ,[CompanyType] ,[EmailID] From [GalreRen XBRL].[dbo].[CompanyInfo]; SET IDENTITY_INSERT [GalreRen XBRL 2012].[dbo].[CompanyInfo] OFF"
             CmdSql = New SqlCommand(StrSql, cnTpXBRL)
             CmdSql.ExecuteNonQuery()
             StrSql = "Delete From [GalreRen XBRL 2012].[dbo].[Director Details]"
             CmdSql = New SqlCommand(StrSql, cnTpXBRL)
             CmdSql.ExecuteNonQuery()
-            ' Director rows keep the CompanyID values they had in the source table. CompanyInfo is
-            ' copied first, but this statement does not map the old IDs to the new rows.
+            ' Director rows keep the CompanyID values they had in the source table, which the
+            ' companies copied above also keep.
             StrSql = "INSERT INTO [GalreRen XBRL 2012].[dbo].[Director Details]([CompanyID],[DIN] ,[FirstName] ,[MiddleName],[LastName] ,[FullName],[Designation],[DOB],[Qualification])Select [CompanyID],[DIN] ,[FirstName] ,[MiddleName] ,[LastName],[FullName] ,[Designation],[DOB],[Qualification] From [GalreRen XBRL].[dbo].[Director Details]"
             CmdSql = New SqlCommand(StrSql, cnTpXBRL)
             CmdSql.ExecuteNonQuery()
