@@ -37,7 +37,7 @@ Partial Public Class frmGenerateInstanceDocument
     End Sub
     Private Sub WriteDiscloserofBreakupofProvision(ByVal strTableName As String, ByRef textWriter As XmlTextWriter, _
          ByRef lnTAG As Long, ByVal strDecimals As String, ByVal strStartElement As String, ByVal strYearDetail As String, Optional ByVal intRowRef As Integer = 0)
-        ' Any error jumps to L4, which closes the open element, shows a message and resumes at the
+        ' Any error jumps to L4, which closes an open fact element, shows a message and resumes at the
         ' statement after the failing one, so the remaining rows and columns are still processed.
         On Error GoTo L4
         Dim blnPrefix As Boolean, blnDatawriten As Boolean, blnContentExists As Boolean
@@ -290,7 +290,7 @@ Partial Public Class frmGenerateInstanceDocument
                                                     Case Else
                                                         textWriter.WriteString(ReplaceSpecialCharacter(CStr(IIf(IsDBNull(dt.Rows(intRow).Item(strDimensionName)), "", dt.Rows(intRow).Item(strDimensionName))).Trim))
                                                 End Select
-                                                textWriter.WriteEndElement()
+                                                If blnPrefix Then textWriter.WriteEndElement()
                                                 blnPrefix = False
                                                 ' This row records the element, tag id, context,
                                                 ' table and company, and it is what the duplicate
@@ -317,7 +317,7 @@ L3:
         Next
         Exit Sub
 L4:
-        textWriter.WriteEndElement()
+        If blnPrefix Then textWriter.WriteEndElement() : blnPrefix = False
         MsgBox("There is some problem in writing the " & strTableName & vbCrLf & "Error : " & Err.Description, MsgBoxStyle.Information)
         Resume Next
     End Sub
