@@ -150,6 +150,27 @@ Public Class InstanceDocumentTests
     End Sub
 
     <Fact>
+    Public Sub ProvisionBreakUpWithAnEmptyTotalKeepsTheDocumentWhole()
+        ' A provision break-up saved with its long-term column only: the total's short-term cell
+        ' is null.
+        XBRL.TPXBRL.intCompanyID = 264
+        Execute("Insert Into [Applicability Of Schedule] (CompanyID, FY, ReportType, ID, ScheduleName, Applicability) Values (264, '2013-2014', 0, 1, 'EarningsPerShare', 'Profit and Loss')")
+        Execute("Insert Into [NotesSubclassificationFY12-DetailsBreakUpOfProvisionFY12] (CompanyID, FY, ReportType, YearDetail, ElementName, LongTermMember, ShortTermMember) Values (264, '2013-2014', 0, '2013-2014', 'ProvisionGratuity', '100', NULL)")
+        Execute("Insert Into [NotesSubclassificationFY12-DetailsBreakUpOfProvisionFY12] (CompanyID, FY, ReportType, YearDetail, ElementName, LongTermMember, ShortTermMember) Values (264, '2013-2014', 0, '2013-2014', 'Provisions', '100', NULL)")
+        Dim frmGenerate As New XBRL.frmGenerateInstanceDocument
+        frmGenerate.Show()
+        Dim lstDialogs As List(Of String) = Click(frmGenerate, "btnGenerateBalanceSheet_Click")
+        frmGenerate.Close()
+        Assert.Equal("XBRL Instance Document for Balance Sheet Created Successfully", lstDialogs.Last)
+
+        Dim nsmPrefixes As XmlNamespaceManager = Nothing
+        Dim xmlDocument As XmlDocument = Written("Acme Ltd-BS.xml", nsmPrefixes)
+        ' the long-term facts and those written after the break-up stay in the document's root
+        Assert.Equal("100000", xmlDocument.SelectSingleNode("/xbrli:xbrl/in-gaap:ProvisionGratuity[@contextRef='I2014-LongTermMember']", nsmPrefixes).InnerText)
+        Assert.Equal("Acme Ltd", xmlDocument.SelectSingleNode("/xbrli:xbrl/in-ca:NameOfCompany[@contextRef='D2014']", nsmPrefixes).InnerText)
+    End Sub
+
+    <Fact>
     Public Sub DetailTablesAreWrittenWithTheirMembers()
         ' The auditor's report grid saves one row per remark column with its member; the
         ' pre-producing properties grid its gross and depletion columns, whose difference is the
