@@ -183,6 +183,34 @@ Public Class ExistingFormsTests
     End Sub
 
     <Fact>
+    Public Sub SubsidiaryRowsRemovedOrLeftBlankKeepTheLaterSubsidiarysGuarantees()
+        Dim frmSubsidiary As XBRL.frmNoteSubsidiaryInformation = Opened(New XBRL.frmNoteSubsidiaryInformation)
+        frmSubsidiary.cboSubsidary.SelectedIndex = 0
+        ' Three subsidiaries with a blank row between the first two; a guarantee on the last.
+        frmSubsidiary.sprSubsidiary_Sheet1.Cells(0, 0).Text = "Alpha Subsidiary Ltd"
+        frmSubsidiary.sprSubsidiary_Sheet1.Cells(1, 0).Text = ""
+        frmSubsidiary.sprSubsidiary_Sheet1.Cells(2, 0).Text = "Beta Subsidiary Ltd"
+        frmSubsidiary.sprSubsidiary_Sheet1.Cells(3, 0).Text = "Gamma Subsidiary Ltd"
+        frmSubsidiary.sprSubsidiary_Sheet1.SetActiveCell(3, 0)
+        ClickButtonCell(frmSubsidiary, "sprSubsidiary_ButtonClicked", frmSubsidiary.sprSubsidiary, 3, 32)
+        frmSubsidiary.sprGurantee_Sheet1.Cells(0, 0).Text = "Gamma Bank"
+        Answering(AddressOf frmSubsidiary.btnSaveGurantee.PerformClick)
+        ' Delete Row on the first subsidiary, then Save with the blank row now on top.
+        frmSubsidiary.ActiveControl = frmSubsidiary.sprSubsidiary
+        frmSubsidiary.sprSubsidiary_Sheet1.SetActiveCell(0, 0)
+        Answering(AddressOf frmSubsidiary.ToolStripMenuItem1.PerformClick)
+        Assert.Equal(1, Answering(AddressOf frmSubsidiary.btnSave.PerformClick))
+        Answering(AddressOf frmSubsidiary.Close, DialogResult.No)
+
+        Dim frmAgain As XBRL.frmNoteSubsidiaryInformation = Opened(New XBRL.frmNoteSubsidiaryInformation)
+        Assert.Equal("Gamma Subsidiary Ltd", frmAgain.sprSubsidiary_Sheet1.Cells(1, 0).Text)
+        frmAgain.sprSubsidiary_Sheet1.SetActiveCell(1, 0)
+        ClickButtonCell(frmAgain, "sprSubsidiary_ButtonClicked", frmAgain.sprSubsidiary, 1, 32)
+        Assert.Equal("Gamma Bank", frmAgain.sprGurantee_Sheet1.Cells(0, 0).Text)
+        Answering(AddressOf frmAgain.Close, DialogResult.No)
+    End Sub
+
+    <Fact>
     Public Sub JointVentureDisclosureOfTheOtherYearShownWhenItsButtonIsPressed()
         Dim frmJoint As XBRL.frmNotesInvestmentsinointentures = Opened(New XBRL.frmNotesInvestmentsinointentures)
         ' The current year's significant joint ventures (notes row 14, column 1).

@@ -54,6 +54,19 @@ Public Class frmNoteSubsidiaryInformation
 
         Dim lngRows As Integer
 
+        ' Rows without a name are not stored, and the reload moves the later subsidiaries up into
+        ' their place. Such rows above the last named row are removed here with their guarantees,
+        ' so each guarantee keeps the row index its subsidiary is saved and reloaded at.
+        Dim blnNamedBelow As Boolean = False
+        For lngRows = sprSubsidiary_Sheet1.NonEmptyRowCount - 1 To 0 Step -1
+            If sprSubsidiary_Sheet1.Cells(lngRows, 0).Text <> "" Then
+                blnNamedBelow = True
+            ElseIf blnNamedBelow = True Then
+                RemoveGurantees(lngRows)
+                sprSubsidiary_Sheet1.Rows(lngRows).Remove()
+            End If
+        Next
+
         ' Save replaces the whole set for this company and year. The delete runs first, so the
         ' following select returns an empty table and Update sends only inserts. Errors jump to
         ' L1, which logs and leaves; the deletes and inserts of both tables run in one
@@ -769,12 +782,47 @@ L1:
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        On Error GoTo L1
         ' The menu action applies only while the grid has focus.
         If Me.ActiveControl.Equals(sprSubsidiary) Then
-            ' After removal, every later row moves up one index. Saved guarantee rows keep the
-            ' RelatedID of the row index they were saved under.
+            ' After removal, every later row moves up one index, and its saved guarantees move
+            ' with it; the removed row's guarantees are deleted. A form open elsewhere cannot save
+            ' the grid, so it leaves the guarantees as they are.
+            If btnSave.Enabled = True Then RemoveGurantees(sprSubsidiary_Sheet1.ActiveRowIndex)
             sprSubsidiary_Sheet1.ActiveRow.Remove()
+            blnDataChange = True
         End If
+L0:
+        Exit Sub
+L1:
+        LogError(Err.Description, "frmNoteSubsidiaryInformation _ ToolStripMenuItem1_Click")
+        Resume L0
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the guarantees of grid row intRow in both guarantee tables and moves those of the
+    ''' later rows up one row index, as the grid rows move when intRow is removed. Errors go to the
+    ''' caller's handler.
+    ''' </summary>
+    Private Sub RemoveGurantees(ByVal intRow As Integer)
+        Dim cmdGurantee As SqlCommand
+
+        If cnTpXBRL.State = ConnectionState.Closed Or cnTpXBRL.State = ConnectionState.Broken Then
+            cnTpXBRL = New SqlConnection(strRegConnectionString)
+            cnTpXBRL.Open()
+        End If
+
+        For Each strTable As String In New String() {"NotesSubsidiaryInformation-GuaranteeGivenForLoansBorrowedBySubsidiary", "NotesSubsidiaryInformation-GuaranteeBySubsidiaryForLoansBorrowedByCompany"}
+            StrSql = "Delete From [" & strTable & "] Where CompanyID = @CompanyID And FY = @FY And RelatedID = @RelatedID"
+            cmdGurantee = New SqlCommand(StrSql, cnTpXBRL)
+            cmdGurantee.Parameters.AddWithValue("@CompanyID", intCompanyID)
+            cmdGurantee.Parameters.AddWithValue("@FY", strFY)
+            cmdGurantee.Parameters.AddWithValue("@RelatedID", intRow)
+            cmdGurantee.ExecuteNonQuery()
+
+            cmdGurantee.CommandText = "Update [" & strTable & "] Set RelatedID = CAST(RelatedID AS int) - 1 Where CompanyID = @CompanyID And FY = @FY And CAST(RelatedID AS int) > @RelatedID"
+            cmdGurantee.ExecuteNonQuery()
+        Next
     End Sub
 
 End Class
