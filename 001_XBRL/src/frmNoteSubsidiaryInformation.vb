@@ -807,11 +807,7 @@ L1:
     Private Sub RemoveGurantees(ByVal intRow As Integer)
         Dim cmdGurantee As SqlCommand
 
-        If cnTpXBRL.State = ConnectionState.Closed Or cnTpXBRL.State = ConnectionState.Broken Then
-            cnTpXBRL = New SqlConnection(strRegConnectionString)
-            cnTpXBRL.Open()
-        End If
-
+        OpenConnection()
         For Each strTable As String In New String() {"NotesSubsidiaryInformation-GuaranteeGivenForLoansBorrowedBySubsidiary", "NotesSubsidiaryInformation-GuaranteeBySubsidiaryForLoansBorrowedByCompany"}
             StrSql = "Delete From [" & strTable & "] Where CompanyID = @CompanyID And FY = @FY And RelatedID = @RelatedID"
             cmdGurantee = New SqlCommand(StrSql, cnTpXBRL)
